@@ -1,0 +1,64 @@
+Partial Class 印刷シート
+    Inherits System.Windows.Forms.Form
+
+
+    Public WithEvents Label41 As System.Windows.Forms.Label
+    Public WithEvents Label42 As System.Windows.Forms.Label
+    Public WithEvents lbl_施術別 As System.Windows.Forms.Label
+    Public WithEvents Label59 As System.Windows.Forms.Label
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents lbl_保険種別 As System.Windows.Forms.Label
+    Public WithEvents Label11 As System.Windows.Forms.Label
+    Public WithEvents その他 As System.Windows.Forms.TextBox
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Btn_状態記入書 As System.Windows.Forms.Button
+    Friend WithEvents Btn_往療内訳表 As System.Windows.Forms.Button
+    Friend WithEvents Btn_領収書1日 As System.Windows.Forms.Button
+    Public WithEvents Label23 As System.Windows.Forms.Label
+    Public WithEvents 施術日 As System.Windows.Forms.TextBox
+    Public WithEvents Label25 As System.Windows.Forms.Label
+    Public WithEvents Chk_領収日なし As System.Windows.Forms.CheckBox
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents lbl_施術報告書交付料 As System.Windows.Forms.Label
+    Public WithEvents Label28 As System.Windows.Forms.Label
+    Public WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Btn_施術報告書 As System.Windows.Forms.Button
+    Public WithEvents Label29 As System.Windows.Forms.Label
+    Public WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Btn_様式用紙 As System.Windows.Forms.Button
+    Public WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents rbtn_標準 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn_施術 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtn_データ As System.Windows.Forms.RadioButton
+    Public WithEvents lbl_償還払い As System.Windows.Forms.Label
+    Public WithEvents その他名称 As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_月間徴収 As System.Windows.Forms.Button
+    Friend WithEvents Btn_1日徴収 As System.Windows.Forms.Button
+    Public WithEvents Btn_報告書 As System.Windows.Forms.Button
+    Public WithEvents Btn_印刷 As System.Windows.Forms.Button
+    Public WithEvents Btn_患者 As System.Windows.Forms.Button
+    Public WithEvents Btn_施術 As System.Windows.Forms.Button
+    Public WithEvents Btn_傷病 As System.Windows.Forms.Button
+    Public WithEvents Btn_保険証 As System.Windows.Forms.Button
+    Public WithEvents chk_医師名 As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_再同意依頼書 As System.Windows.Forms.Button
+    Friend WithEvents Btn_高診依頼書 As System.Windows.Forms.Button
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents Opt_領収書 As System.Windows.Forms.RadioButton
+    Public WithEvents Opt_明細書 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel領収書 As System.Windows.Forms.Panel
+    Public WithEvents Chk_申請者名印字FLG As System.Windows.Forms.CheckBox
+    Public WithEvents lbl_訪問4 As System.Windows.Forms.Label
+    Public WithEvents Label43 As System.Windows.Forms.Label
+    Public WithEvents lbl_訪問3 As System.Windows.Forms.Label
+    Public WithEvents Label45 As System.Windows.Forms.Label
+    Public WithEvents lbl_訪問2 As System.Windows.Forms.Label
+    Public WithEvents Label49 As System.Windows.Forms.Label
+    Public WithEvents lbl_訪問1 As System.Windows.Forms.Label
+    Public WithEvents Label53 As System.Windows.Forms.Label
+    Public WithEvents lbl_通所 As System.Windows.Forms.Label
+    Public WithEvents Label55 As System.Windows.Forms.Label
+    Public WithEvents Label37 As System.Windows.Forms.Label
+    Public WithEvents lbl_特地金額 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,50 @@
+Partial Class M料金参照
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents txt_M施術15 As TextBox
+    Public WithEvents txt_M施術16 As TextBox
+    Public WithEvents txt_M施術17 As TextBox
+    Public WithEvents txt_M施術18 As TextBox
+    Public WithEvents txt_M施術19 As TextBox
+    Public WithEvents txt_M施術20 As TextBox
+    Public WithEvents txt_M施術21 As TextBox
+    Public WithEvents txt_M施術22 As TextBox
+    Public WithEvents txt_M施術23 As TextBox
+    Public WithEvents txt_M施術24 As TextBox
+    Public WithEvents txt_M施術25 As TextBox
+    Public WithEvents txt_M施術32 As TextBox
+    Public WithEvents txt_M施術26 As TextBox
+    Public WithEvents txt_M施術27 As TextBox
+    Public WithEvents txt_M施術28 As TextBox
+    Public WithEvents txt_M施術29 As TextBox
+    Public WithEvents txt_M施術0 As TextBox
+    Public WithEvents txt_M労施術26 As TextBox
+    Public WithEvents txt_M労施術27 As TextBox
+    Public WithEvents txt_M労施術28 As TextBox
+    Public WithEvents txt_M労施術29 As TextBox
+    Public WithEvents txt_M労施術0 As TextBox
+    Public WithEvents txt_M労施術32 As TextBox
+    Public WithEvents txt_M労施術21 As TextBox
+    Public WithEvents txt_M労施術22 As TextBox
+    Public WithEvents txt_M労施術23 As TextBox
+    Public WithEvents txt_M労施術24 As TextBox
+    Public WithEvents txt_M労施術25 As TextBox
+    Public WithEvents txt_M労施術16 As TextBox
+    Public WithEvents txt_M労施術17 As TextBox
+    Public WithEvents txt_M労施術18 As TextBox
+    Public WithEvents txt_M労施術19 As TextBox
+    Public WithEvents txt_M労施術20 As TextBox
+    Public WithEvents txt_M労施術11 As TextBox
+    Public WithEvents txt_M労施術12 As TextBox
+    Public WithEvents txt_M労施術13 As TextBox
+    Public WithEvents txt_M労施術14 As TextBox
+    Public WithEvents txt_M労施術15 As TextBox
+    Public WithEvents txt_M労施術30 As TextBox
+    Public WithEvents txt_M労施術6 As TextBox
+    Public WithEvents txt_M労施術7 As TextBox
+    Public WithEvents txt_M労施術8 As TextBox
+    Public WithEvents txt_M労施術9 As TextBox
+    Public WithEvents txt_M労施術10 As TextBox
+    Public WithEvents txt_M労施術1 As TextBox
+    Public WithEvents txt_M労施術2 As TextBox
+End Class

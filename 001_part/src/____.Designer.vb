@@ -307,6 +307,7 @@ Partial Class 基本業務
         Me.Controls.Add(Me.Btn_被保険者証記号)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Name = "基本業務"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "鍼フォニー"

@@ -6,6 +6,8 @@ Public Class 月度切替Dialog
         '月度一覧を取得
         Dim di As IO.DirectoryInfo = New IO.DirectoryInfo(DATA_Path)
         Dim di_AryList As IO.DirectoryInfo() = di.GetDirectories()
+        ' 名前順（古い月度から）に並べる
+        Array.Sort(di_AryList, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
         If di_AryList.Length = 0 Then
             Exit Sub
         End If
@@ -15,9 +17,9 @@ Public Class 月度切替Dialog
         For i As Integer = 0 To di_AryList.Length - 1
             ' The 000000 slot stays Nothing; names shorter than six characters make Substring
             ' throw.
-            If di_AryList(i).ToString <> "000000" Then
+            If di_AryList(i).Name <> "000000" Then
                 '2020/04/01
-                di_List(i) = di_AryList(i).ToString.Substring(0, 4) & "/" & di_AryList(i).ToString.Substring(4, 2) & "/" & "01"
+                di_List(i) = di_AryList(i).Name.Substring(0, 4) & "/" & di_AryList(i).Name.Substring(4, 2) & "/" & "01"
             End If
         Next
 

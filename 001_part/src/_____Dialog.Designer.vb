@@ -207,6 +207,7 @@ Partial Class データ削除Dialog
         Me.Controls.Add(Me.ToolStrip見出)
         Me.Controls.Add(Me.Label35)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "データ削除Dialog"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

@@ -83,7 +83,7 @@ Public Class データ削除Dialog
             'データフォルダの下の月度フォルダを取得
             For i = 0 To 月度ディレクトリ.Length - 1
                 年月 = 0
-                Integer.TryParse(月度ディレクトリ(i).ToString, 年月)
+                Integer.TryParse(月度ディレクトリ(i).Name, 年月)
 
                 '月度フォルダが削除範囲なら、月度フォルダを丸ごと削除
                 If 基準月 >= 年月 Then

@@ -191,6 +191,7 @@ Partial Class バックアップDialog
         Me.Controls.Add(Me.Cmb_ドライブ)
         Me.Controls.Add(Me.ToolStrip見出)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "バックアップDialog"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent

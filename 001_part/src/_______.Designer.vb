@@ -280,6 +280,7 @@ Partial Class メインメニュー
         Me.Controls.Add(Me.lbl_施術者名)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Name = "メインメニュー"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "鍼フォニー"

@@ -1,7 +1,13 @@
 Imports System.Text
 
 Public Class 従事施術者Dialog
+   ' Mono raises Load again when the hidden sheet is shown with ShowDialog; the setup runs once.
+   Private Loaded As Boolean
+
    Private Sub 従事施術者Dialog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If Loaded Then Exit Sub
+        Loaded = True
+
         ' The arrays must be filled before the key handlers are attached, because TextBox_KeyDown
         ' reads them.
         GetCtrlIndex()

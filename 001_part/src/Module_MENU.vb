@@ -1,8 +1,7 @@
 Imports System.Data.OleDb
-Imports System.IO
 
 ''' <summary>
-''' メインメニューと各ダイアログが共有する月度情報と、各プログラムの起動。
+''' メインメニューと各ダイアログが共有する月度情報。（プログラムの起動・終了は Module_UPDATE）
 ''' </summary>
 Module Module_MENU
 
@@ -47,21 +46,5 @@ Module Module_MENU
         Cnn.Close()
         Return True
     End Function
-
-    ''' <summary>
-    ''' Exe フォルダのプログラム（name.exe）を起動する。起動できない時はメッセージのみ。
-    ''' </summary>
-    Public Sub Process_Start(ByVal name As String)
-        Dim exe As String = Exe_Path & "\" & name & ".exe"
-        Try
-            If Not File.Exists(exe) Then
-                Throw New FileNotFoundException(exe)
-            End If
-            Process.Start(exe)
-        Catch ex As Exception
-            MessageBox.Show("「" & name & "」を起動できません。" & vbCrLf & "（" & ex.Message & "）",
-                            "起動エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
-        End Try
-    End Sub
 
 End Module

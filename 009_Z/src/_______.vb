@@ -52,10 +52,9 @@ Partial Public Class 要加療期間確認
     Private Ctrl_許可() As CheckBox                                     '許可
     Private Ctrl_許可lbl() As Label
     ''' <summary>
-    ''' Mデータ is also Nothing until assigned. It holds no controls, so nothing here ties its length
-    ''' to the twenty display rows.
+    ''' 1000 slots (0 to 999), the number Shown blanks and fills.
     ''' </summary>
-    Private Mデータ() As MyResult
+    Private Mデータ(999) As MyResult
     ''' <summary>
     ''' While zRdr is open, zCnn is busy serving it and allows no other operation except Close.
     ''' Close zRdr before running another command on this connection.

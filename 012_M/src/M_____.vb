@@ -5,6 +5,18 @@ Imports System.Data.OleDb
 Partial Public Class M印刷設定
   Inherits System.Windows.Forms.Form
 
+#Region " 構造体 "
+
+  '印刷設定 1行分（委任 -1=未選択）
+  Private Structure MyResult
+    Public CD As String
+    Public 名称 As String
+    Public 委任 As Integer
+    Public 総括票 As Integer
+  End Structure
+
+#End Region
+
 #Region " フォームイベント "
 
 
@@ -551,7 +563,7 @@ no_gyou:
     Select Case e.KeyCode
       Case Keys.F1 '検索
         検索結果CD = ""
-        Using frmSearch As New Mm保険者番号Dialog
+        Using frmSearch As New M保険者番号Dialog
           frmSearch.ShowDialog(Me)
           frmSearch.Dispose()
         End Using
@@ -647,6 +659,59 @@ no_gyou:
     ' row before ValueChanged redraws it.
     Call 明細格納()
 
+  End Sub
+
+  '数値入力チェック
+  Private Sub TextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
+      e.Handled = True
+    End If
+  End Sub
+
+  '上下カーソルキー押下時フォーカス移動
+  Private Sub TextBox_KeyDown(ByVal Sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+
+    If e.KeyCode <> Keys.Up AndAlso e.KeyCode <> Keys.Down Then Exit Sub
+
+    Dim i As Integer = Integer.Parse(Microsoft.VisualBasic.Right(Sender.Name, 2))
+    Dim Ctrls As Control()
+    If Mid(Sender.Name, 1, Len(Sender.Name) - 2) = "chk_総括票" Then
+      Ctrls = Ctrl_総括票
+    Else
+      Ctrls = Ctrl_CD
+    End If
+
+    Select Case e.KeyCode
+      Case Keys.Up
+        If i = 0 Then
+          Ctrls(0).Focus()
+          If VScrollBar.Value > 0 Then
+            Call 明細格納()
+            VScrollBar.Value -= 1
+          End If
+        Else
+          Ctrls(i - 1).Focus()
+        End If
+      Case Keys.Down
+        If i = 19 Then
+          Ctrls(19).Focus()
+          If VScrollBar.Value < VScrollBar.Maximum - 19 Then
+            Call 明細格納()
+            VScrollBar.Value += 1
+          End If
+        Else
+          Ctrls(i + 1).Focus()
+        End If
+    End Select
+
+  End Sub
+
+  'Delキーで委任の選択を解除
+  Private Sub ComboBox_KeyDown(ByVal Sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Select Case e.KeyCode
+      Case Keys.Delete
+        Sender.SelectedIndex = -1
+    End Select
   End Sub
 
   Private Sub TextBox_Enter(ByVal Sender As Object, ByVal e As System.EventArgs)

@@ -88,12 +88,13 @@ Partial Public Class 患者コピー
         Dim loSubDirs As System.IO.DirectoryInfo() = loDir.GetDirectories
         ' With no month folders, the combo stays empty and the status text is left as is.
         If loSubDirs.Length = 0 Then Exit Sub
+        Array.Sort(loSubDirs, Function(a, b) String.CompareOrdinal(a.Name, b.Name))
         Dim tblDirs(loSubDirs.Length - 1) As String
         For i As Integer = 0 To loSubDirs.Length - 1
             ' Every folder except "000000" must be named yyyyMM with at least six characters, or
             ' Substring throws. The "000000" slot stays Nothing.
-            If loSubDirs(i).ToString <> "000000" Then
-                tblDirs(i) = loSubDirs(i).ToString.Substring(0, 4) & "/" & loSubDirs(i).ToString.Substring(4, 2) & "/01"
+            If loSubDirs(i).Name <> "000000" Then
+                tblDirs(i) = loSubDirs(i).Name.Substring(0, 4) & "/" & loSubDirs(i).Name.Substring(4, 2) & "/01"
             End If
         Next
         'セットする配列：対象月度の前後６ヶ月＋αを取得する(都合13レコードを配列へセットする)

@@ -13,7 +13,7 @@ Partial Public Class 患者シート
     Friend WithEvents Label39 As Label
     Friend WithEvents Label40 As Label
 
-    Private F患者Dialog As M患者Dialog
+    Private F患者Dialog As New M患者Dialog
 
     ''' <summary>
     ''' The Ctrl_ arrays gather the numbered row controls so that code can loop over them. Index n

@@ -153,6 +153,15 @@ Partial Public Class 保険証シート
 
     End Sub
 
+    Private Sub 保険証シート_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        ' Mono leaves the close box working despite CS_NOCLOSE: closing the sheet on screen goes back
+        ' to the patient sheet, as Alt+F4 does, and the shared instance stays usable.
+        If e.CloseReason = CloseReason.UserClosing AndAlso Me.Visible AndAlso Not 患者シート.Visible Then
+            e.Cancel = True
+            Btn_患者.PerformClick()
+        End If
+    End Sub
+
     Private Sub 保険証シート_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
         Me.Dispose()
@@ -352,7 +361,7 @@ Partial Public Class 保険証シート
         ' Index 0 of the patient sheet's insurance type uses the late-elderly insurer table. Only
         ' that table supplies 後高_市町村名, which is cleared for the others.
         If 患者シート.保険種別.SelectedIndex = 0 Then
-            Cmd.CommandText = "SELECT * FROM [M_保険者番号（後期高齢者)] WHERE 保険者番号='" & Replace(保険者番号.Text.Trim, "'", "''") & "'"
+            Cmd.CommandText = "SELECT * FROM [M_保険者番号（後期高齢者）] WHERE 保険者番号='" & Replace(保険者番号.Text.Trim, "'", "''") & "'"
         Else
             Cmd.CommandText = "SELECT * FROM [M_保険者番号] WHERE 保険者番号='" & Replace(保険者番号.Text.Trim, "'", "''") & "'"
         End If

@@ -109,7 +109,7 @@ Public Class アップデート
 
     Private Sub Btn_開始_Click(sender As Object, e As EventArgs) Handles Btn_開始.Click
 
-        ' Upgrades every month database under the installation's DATA folder. It then writes print
+        ' Upgrades every month database under the installation's Data folder. It then writes print
         ' settings to the INI file and copies the Exe, Reports and SysRestore files from this
         ' tool's folder over the installed ones.
         If MessageBox.Show("アップデートを開始しますが　よろしいですか？", "アップデート開始", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
@@ -122,7 +122,7 @@ Public Class アップデート
             Exit Sub
         End If
         ' The path must end in "\" because folder names are appended to it directly; "C:\App"
-        ' becomes "C:\App\", then "C:\App\DATA".
+        ' becomes "C:\App\", then "C:\App\Data".
         If Strings.Right(CStr(oAppPath), 1) <> "\" Then
             oAppPath &= "\"
         End If
@@ -150,21 +150,21 @@ Public Class アップデート
             pVoice.BusyWait()
         End If
 
-        Dim DirInfo As DirectoryInfo = New DirectoryInfo(sAppPath & "DATA")
+        Dim DirInfo As DirectoryInfo = New DirectoryInfo(sAppPath & "Data")
 
         For Each InfInfo As DirectoryInfo In DirInfo.GetDirectories
             ' Only the status text takes the year and month from the folder name (the first four
             ' and the next two characters). The month that drives the fee steps comes from M_管理.
-            ToolStripStatusLabel.Text = " [" & Mid(InfInfo.ToString(), 1, 4) & "年" & Mid(InfInfo.ToString(), 5, 2) & "月分]　データ更新中..."
+            ToolStripStatusLabel.Text = " [" & Mid(InfInfo.Name, 1, 4) & "年" & Mid(InfInfo.Name, 5, 2) & "月分]　データ更新中..."
             Application.DoEvents()
 
-            Dim conStr As String = sAppPath & "DATA\" & InfInfo.ToString
+            Dim conStr As String = sAppPath & "Data\" & InfInfo.Name
             ' Only opening the connection is guarded. A failure here closes the form after the
             ' earlier folders have already been upgraded, and it skips the INI settings and file
             ' copying below. An exception from a Ver step is not caught here; it leaves this
             ' handler.
             Try
-                ' Each month folder under DATA holds its own database file, opened on its own
+                ' Each month folder under Data holds its own database file, opened on its own
                 ' connection, which is closed after the steps.
                 Cnn = New OleDbConnection("PROVIDER=Microsoft.ACE.OLEDB.12.0;DATA SOURCE=" & conStr & "\鍼フォニー.dat;Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
                 Cnn.Open()
@@ -264,7 +264,7 @@ Public Class アップデート
         Dim di As DirectoryInfo = New DirectoryInfo(My.Application.Info.DirectoryPath & "\Exe")
         For Each fi As FileInfo In di.GetFiles
             My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Exe\" &
-                              fi.ToString, sAppPath & "Exe\" & fi.ToString, True)
+                              fi.Name, sAppPath & "Exe\" & fi.Name, True)
         Next
 
         ToolStripStatusLabel.Text = " Reportsファイル更新中..."
@@ -274,7 +274,7 @@ Public Class アップデート
         Dim dr As DirectoryInfo = New DirectoryInfo(My.Application.Info.DirectoryPath & "\Reports")
         For Each fr As FileInfo In dr.GetFiles
             My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\Reports\" &
-                              fr.ToString, sAppPath & "Reports\" & fr.ToString, True)
+                              fr.Name, sAppPath & "Reports\" & fr.Name, True)
         Next
 
         ToolStripStatusLabel.Text = " SysRestoreファイル更新中..."
@@ -284,7 +284,7 @@ Public Class アップデート
         Dim ds As DirectoryInfo = New DirectoryInfo(My.Application.Info.DirectoryPath & "\SysRestore")
         For Each fs As FileInfo In ds.GetFiles
             My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\SysRestore\" &
-                              fs.ToString, sAppPath & "SysRestore\" & fs.ToString, True)
+                              fs.Name, sAppPath & "SysRestore\" & fs.Name, True)
         Next
 
         ToolStripStatusLabel.Text = " ファイル更新中(読取属性の変更)..."

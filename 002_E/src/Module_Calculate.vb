@@ -907,11 +907,16 @@ Module Module_Calculate
             Using zCnn As New OleDbConnection("PROVIDER=Microsoft.ACE.OLEDB.12.0;DATA SOURCE=" & 月ﾃﾞｰﾀ & ";Jet OLEDB:Database Password=YOUR_DB_PASSWORD;")
                 zCnn.Open()
                 Using zCmd As OleDbCommand = zCnn.CreateCommand()
-                    zCmd.CommandText = "SELECT COUNT(*) FROM [Q_状態記入書・頻回確認（16回以上）] WHERE (機関ID=?) AND (患者名=?) AND ([@生年月日]=?)"
+                    zCmd.CommandText = "SELECT * FROM [Q_状態記入書・頻回確認（16回以上）] WHERE (機関ID=?)"
                     zCmd.Parameters.Add("@機関ID", OleDbType.Integer).Value = M機関ID
-                    zCmd.Parameters.Add("@患者名", OleDbType.VarChar).Value = 患者名
-                    zCmd.Parameters.Add("@生年月日", OleDbType.VarChar).Value = 生年月日
-                    If CInt(zCmd.ExecuteScalar()) > 0 Then 頻回.Add(月)
+                    Dim zRdr As OleDbDataReader = zCmd.ExecuteReader()
+                    Do While zRdr.Read
+                        If zRdr("患者名").ToString = 患者名 AndAlso zRdr("@生年月日").ToString = 生年月日 Then
+                            頻回.Add(月)
+                            Exit Do
+                        End If
+                    Loop
+                    zRdr.Close()
                 End Using
             End Using
             If 頻回.Count = Z状態記入書頻回.Length Then Exit For

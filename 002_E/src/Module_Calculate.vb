@@ -400,7 +400,7 @@ Module Module_Calculate
             行 += 1
             dr("患者ID") = z患者ID
             dr("行") = 行
-            dr("月度") = P_月度.ToString("yyyy/MM/dd")
+            dr("月度") = P_月度.ToString("yyyyMM")
             dr("日") = d.日
             dr("初検料") = d.初検料
             dr("料金1") = d.料金(1)
@@ -408,7 +408,7 @@ Module Module_Calculate
             dr("料金3") = d.料金(3)
             dr("料金4") = d.料金(4)
             dr("小計金額") = d.小計
-            dr("往療名") = IIf(d.往療, 日明細.前患家名, "")
+            dr("往療名") = IIf(d.往療, Left(日明細.前患家名 & "", 20), "")
             dr("往療住所") = IIf(d.往療, 日明細.往療住所 & "", "")
             dr("往療距離") = d.往療距離
             dr("往療料金") = d.往療料金
@@ -859,7 +859,7 @@ Module Module_Calculate
             r("往療理由ｺｰﾄﾞ1") = p("往療理由ｺｰﾄﾞ1")
             r("往療理由ｺｰﾄﾞ2") = p("往療理由ｺｰﾄﾞ2")
             r("往療理由ｺｰﾄﾞ3") = p("往療理由ｺｰﾄﾞ3")
-            r("往療理由その他") = p("往療理由")
+            r("往療理由その他") = Left(p("往療理由").ToString, 40)
             r("保健所登録区分") = p("保健所登録区分")
             r("往療日") = d("日").ToString
             '同一建物（旧様式の訪問施術2以上）
@@ -868,7 +868,7 @@ Module Module_Calculate
             Dim 施術者 As String = ""
             If 番号 >= 0 AndAlso 番号 <= M従事施術者名.Length - 1 Then 施術者 = M従事施術者名(番号)
             If String.IsNullOrEmpty(施術者) Then 施術者 = M施術者名
-            r("施術者名") = 施術者
+            r("施術者名") = Left(施術者 & "", 20)
             Dim 起点 As String = d("往療名").ToString
             If Not String.IsNullOrEmpty(d("往療住所").ToString) Then 起点 &= "（" & d("往療住所").ToString & "）"
             r("往療の起点") = 起点

@@ -117,6 +117,21 @@ Public Class SystemProgramsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MonthlyUpdate_ThatFails_LeavesNoMonthBehind_SoItCanRunAgain()
+        Using install As New TestInstall()
+            install.Sql("DROP VIEW [Q_Z月次更新（年齢更新）]")
+            Dim f = 月次更新を開く()
+            Using answers As New 応答()
+                クリック(f.Btn_更新開始)
+                Assert.StartsWith("エラーが発生しました。月次更新を中断します。", answers.文(1))
+                Assert.StartsWith("月次更新は、失敗しました。（datファイルがありません）", answers.文(2))
+            End Using
+            Assert.False(Directory.Exists(Path.Combine(install.Root, "Data", "202411")))
+            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202410", Ini(install, "環境設定.INI"))
+        End Using
+    End Sub
+
     ''' <summary>The folder the update program copies from: its own folder (here the tests').</summary>
     Private Shared ReadOnly 更新元 As String = Path.GetDirectoryName(GetType(Install_アップデート.アップデート).Assembly.Location)
 

@@ -1325,7 +1325,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均00.Name = "lbl_月平均00"
         Me.lbl_月平均00.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均00.TabIndex = 191
-        Me.lbl_月平均00.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均00.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均01
         '
@@ -1335,7 +1335,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均01.Name = "lbl_月平均01"
         Me.lbl_月平均01.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均01.TabIndex = 192
-        Me.lbl_月平均01.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均02
         '
@@ -1345,7 +1345,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均02.Name = "lbl_月平均02"
         Me.lbl_月平均02.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均02.TabIndex = 193
-        Me.lbl_月平均02.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均02.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均03
         '
@@ -1355,7 +1355,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均03.Name = "lbl_月平均03"
         Me.lbl_月平均03.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均03.TabIndex = 194
-        Me.lbl_月平均03.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均03.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均04
         '
@@ -1365,7 +1365,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均04.Name = "lbl_月平均04"
         Me.lbl_月平均04.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均04.TabIndex = 195
-        Me.lbl_月平均04.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均04.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均05
         '
@@ -1375,7 +1375,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均05.Name = "lbl_月平均05"
         Me.lbl_月平均05.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均05.TabIndex = 196
-        Me.lbl_月平均05.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均05.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均06
         '
@@ -1385,7 +1385,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均06.Name = "lbl_月平均06"
         Me.lbl_月平均06.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均06.TabIndex = 197
-        Me.lbl_月平均06.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均06.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均07
         '
@@ -1395,7 +1395,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均07.Name = "lbl_月平均07"
         Me.lbl_月平均07.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均07.TabIndex = 198
-        Me.lbl_月平均07.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均07.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均08
         '
@@ -1405,7 +1405,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均08.Name = "lbl_月平均08"
         Me.lbl_月平均08.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均08.TabIndex = 199
-        Me.lbl_月平均08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均08.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均09
         '
@@ -1415,7 +1415,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均09.Name = "lbl_月平均09"
         Me.lbl_月平均09.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均09.TabIndex = 200
-        Me.lbl_月平均09.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均09.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均10
         '
@@ -1425,7 +1425,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均10.Name = "lbl_月平均10"
         Me.lbl_月平均10.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均10.TabIndex = 201
-        Me.lbl_月平均10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均11
         '
@@ -1435,7 +1435,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均11.Name = "lbl_月平均11"
         Me.lbl_月平均11.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均11.TabIndex = 202
-        Me.lbl_月平均11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均12
         '
@@ -1445,7 +1445,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均12.Name = "lbl_月平均12"
         Me.lbl_月平均12.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均12.TabIndex = 203
-        Me.lbl_月平均12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均13
         '
@@ -1455,7 +1455,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均13.Name = "lbl_月平均13"
         Me.lbl_月平均13.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均13.TabIndex = 204
-        Me.lbl_月平均13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均14
         '
@@ -1465,7 +1465,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均14.Name = "lbl_月平均14"
         Me.lbl_月平均14.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均14.TabIndex = 205
-        Me.lbl_月平均14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均15
         '
@@ -1475,7 +1475,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均15.Name = "lbl_月平均15"
         Me.lbl_月平均15.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均15.TabIndex = 206
-        Me.lbl_月平均15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均16
         '
@@ -1485,7 +1485,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均16.Name = "lbl_月平均16"
         Me.lbl_月平均16.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均16.TabIndex = 207
-        Me.lbl_月平均16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均17
         '
@@ -1495,7 +1495,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均17.Name = "lbl_月平均17"
         Me.lbl_月平均17.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均17.TabIndex = 208
-        Me.lbl_月平均17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均18
         '
@@ -1505,7 +1505,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均18.Name = "lbl_月平均18"
         Me.lbl_月平均18.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均18.TabIndex = 209
-        Me.lbl_月平均18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_月平均19
         '
@@ -1515,7 +1515,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_月平均19.Name = "lbl_月平均19"
         Me.lbl_月平均19.Size = New System.Drawing.Size(60, 26)
         Me.lbl_月平均19.TabIndex = 210
-        Me.lbl_月平均19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_月平均19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回00
         '
@@ -1525,7 +1525,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回00.Name = "lbl_頻回00"
         Me.lbl_頻回00.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回00.TabIndex = 211
-        Me.lbl_頻回00.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回00.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回01
         '
@@ -1535,7 +1535,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回01.Name = "lbl_頻回01"
         Me.lbl_頻回01.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回01.TabIndex = 212
-        Me.lbl_頻回01.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回01.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回02
         '
@@ -1545,7 +1545,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回02.Name = "lbl_頻回02"
         Me.lbl_頻回02.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回02.TabIndex = 213
-        Me.lbl_頻回02.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回02.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回03
         '
@@ -1555,7 +1555,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回03.Name = "lbl_頻回03"
         Me.lbl_頻回03.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回03.TabIndex = 214
-        Me.lbl_頻回03.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回03.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回04
         '
@@ -1565,7 +1565,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回04.Name = "lbl_頻回04"
         Me.lbl_頻回04.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回04.TabIndex = 215
-        Me.lbl_頻回04.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回04.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回05
         '
@@ -1575,7 +1575,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回05.Name = "lbl_頻回05"
         Me.lbl_頻回05.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回05.TabIndex = 216
-        Me.lbl_頻回05.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回05.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回06
         '
@@ -1585,7 +1585,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回06.Name = "lbl_頻回06"
         Me.lbl_頻回06.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回06.TabIndex = 217
-        Me.lbl_頻回06.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回06.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回07
         '
@@ -1595,7 +1595,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回07.Name = "lbl_頻回07"
         Me.lbl_頻回07.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回07.TabIndex = 218
-        Me.lbl_頻回07.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回07.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回08
         '
@@ -1605,7 +1605,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回08.Name = "lbl_頻回08"
         Me.lbl_頻回08.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回08.TabIndex = 219
-        Me.lbl_頻回08.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回08.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回09
         '
@@ -1615,7 +1615,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回09.Name = "lbl_頻回09"
         Me.lbl_頻回09.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回09.TabIndex = 220
-        Me.lbl_頻回09.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回09.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回10
         '
@@ -1625,7 +1625,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回10.Name = "lbl_頻回10"
         Me.lbl_頻回10.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回10.TabIndex = 221
-        Me.lbl_頻回10.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回10.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回11
         '
@@ -1635,7 +1635,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回11.Name = "lbl_頻回11"
         Me.lbl_頻回11.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回11.TabIndex = 222
-        Me.lbl_頻回11.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回12
         '
@@ -1645,7 +1645,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回12.Name = "lbl_頻回12"
         Me.lbl_頻回12.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回12.TabIndex = 223
-        Me.lbl_頻回12.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回13
         '
@@ -1655,7 +1655,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回13.Name = "lbl_頻回13"
         Me.lbl_頻回13.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回13.TabIndex = 224
-        Me.lbl_頻回13.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回14
         '
@@ -1665,7 +1665,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回14.Name = "lbl_頻回14"
         Me.lbl_頻回14.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回14.TabIndex = 225
-        Me.lbl_頻回14.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回14.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回15
         '
@@ -1675,7 +1675,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回15.Name = "lbl_頻回15"
         Me.lbl_頻回15.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回15.TabIndex = 226
-        Me.lbl_頻回15.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回16
         '
@@ -1685,7 +1685,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回16.Name = "lbl_頻回16"
         Me.lbl_頻回16.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回16.TabIndex = 227
-        Me.lbl_頻回16.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回16.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回17
         '
@@ -1695,7 +1695,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回17.Name = "lbl_頻回17"
         Me.lbl_頻回17.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回17.TabIndex = 228
-        Me.lbl_頻回17.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回17.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回18
         '
@@ -1705,7 +1705,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回18.Name = "lbl_頻回18"
         Me.lbl_頻回18.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回18.TabIndex = 229
-        Me.lbl_頻回18.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_頻回19
         '
@@ -1715,7 +1715,7 @@ Partial Public Class 要加療期間確認
         Me.lbl_頻回19.Name = "lbl_頻回19"
         Me.lbl_頻回19.Size = New System.Drawing.Size(50, 26)
         Me.lbl_頻回19.TabIndex = 230
-        Me.lbl_頻回19.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.lbl_頻回19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'lbl_期間S00
         '
@@ -2998,6 +2998,7 @@ Partial Public Class 要加療期間確認
         Me.Controls.Add(Me.ToolStrip見出)
         Me.Controls.Add(Me.StatusStrip)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.ActiveControl = Me.ckb_許可00
         Me.KeyPreview = True
         Me.MaximizeBox = False
         Me.Name = "要加療期間確認"

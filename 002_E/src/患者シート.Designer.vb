@@ -1888,7 +1888,7 @@ Partial Class 患者シート
         Me.Chk_前右腕.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_前右腕.Size = New System.Drawing.Size(78, 20)
         Me.Chk_前右腕.TabIndex = 0
-        Me.Chk_前右腕.Text = "前・右腕"
+        Me.Chk_前右腕.Text = "前右腕"
         Me.Chk_前右腕.UseVisualStyleBackColor = False
         '
         'Chk_前右腕2
@@ -1917,7 +1917,7 @@ Partial Class 患者シート
         Me.Chk_前左腕.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_前左腕.Size = New System.Drawing.Size(78, 20)
         Me.Chk_前左腕.TabIndex = 2
-        Me.Chk_前左腕.Text = "前・左腕"
+        Me.Chk_前左腕.Text = "前左腕"
         Me.Chk_前左腕.UseVisualStyleBackColor = False
         '
         'Chk_前左腕2
@@ -1946,7 +1946,7 @@ Partial Class 患者シート
         Me.Chk_前体幹.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_前体幹.Size = New System.Drawing.Size(78, 20)
         Me.Chk_前体幹.TabIndex = 4
-        Me.Chk_前体幹.Text = "前・体幹"
+        Me.Chk_前体幹.Text = "前体幹"
         Me.Chk_前体幹.UseVisualStyleBackColor = False
         '
         'Chk_前体幹2
@@ -1975,7 +1975,7 @@ Partial Class 患者シート
         Me.Chk_前右足.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_前右足.Size = New System.Drawing.Size(78, 20)
         Me.Chk_前右足.TabIndex = 6
-        Me.Chk_前右足.Text = "前・右足"
+        Me.Chk_前右足.Text = "前右足"
         Me.Chk_前右足.UseVisualStyleBackColor = False
         '
         'Chk_前右足2
@@ -2004,7 +2004,7 @@ Partial Class 患者シート
         Me.Chk_前左足.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_前左足.Size = New System.Drawing.Size(78, 20)
         Me.Chk_前左足.TabIndex = 8
-        Me.Chk_前左足.Text = "前・左足"
+        Me.Chk_前左足.Text = "前左足"
         Me.Chk_前左足.UseVisualStyleBackColor = False
         '
         'Chk_前左足2
@@ -2033,7 +2033,7 @@ Partial Class 患者シート
         Me.Chk_後首.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後首.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後首.TabIndex = 10
-        Me.Chk_後首.Text = "後・首"
+        Me.Chk_後首.Text = "後首"
         Me.Chk_後首.UseVisualStyleBackColor = False
         '
         'Chk_後首2
@@ -2062,7 +2062,7 @@ Partial Class 患者シート
         Me.Chk_後右肩.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後右肩.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後右肩.TabIndex = 12
-        Me.Chk_後右肩.Text = "後・右肩"
+        Me.Chk_後右肩.Text = "後右肩"
         Me.Chk_後右肩.UseVisualStyleBackColor = False
         '
         'Chk_後右肩2
@@ -2091,7 +2091,7 @@ Partial Class 患者シート
         Me.Chk_後左肩.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後左肩.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後左肩.TabIndex = 14
-        Me.Chk_後左肩.Text = "後・左肩"
+        Me.Chk_後左肩.Text = "後左肩"
         Me.Chk_後左肩.UseVisualStyleBackColor = False
         '
         'Chk_後左肩2
@@ -2120,7 +2120,7 @@ Partial Class 患者シート
         Me.Chk_後右腕.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後右腕.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後右腕.TabIndex = 16
-        Me.Chk_後右腕.Text = "後・右腕"
+        Me.Chk_後右腕.Text = "後右腕"
         Me.Chk_後右腕.UseVisualStyleBackColor = False
         '
         'Chk_後右腕2
@@ -2149,7 +2149,7 @@ Partial Class 患者シート
         Me.Chk_後左腕.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後左腕.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後左腕.TabIndex = 18
-        Me.Chk_後左腕.Text = "後・左腕"
+        Me.Chk_後左腕.Text = "後左腕"
         Me.Chk_後左腕.UseVisualStyleBackColor = False
         '
         'Chk_後左腕2
@@ -2178,7 +2178,7 @@ Partial Class 患者シート
         Me.Chk_後体幹.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後体幹.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後体幹.TabIndex = 20
-        Me.Chk_後体幹.Text = "後・体幹"
+        Me.Chk_後体幹.Text = "後体幹"
         Me.Chk_後体幹.UseVisualStyleBackColor = False
         '
         'Chk_後体幹2
@@ -2207,7 +2207,7 @@ Partial Class 患者シート
         Me.Chk_後腰.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後腰.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後腰.TabIndex = 22
-        Me.Chk_後腰.Text = "後・腰"
+        Me.Chk_後腰.Text = "後腰"
         Me.Chk_後腰.UseVisualStyleBackColor = False
         '
         'Chk_後腰2
@@ -2236,7 +2236,7 @@ Partial Class 患者シート
         Me.Chk_後右足.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後右足.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後右足.TabIndex = 24
-        Me.Chk_後右足.Text = "後・右足"
+        Me.Chk_後右足.Text = "後右足"
         Me.Chk_後右足.UseVisualStyleBackColor = False
         '
         'Chk_後右足2
@@ -2265,7 +2265,7 @@ Partial Class 患者シート
         Me.Chk_後左足.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Chk_後左足.Size = New System.Drawing.Size(78, 20)
         Me.Chk_後左足.TabIndex = 26
-        Me.Chk_後左足.Text = "後・左足"
+        Me.Chk_後左足.Text = "後左足"
         Me.Chk_後左足.UseVisualStyleBackColor = False
         '
         'Chk_後左足2
@@ -3094,7 +3094,7 @@ Partial Class 患者シート
         Me.Label16.Name = "Label16"
         Me.Label16.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.Label16.TabIndex = 960
-        Me.Label16.Text = "（往療ID で F1：患者検索）"
+        Me.Label16.Text = "（往療IDでF1：検索）"
         '
         'ShapeContainer1
         '

@@ -1,0 +1,277 @@
+Imports System.IO
+Imports System.Reflection
+Imports CrystalDecisions.CrystalReports.Engine
+Imports Xunit
+Imports E_患者シート
+
+''' <summary>
+''' 002_E E_患者シート: the patient sheet and its sheets, from the start. The new-patient and
+''' open-patient jobs sit behind the USB-key check at 処理区分 + Enter, which refuses here: the tests
+''' set the state that Enter sets after the check (AfterKeyCheck) and go on from there.
+''' </summary>
+Public Class PatientSheetTests
+
+    ''' <summary>
+    ''' While alive, answers each message box with the next answer (Yes, or OK, when none is left)
+    ''' and records "caption|text"; closes each report preview, keeping what it was given; in a
+    ''' search dialog, double-clicks the row whose first cell is the next pick.
+    ''' </summary>
+    Private Class Answerer
+        Implements IDisposable
+        Public ReadOnly Messages As New List(Of String)
+        Public ReadOnly Reports As New List(Of Shot)
+        Public ReadOnly Picks As New Queue(Of String)
+        Private ReadOnly answers As Queue(Of DialogResult)
+        Private WithEvents timer As New Timer() With {.Interval = 50}
+        Public Sub New(ParamArray replies() As DialogResult)
+            answers = New Queue(Of DialogResult)(replies)
+            timer.Start()
+        End Sub
+        Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If Not f.Visible Then Continue For
+                Dim name As String = f.GetType().Name
+                If name = "MessageBoxForm" Then
+                    Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
+                    Messages.Add(f.Text & "|" & CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
+                    Dim buttons = CType(f.GetType().GetField("msgbox_buttons", flags).GetValue(f), MessageBoxButtons)
+                    Dim fallback = If(buttons = MessageBoxButtons.OK, DialogResult.OK, DialogResult.Yes)
+                    f.DialogResult = If(answers.Count > 0, answers.Dequeue(), fallback)
+                ElseIf name = "Preview_Frm" Then
+                    Reports.Add(New Shot(CType(CObj(f).CrystalReportViewer.ReportSource, ReportDocument)))
+                    f.DialogResult = DialogResult.Cancel
+                ElseIf name.EndsWith("Dialog") Then
+                    Dim grid As DataGridView = CObj(f).DataGridView
+                    Dim row = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) Picks.Count > 0 AndAlso CStr(r.Cells(0).Value) = Picks.Peek())
+                    If row Is Nothing Then
+                        f.DialogResult = DialogResult.Cancel
+                    Else
+                        Picks.Dequeue()
+                        grid.CurrentCell = row.Cells(0)
+                        f.GetType().GetMethod("DataGridView_CellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {grid, New DataGridViewCellEventArgs(0, row.Index)})
+                    End If
+                End If
+            Next
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Dispose()
+        End Sub
+    End Class
+
+    ''' <summary>What a report preview was given: file, parameters ("name" or "name/subreport") and tables.</summary>
+    Private Class Shot
+        Public ReadOnly FileName As String
+        Public ReadOnly Params As New Dictionary(Of String, Object)
+        Public ReadOnly Tables As New Dictionary(Of String, DataTable)
+        Public Sub New(r As ReportDocument)
+            FileName = Path.GetFileName(r.FileName.Replace("\", "/"))
+            For Each p In r.Parameters
+                Params(p.Name & If(p.Subreport = "", "", "/" & p.Subreport)) = p.Value
+            Next
+            For Each t In r.Tables()
+                Tables(t.TableName) = t.Copy()
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>Starts E_患者シート's main window as the program does (its sheets made anew, as a new process has them).</summary>
+    Private Shared Function Start() As 患者シート
+        Module_患者シート共有.F施術シート = New 施術シート
+        Module_患者シート共有.F傷病シート = New 傷病シート
+        Module_患者シート共有.F保険証シート = New 保険証シート
+        Module_患者シート共有.F報告書シート = New 報告書シート
+        Module_患者シート共有.cmbDataSet = New DataSet_Combo
+        Module_患者シート共有.M往療明細データ = New Module_患者シート共有.往療明細(15) {}
+        Dim f As 患者シート = E_患者シート.My.MyProject.Forms.患者シート
+        f.Show()
+        Pump()
+        Return f
+    End Function
+
+    Private Shared Sub Pump()
+        For i As Integer = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+    End Sub
+
+    Private Shared Sub Finish(f As 患者シート)
+        Using New Answerer()
+            f.Close()
+        End Using
+        Pump()
+    End Sub
+
+    ''' <summary>
+    ''' The state 処理区分_KeyDown sets after the USB-key check for mode 1 (新規): the next 患者ID and
+    ''' the sheet open for input.
+    ''' </summary>
+    Private Shared Sub AfterKeyCheckNew(f As 患者シート)
+        f.処理区分.SelectedIndex = 0
+        Module_ALL.Cmd.CommandText = "SELECT MAX(患者ID) AS ID FROM [E_患者シート]"
+        Dim id As String = Convert.ToString(Module_ALL.Cmd.ExecuteScalar)
+        f.患者ID.Text = If(id = "", "0001", String.Format("{0:D4}", Integer.Parse(id) + 1))
+        f.続柄.SelectedIndex = 0
+        f.保険種別.SelectedIndex = 0
+        f.まる福.SelectedIndex = 0
+        f.連続発行FLG.Checked = True
+        F傷病シート.業務上その他.Text = "不詳"
+        F傷病シート.発病の原因.Text = "不詳"
+        f.処理区分.Enabled = False
+        f.lbl_患者ID.Enabled = True
+        f.Panel左.Enabled = True
+        f.Panel右.Enabled = True
+        f.連続発行FLG.Enabled = True
+        f.Btn_保存.Enabled = True
+        f.患者名.Focus()
+    End Sub
+
+    ''' <summary>Modes 2-4 after the key check (the ID box opened), then Enter in the ID box.</summary>
+    Private Shared Sub OpenAfterKeyCheck(f As 患者シート, modeIndex As Integer, id As String)
+        f.処理区分.SelectedIndex = modeIndex
+        f.Btn_検索.Enabled = True
+        f.処理区分.Enabled = False
+        f.患者ID.Enabled = True
+        f.lbl_患者ID.Enabled = True
+        f.患者ID.Text = id
+        GetType(患者シート).GetMethod("患者ID_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.患者ID, New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Private Shared Sub SelectItem(c As ComboBox, text As String)
+        c.SelectedIndex = c.FindStringExact(text)
+    End Sub
+
+    ''' <summary>
+    ''' A massage patient (3 parts, 温罨法, home visits from 自宅 5.0 km) of the late-elderly insurance
+    ''' with a まる福 welfare number, entered through the sheets as a user does, with treatment on
+    ''' days 1, 8, 15 and 22 (the first at the clinic, the others at home).
+    ''' </summary>
+    Private Shared Sub EnterMassagePatient(f As 患者シート, name As String)
+        f.患者名.Text = name
+        f.カナ.Text = "ﾔﾏﾀﾞﾀﾛｳ"
+        SelectItem(f.年号, "昭和")
+        f.年.Text = "20"
+        f.月.Text = "5"
+        f.日.Text = "10"
+        SelectItem(f.まる福, "重度障害者")
+        f.Opt_マッサージ.Checked = True
+        f.マッサージ部位数.SelectedIndex = 3
+        f.Chk_前体幹.Checked = True
+        f.Chk_前右腕.Checked = True
+        f.Chk_前左腕.Checked = True
+        f.温罨法等.SelectedIndex = 1
+        f.Opt_往療あり.Checked = True
+        f.Chk_往療理由1.Checked = True
+        f.施術所_距離.Text = "1.0"
+        f.往療明細_前患家名0.Text = "自宅"
+        f.往療明細_住所0.Text = "岐阜市司町1"
+        f.往療明細_距離0.Text = "5.0"
+
+        f.Btn_傷病.PerformClick()
+        With F傷病シート
+            Assert.True(.Visible)
+            SelectItem(.初療年号, "令和") : .初療年.Text = "6" : .初療月.Text = "10" : .初療日.Text = "1"
+            .傷病名.Text = "腰痛症"
+            .症状.Text = "腰部痛"
+            .同意医師名.Text = "佐藤一郎" : .同意フリガナ.Text = "ｻﾄｳｲﾁﾛｳ" : .同意病院名.Text = "岐阜中央病院" : .同意住所.Text = "岐阜市"
+            SelectItem(.同意年号, "令和") : .同意年.Text = "6" : .同意月.Text = "9" : .同意日.Text = "20"
+            SelectItem(.同意自年号, "令和") : .同意自年.Text = "6" : .同意自月.Text = "10" : .同意自日.Text = "1"
+            SelectItem(.同意至年号, "令和") : .同意至年.Text = "7" : .同意至月.Text = "3" : .同意至日.Text = "31"
+            .Btn_保険証.PerformClick()
+        End With
+        With F保険証シート
+            Assert.True(.Visible)
+            .保険者番号.Text = "39211234"
+            .保険者名.Text = "岐阜県後期高齢者医療広域連合"
+            .後高_市町村名.Text = "岐阜市"
+            .記号.Text = "岐A"
+            .番号.Text = "12345678"
+            .福祉番号.Text = "81210001"
+            .市町村名.Text = "岐阜市"
+            .受給者番号.Text = "1234567"
+            .Btn_施術.PerformClick()
+        End With
+        With F施術シート
+            Assert.True(.Visible)
+            For Each day In {1, 8, 15, 22}
+                .Ctrl_施術A(day - 1).Checked = True
+                If day > 1 Then .Ctrl_前患家名(day - 1).SelectedIndex = 2
+            Next
+            .Btn_患者.PerformClick()
+        End With
+        Assert.True(f.Visible)
+    End Sub
+
+    Private Shared Function Save(f As 患者シート) As Answerer
+        Dim answers As New Answerer()
+        f.Btn_保存.PerformClick()
+        Return answers
+    End Function
+
+    <Fact>
+    Public Sub Start_OpensTheDatabasesAndFillsTheListsFromTheMasters()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                Module_ALL.CmdZ.CommandText = "SELECT COUNT(*) FROM [M_郵便番号]"
+                Assert.Equal(0, CInt(Module_ALL.CmdZ.ExecuteScalar()))
+                Assert.Equal(" [ 令和6年10月分 ]", f.lbl_当月度.Text)
+                Assert.Equal({"明治", "大正", "昭和", "平成", "令和"}, f.年号.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("年号名"))))
+                Assert.Equal({"本人", "家族"}, f.続柄.Items.Cast(Of String))
+                Assert.Equal(7, f.保険種別.Items.Count)
+                Assert.Equal("後期高齢者", f.保険種別.Text)
+                Assert.Equal({"", "鍼", "灸", "鍼・灸"}, f.鍼灸施術内容.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("鍼灸施術名"))))
+                Assert.Equal({"なし", "乳児", "重度障害者", "母子家庭", "父子家庭"}, f.まる福.Items.Cast(Of DataRowView).Select(Function(r) CStr(r("種別名"))))
+                Assert.Equal("1 新規", f.処理区分.Text)
+                Assert.False(f.Panel左.Enabled)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewPatient_F12_SavesTheSixTablesAndTheNewMasterRows()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                Assert.Equal("0001", f.患者ID.Text)
+                EnterMassagePatient(f, "山田太郎")
+                Using answers = Save(f)
+                    Assert.Equal({"保存|データ保存しますが、よろしいですか？"}, answers.Messages)
+                End Using
+                Assert.False(f.Panel左.Enabled)
+                Assert.True(f.処理区分.Enabled)
+
+                Dim p = install.Query("SELECT * FROM [E_患者シート]").Rows(0)
+                Assert.Equal("0001", p("患者ID"))
+                Assert.Equal("山田太郎", p("患者名"))
+                Assert.Equal(79L, CLng(p("年齢")))
+                Assert.Equal(0L, CLng(p("施術種別")))
+                Assert.Equal(3L, CLng(p("ﾏｯｻｰｼﾞ部位数")))
+                Assert.Equal(1L, CLng(p("往療種別")))
+                Assert.Equal(2L, CLng(p("まる福種別")))
+                Assert.Equal("81210001", p("（まる福）福祉番号"))
+                Dim body = install.Query("SELECT 前体幹, 前右腕, 前左腕, 後腰 FROM [E_患者シート（人体図）]").Rows(0)
+                Assert.Equal({1L, 1L, 1L, 0L}, body.ItemArray.Select(Function(v) CLng(v)))
+                Dim visits = install.Query("SELECT 行, 前患家名, 距離 FROM [E_患者シート（往療）]")
+                Assert.Equal(1, visits.Rows.Count)
+                Assert.Equal("自宅", visits.Rows(0)("前患家名"))
+                Assert.Equal(5.0, CDbl(visits.Rows(0)("距離")))
+                Assert.Equal("腰痛症", install.Scalar("SELECT 傷病名 FROM [E_患者シート（傷病）]"))
+                Assert.Equal("39211234", install.Scalar("SELECT 保険者番号 FROM [E_患者シート（保険証）]"))
+                Dim days = install.Query("SELECT 施術A1, 施術A2, 施術A8, 施術C8, 前患家名1, 前患家名8, 訪問施術8 FROM [E_患者シート（施術）]").Rows(0)
+                Assert.Equal({"1", "0", "1", "1", "施術所", "自宅", "1"}, days.ItemArray.Select(Function(v) Convert.ToString(v)))
+
+                Assert.Equal("岐A", install.Scalar("SELECT 被保険者証記号名 FROM [M_被保険者証記号]"))
+                Assert.Equal("岐阜市", install.Scalar("SELECT 市町村名 FROM [M_保険者番号（後期高齢者）] WHERE 保険者番号='39211234'"))
+                Assert.Equal("岐阜市", install.Scalar("SELECT 市町村名 FROM [M_福祉番号] WHERE 福祉番号='81210001'"))
+                Assert.Equal("岐阜中央病院", install.Scalar("SELECT 病院名 FROM [M_医師] WHERE 医師名='佐藤一郎'"))
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+End Class

@@ -274,4 +274,137 @@ Public Class PatientSheetTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Save_RefusesAMissingNameMismatchedPartCountsAndABadBirthDate()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                EnterMassagePatient(f, "")
+                Using answers = Save(f)
+                    Assert.Equal("入力エラー|患者シート [患者名] を確認してください。", answers.Messages.Last())
+                End Using
+                f.患者名.Text = "山田太郎"
+                f.マッサージ部位数.SelectedIndex = 4
+                Using answers = Save(f)
+                    Assert.StartsWith("入力エラー|患者シート [マッサージ部位数] と [施術部位チェック数] が", answers.Messages.Last())
+                End Using
+                f.マッサージ部位数.SelectedIndex = 3
+                f.月.Text = "13"
+                Using answers = Save(f)
+                    Assert.Equal("入力エラー|患者シート [生年月日] を確認してください。", answers.Messages.Last())
+                End Using
+                Assert.Equal(0L, CLng(install.Scalar("SELECT COUNT(*) FROM [E_患者シート]")))
+                Assert.True(f.Panel左.Enabled)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>Saves the massage patient 山田太郎 as 0001 and leaves the sheet waiting for a mode.</summary>
+    Private Shared Function StartWithPatient() As 患者シート
+        Dim f = Start()
+        AfterKeyCheckNew(f)
+        EnterMassagePatient(f, "山田太郎")
+        Save(f).Dispose()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub Edit_LoadsEverySheetAndSavesTheChange()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 1, "1")
+                Assert.Equal("0001", f.患者ID.Text)
+                Assert.Equal("山田太郎", f.患者名.Text)
+                Assert.Equal("昭和", f.年号.Text)
+                Assert.Equal("3", f.マッサージ部位数.Text)
+                Assert.True(f.Chk_前右腕.Checked)
+                Assert.True(f.Opt_往療あり.Checked)
+                Assert.Equal("自宅", f.往療明細_前患家名0.Text)
+                Assert.Equal("重度障害者", f.まる福.Text)
+                Assert.Equal("腰痛症", F傷病シート.傷病名.Text)
+                Assert.Equal("佐藤一郎", F傷病シート.同意医師名.Text)
+                Assert.Equal("39211234", F保険証シート.保険者番号.Text)
+                Assert.Equal("81210001", F保険証シート.福祉番号.Text)
+                Assert.True(F施術シート.Ctrl_施術A(7).Checked)
+                Assert.Equal("自宅", F施術シート.Ctrl_前患家名(7).Text)
+
+                f.患者名.Text = "山田次郎"
+                f.Chk_後腰.Checked = True
+                Save(f).Dispose()
+                Assert.Equal("山田次郎", install.Scalar("SELECT 患者名 FROM [E_患者シート] WHERE 患者ID='0001'"))
+                Assert.Equal(1L, CLng(install.Scalar("SELECT 後腰 FROM [E_患者シート（人体図）]")))
+                Assert.Equal(1L, CLng(install.Scalar("SELECT COUNT(*) FROM [E_患者シート（施術）]")))
+                Assert.True(f.患者ID.Enabled)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Delete_RemovesThePatientFromTheSixTables()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 2, "0001")
+                Assert.Equal("山田太郎", f.患者名.Text)
+                Assert.True(f.Btn_削除.Enabled)
+                Using answers As New Answerer()
+                    f.Btn_削除.PerformClick()
+                    Assert.Equal({"削除|データ削除しますが、よろしいですか？" & vbCrLf & vbCrLf & "患者名：山田太郎"}, answers.Messages)
+                End Using
+                For Each table In {"E_患者シート", "E_患者シート（人体図）", "E_患者シート（往療）", "E_患者シート（傷病）", "E_患者シート（保険証）", "E_患者シート（施術）"}
+                    Assert.Equal(0L, CLng(install.Scalar("SELECT COUNT(*) FROM [" & table & "]")))
+                Next
+                Assert.True(f.処理区分.Enabled)
+                Assert.Equal("", f.患者名.Text)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Copy_SavesTheLoadedPatientUnderTheNextId()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 3, "0001")
+                Assert.Equal("0002", f.患者ID.Text)
+                Assert.Equal("1 新規", f.処理区分.Text)
+                f.患者名.Text = "山田花子"
+                Save(f).Dispose()
+                Dim rows = install.Query("SELECT 患者ID, 患者名, ﾏｯｻｰｼﾞ部位数 FROM [E_患者シート] ORDER BY 患者ID")
+                Assert.Equal({"0001", "0002"}, rows.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("患者ID"))))
+                Assert.Equal("山田花子", rows.Rows(1)("患者名"))
+                Assert.Equal(3L, CLng(rows.Rows(1)("ﾏｯｻｰｼﾞ部位数")))
+                Assert.Equal(2L, CLng(install.Scalar("SELECT COUNT(*) FROM [E_患者シート（施術）] WHERE 施術A8=1")))
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Open_PatientOfAnotherPractitioner_WarnsAndNoLeavesTheSheetEmpty()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                install.Sql("UPDATE [E_患者シート] SET 機関ID=2")
+                Using answers As New Answerer(DialogResult.No)
+                    OpenAfterKeyCheck(f, 1, "1")
+                    Assert.Equal({"機関ID|この患者データは、他の施術者が管理しています。" & vbCrLf & "患者データの読込を続行しますか？"}, answers.Messages)
+                End Using
+                Assert.Equal("", f.患者名.Text)
+                Assert.False(f.Panel左.Enabled)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
 End Class

@@ -26,6 +26,13 @@ Public Class 従事施術者Dialog
         Next
     End Sub
 
+    ' Mono's ShowDialog disables every open form, this sheet too once it has been shown, and enables
+    ' them again only when a form is closed, not hidden: the sheet enables itself whenever it is shown
+    ' or hidden, and M機関登録 enables itself after the sheet.
+    Private Sub 従事施術者Dialog_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        Me.Enabled = True
+    End Sub
+
     Private Sub 従事施術者Dialog_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         施術者名0.Focus()
     End Sub

@@ -127,11 +127,12 @@ Partial Public Class M機関登録
         F施術者シート.ShowInTaskbar = False
         F施術者シート.Opacity = 0
         F施術者シート.Show()
-        F施術者シート.Hide()
-        ' Opacity and taskbar visibility must be restored here, or later Show calls would open an
-        ' invisible window.
-        F施術者シート.Opacity = 1
+        ' Taskbar visibility is restored before Hide: Mono remakes the window when it changes and
+        ' shows it again even when hidden.
         F施術者シート.ShowInTaskbar = True
+        F施術者シート.Hide()
+        ' Opacity must be restored here, or later Show calls would open an invisible window.
+        F施術者シート.Opacity = 1
         Me.TopMost = False
     End Sub
 

@@ -123,6 +123,8 @@ static int find_section(const char *text, size_t len, const char *section,
     const char *p = text, *end = text + len, *s, *e;
     struct line l;
     *header = NULL;
+    if (len >= 3 && memcmp(text, "\xEF\xBB\xBF", 3) == 0) /* a UTF-8 byte order mark stays */
+        p += 3;
     while (next_line(p, end, &l)) {
         if (section_header(&l, &s, &e)) {
             if (*header) {

@@ -74,7 +74,7 @@ Namespace Global.System.Data.OleDb
         ''' <summary>The value as SQLite gets it: converted to the declared type, a DateTime (or date
         ''' text going to a date column) as ISO text.</summary>
         Friend Function Bound(toDateColumn As Boolean) As Object
-            If Value Is Nothing Then Throw New InvalidOperationException("パラメーター " & ParameterName & " に値がありません。")
+            If Value Is Nothing Then Throw New InvalidOperationException("パラメーター " & ParameterName & " には既定値がありません。")
             Dim v As Object = Value
             If TypeOf v Is DBNull Then Return v
             Select Case Type

@@ -4,7 +4,6 @@
 ' as source (a type in source wins over System.Data's). This file: the connection and its
 ' transaction; OleDbCommand.vb: commands and parameters; OleDbDataReader.vb: reader and adapter;
 ' AccessSql.vb: the Access SQL the code sends, turned into SQLite's.
-Imports System.IO
 Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb

@@ -108,7 +108,7 @@ Public Class 患者コピーTests
     End Sub
 
     <Fact>
-    Public Sub F1_ChoosesThePatientInTheSearchDialog()
+    Public Sub F1_ChoosesThePatientInTheSearchDialog_AndTheFormIsUsableAfter()
         Using install = MakeInstall()
             Dim f = OpenForm()
             Try
@@ -123,6 +123,7 @@ Public Class 患者コピーTests
                 f.Btn_検索.PerformClick()
                 pick.Dispose()
                 Assert.Equal({"0001", "山田太郎"}, {f.患者ID.Text, f.lbl_患者名.Text})
+                Assert.True(f.Enabled)       ' usable again after the dialog hides itself
             Finally
                 f.Close()
             End Try

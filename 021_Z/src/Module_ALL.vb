@@ -217,7 +217,7 @@ Module Module_ALL
     End Function
 
     '余白設定INIから余白を読み込む（MODE=1の時はTwip換算）
-    Public Function 余白設定読込(ByRef 用紙種類 As String, ByRef 余白名 As String, ByRef MODE As Short) As Double
+    Public Function 余白設定読込(ByRef 用紙種類 As String, ByRef 余白名 As String, Optional ByRef MODE As Short = 0) As Double
         Dim buf As StringBuilder = New StringBuilder
         ' At most 9 characters are read, one slot being the terminator, so longer values are cut
         ' short.

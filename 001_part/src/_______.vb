@@ -24,7 +24,11 @@ Public Class メインメニュー
             Close()
             Exit Sub
         End If
+        起動処理()
+    End Sub
 
+    ' キー認証後の起動処理
+    Friend Sub 起動処理()
         ' システムパスチェック
         Dim res As Integer = GetAppPath()
         If res = -1 Then
@@ -116,7 +120,9 @@ Public Class メインメニュー
         ' above ensures the array is not empty.
         Dim Ary() As String = Directory.GetDirectories(DATA_Path, "*", SearchOption.AllDirectories)
         Array.Sort(Ary)
-        最終月度 = Ary(Ary.Length - 1)
+        ' Kept as DATA_Path & its name, the form the comparisons below build (Mono joins the found
+        ' paths with "/").
+        最終月度 = DATA_Path & Path.GetFileName(Ary(Ary.Length - 1))
         ' Monthly update is offered only while the latest month is open.
         If (DATA_Path & dsname) <> 最終月度 Then
             Btn_月次更新.Enabled = False

@@ -17,7 +17,8 @@ Module Module_UPDATE
             If Not File.Exists(exe) Then
                 Throw New FileNotFoundException(exe)
             End If
-            起動プロセス.Add(New KeyValuePair(Of String, Process)(name, Process.Start(exe)))
+            ' Mono は "\" 区切りのパスで起動したプログラムの設定ファイル（name.exe.config）を読まない
+            起動プロセス.Add(New KeyValuePair(Of String, Process)(name, Process.Start(exe.Replace("\"c, Path.DirectorySeparatorChar))))
         Catch ex As Exception
             MessageBox.Show("「" & name & "」を起動できません。" & vbCrLf & "（" & ex.Message & "）",
                             "起動エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)

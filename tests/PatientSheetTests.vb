@@ -38,10 +38,11 @@ Public Class PatientSheetTests
                     Dim fallback = If(buttons = MessageBoxButtons.OK, DialogResult.OK, DialogResult.Yes)
                     f.DialogResult = If(answers.Count > 0, answers.Dequeue(), fallback)
                 ElseIf name = "Preview_Frm" Then
-                    Reports.Add(New Shot(CType(CObj(f).CrystalReportViewer.ReportSource, ReportDocument)))
+                    Dim viewer As Object = Member(f, "CrystalReportViewer")
+                    Reports.Add(New Shot(CType(viewer.ReportSource, ReportDocument)))
                     f.DialogResult = DialogResult.Cancel
                 ElseIf name.EndsWith("Dialog") Then
-                    Dim grid As DataGridView = CObj(f).DataGridView
+                    Dim grid = CType(Member(f, "DataGridView"), DataGridView)
                     Dim row = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) Picks.Count > 0 AndAlso CStr(r.Cells(0).Value) = Picks.Peek())
                     If row Is Nothing Then
                         f.DialogResult = DialogResult.Cancel
@@ -57,6 +58,13 @@ Public Class PatientSheetTests
             timer.Dispose()
         End Sub
     End Class
+
+    ''' <summary>A form's control by name, whatever its access (the designers declare them Friend or Public).</summary>
+    Private Shared Function Member(o As Object, name As String) As Object
+        Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim prop = o.GetType().GetProperty(name, flags)
+        Return If(prop IsNot Nothing, prop.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
+    End Function
 
     ''' <summary>What a report preview was given: file, parameters ("name" or "name/subreport") and tables.</summary>
     Private Class Shot
@@ -97,6 +105,9 @@ Public Class PatientSheetTests
 
     Private Shared Sub Finish(f As 患者シート)
         Using New Answerer()
+            For Each sheet In Application.OpenForms.OfType(Of 印刷シート).ToList()
+                sheet.Close()
+            Next
             f.Close()
         End Using
         Pump()
@@ -401,6 +412,188 @@ Public Class PatientSheetTests
                 End Using
                 Assert.Equal("", f.患者名.Text)
                 Assert.False(f.Panel左.Enabled)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>印刷 on the patient sheet, not saving first: the new 印刷シート.</summary>
+    Private Shared Function OpenPrintSheet(f As 患者シート) As 印刷シート
+        Using New Answerer(DialogResult.No)
+            f.Btn_印刷.PerformClick()
+            Pump()
+        End Using
+        Assert.False(f.Visible)
+        Return Application.OpenForms.OfType(Of 印刷シート).Single()
+    End Function
+
+    ''' <summary>Clicks the buttons in turn and returns what the previews were given.</summary>
+    Private Shared Function Previews(ParamArray buttons() As Button) As List(Of Shot)
+        Using answers As New Answerer()
+            For Each b In buttons
+                b.PerformClick()
+            Next
+            Assert.Empty(answers.Messages)
+            Return answers.Reports
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub PrintSheet_ShowsTheMonthAndEachButtonHandsTheReportItsData()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 1, "1")
+                Dim p = OpenPrintSheet(f)
+                ' 訪問1 for 3 parts 3650 + 温罨 180, four days: 15320; 1割 1532 rounded up to 1540, all paid by まる福.
+                Assert.Equal({"4", "4", "0", "15,320", "一部負担額 (1割)", "1,540", "1,540", "0"},
+                             {p.lbl_施術回.Text, p.lbl_訪問1.Text, p.lbl_通所.Text, p.lbl_合計金額.Text, p.lbl_負担割合.Text, p.lbl_一部負担額.Text, p.lbl_まる福負担額.Text, p.lbl_窓口負担額.Text})
+                Assert.Equal("令和6年10月22日", p.領収年号.Text & p.領収年.Text & "年" & p.領収月.Text & "月" & p.領収日.Text & "日")
+                Assert.False(p.Btn_状態記入書.Enabled OrElse p.Btn_往療内訳表.Enabled OrElse p.Btn_施術報告書.Enabled)
+
+                p.施術日.Text = "8"
+                Dim shots = Previews(p.Btn_領収書, p.Btn_領収書なし, p.Btn_領収書1日, p.Btn_データ入力, p.Btn_様式用紙, p.Btn_施術録表面, p.Btn_施術録裏面, p.Btn_レセプト)
+                p.rbtn_施術.Checked = True
+                Assert.False(p.rbtn_標準.Checked)
+                Assert.Equal(Color.Red, p.rbtn_施術.ForeColor)
+                shots.AddRange(Previews(p.Btn_レセプト))
+                p.rbtn_データ.Checked = True
+                Assert.False(p.rbtn_施術.Checked)
+                shots.AddRange(Previews(p.Btn_レセプト, p.Btn_再同意依頼書, p.Btn_高診依頼書))
+                Assert.Equal({"R領収書.rpt", "R領収書.rpt", "R領収書.rpt", "Rデータ入力用シート.rpt", "Rデータ入力用シート裏面.rpt", "Rレセプト.rpt", "R施術録表面.rpt", "R施術録裏面.rpt",
+                              "Rレセプト.rpt", "dRレセプト施術.rpt", "dRレセプト.rpt", "R再同意依頼書.rpt", "R高診依頼書.rpt"}, shots.Select(Function(s) s.FileName))
+                Assert.Equal(15320D, shots(0).Tables("tbl領収書").Rows(0)("施術合計額"))
+                Assert.Equal({"22", "0"}, {CStr(shots(0).Params("日")), CStr(shots(0).Params("印刷FLG"))})
+                Assert.Equal(1, shots(1).Params("印刷FLG"))
+                Assert.Equal(3830D, shots(2).Tables("tbl領収書").Rows(0)("施術合計額"))
+                Assert.Equal(11, shots(3).Params("月度（月）"))
+                Assert.Equal(1, shots(5).Params("施術印字FLG"))
+                Assert.Equal("22", shots(7).Tables("tblレセプト施術").Rows(0)("領収日_日"))
+                Assert.Equal("39211234", shots(8).Tables("tblレセプト患者").Rows(0)("保険者番号"))
+                Assert.Equal(14600D, shots(8).Tables("tblレセプト施術内容").Rows(0)("施術料1金額"))
+                Assert.Equal("佐藤一郎", shots(11).Tables("tbl再同意依頼書").Rows(0)("同意医師名"))
+                p.Close()
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' The patient of EnterMassagePatient in September 2024, first treated in August 2023, treated
+    ''' on 16 days, with the treatment report issued this month; its print sheet.
+    ''' </summary>
+    Private Shared Function OpenPrintSheetOfLongTermPatient(f As 患者シート) As 印刷シート
+        AfterKeyCheckNew(f)
+        EnterMassagePatient(f, "山田太郎")
+        With F傷病シート
+            .初療年.Text = "5" : .初療月.Text = "8"
+            .状態_chk_筋麻痺.Checked = True
+        End With
+        f.Btn_施術.PerformClick()
+        For i As Integer = 1 To 13
+            F施術シート.Ctrl_施術A(i).Checked = True
+        Next
+        F施術シート.Btn_報告書.PerformClick()
+        With F報告書シート
+            .chk_交付.Checked = True
+            SelectItem(.交付年号, "令和") : .交付年.Text = "6" : .交付月.Text = "9" : .交付日.Text = "22"
+            .Btn_患者.PerformClick()
+        End With
+        Return OpenPrintSheet(f)
+    End Function
+
+    <Fact>
+    Public Sub PrintSheet_EnablesTheStatusReportVisitListAndTreatmentReportByTheirRules()
+        Using install As New TestInstall("202409")
+            Dim f = Start()
+            Try
+                Dim p = OpenPrintSheetOfLongTermPatient(f)
+                Assert.True(p.Btn_状態記入書.Enabled AndAlso p.Btn_往療内訳表.Enabled AndAlso p.Btn_施術報告書.Enabled)
+                Assert.Equal("16", p.lbl_施術回.Text)
+                Dim shots = Previews(p.Btn_状態記入書, p.Btn_往療内訳表, p.Btn_施術報告書)
+                Assert.Equal({"R状態記入書.rpt", "R往療内訳表.rpt", "R施術報告書.rpt"}, shots.Select(Function(s) s.FileName))
+                Assert.Equal(1S, shots(0).Tables("tbl状態記入書").Rows(0)("症状_筋麻痺"))
+                Assert.Equal("令和", shots(0).Tables("tbl状態記入書").Rows(0)("頻回年号1"))
+                Assert.Equal(16, shots(1).Tables("tbl往療内訳表").Rows.Count)
+                Assert.Equal("22", shots(2).Tables("tbl施術報告書").Rows(0)("交付日"))
+                p.Close()
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintSheet_PrintAll_PrintsTheRecordsTheClaimAndTheEnabledReports()
+        Using install As New TestInstall("202409")
+            Dim folder = Path.Combine(install.Root, "Printed")
+            Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", folder)
+            Dim f = Start()
+            Try
+                Dim p = OpenPrintSheetOfLongTermPatient(f)
+                Using answers As New Answerer()
+                    p.Btn_全印刷.PerformClick()
+                    Assert.Equal(5, answers.Messages.Count)
+                End Using
+                Dim printed = Directory.GetFiles(folder).OrderBy(Function(x) x).Select(Function(x) XDocument.Load(x).Root).ToList()
+                Assert.Equal({"R施術録表面.rpt", "R施術録裏面.rpt", "Rレセプト旧様式.rpt", "R往療内訳表.rpt", "R状態記入書.rpt"},
+                             printed.Select(Function(x) Path.GetFileName(x.Attribute("FileName").Value.Replace("\", "/"))))
+                Dim patient = printed(2).Elements("Table").Single(Function(t) t.Attribute("Name").Value = "tblレセプト患者").Element("Row")
+                Assert.Equal("山田太郎", patient.Elements("Field").Single(Function(x) x.Attribute("Name").Value = "患者名").Value)
+                p.Close()
+            Finally
+                Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", Nothing)
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintSheet_Collect_WritesTheDailyLedger()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 1, "1")
+                Dim p = OpenPrintSheet(f)
+                Using New Answerer()
+                    p.Btn_月間徴収.PerformClick()
+                    p.施術日.Text = "8"
+                    p.Btn_1日徴収.PerformClick()
+                End Using
+                Assert.False(p.Btn_月間徴収.Enabled)
+                Dim rows = install.Query("SELECT 日付, IndexNo, 患者ID, 保険種別名, 保険金額, 合計金額, 備考 FROM [E_日計表] ORDER BY IndexNo")
+                Assert.Equal({"22|1|0001|後期|1540|0|ﾏｯｻｰｼﾞ(重)", "22|2|0001|後期|380|0|ﾏｯｻｰｼﾞ(重)"},
+                             rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) Convert.ToString(v)))))
+                p.Close()
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PrintSheet_RefusesAMissingReceiptDateOrTreatmentDay()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 1, "1")
+                Dim p = OpenPrintSheet(f)
+                Using answers As New Answerer()
+                    p.領収年.Text = "0" : p.領収月.Text = "0" : p.領収日.Text = "0"
+                    p.Btn_領収書.PerformClick()
+                    p.領収日.Text = "32"
+                    p.Btn_月間徴収.PerformClick()
+                    p.領収年.Text = "6" : p.領収月.Text = "10" : p.領収日.Text = "22"
+                    p.Btn_領収書1日.PerformClick()
+                    p.施術日.Text = "9"
+                    p.Btn_領収書1日.PerformClick()
+                    Assert.Equal({"入力エラー|[領収日]を確認してください。", "入力エラー|[領収日]を確認してください。",
+                                  "入力エラー|[施術日]を確認してください。", "入力エラー|[施術日]に該当する領収書データはありません。"}, answers.Messages)
+                    Assert.Empty(answers.Reports)
+                End Using
+                p.Close()
             Finally
                 Finish(f)
             End Try

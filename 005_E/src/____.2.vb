@@ -369,4 +369,91 @@ Partial Public Class 連続印刷
         Me.Close()
     End Sub
 
+    Private Sub Chk_印刷物_CheckedChanged(ByVal Sender As Object, ByVal e As System.EventArgs)
+        If Sender.Checked = True Then
+            Sender.ForeColor = Color.MediumBlue
+        Else
+            Sender.ForeColor = SystemColors.ControlText
+        End If
+
+        '必要 用紙枚数：チェックされた印刷物の枚数（lbl_枚数_○○）の合計
+        Dim w必要枚数 As Integer = 0
+        For Each myControl As Control In Me.Controls
+            If TypeOf myControl Is CheckBox AndAlso DirectCast(myControl, CheckBox).Checked Then
+                w必要枚数 += Val(Me.Controls("lbl_枚数_" & Mid(myControl.Name, 5)).Text)
+            End If
+        Next
+        lbl_必要枚数.Text = w必要枚数 & "枚"
+    End Sub
+
+    Private Sub Btn_チェックON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_チェックON.Click
+        ' Only the enabled boxes: groups without patients, and 往療内訳表 after 2024/09, stay off.
+        For Each myControl As Control In Me.Controls
+            If TypeOf myControl Is CheckBox AndAlso myControl.Enabled Then
+                DirectCast(myControl, CheckBox).Checked = True
+            End If
+        Next
+    End Sub
+
+    Private Sub Btn_チェックOFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_チェックOFF.Click
+        For Each myControl As Control In Me.Controls
+            If TypeOf myControl Is CheckBox Then
+                DirectCast(myControl, CheckBox).Checked = False
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The batch's sheets per printed item: the patients of this practitioner with 連続発行FLG=1 (each
+    ''' claim group by M_保険種別.保険種別ｺｰﾄﾞ, 往療内訳表 those with 往療), and the rows the batch
+    ''' modes of 施術報告書 / 状態記入書 build. Items without any are disabled and unticked.
+    ''' </summary>
+    Private Sub 印刷枚数()
+        Dim w枚数 As New Dictionary(Of CheckBox, Integer)
+        For Each wChk As CheckBox In 印刷物Chk()
+            w枚数(wChk) = 0
+        Next
+
+        Cmd.CommandText = "SELECT 保険種別ｺｰﾄﾞ, 往療種別 FROM [E_患者シート] WHERE (連続発行FLG=1) AND (機関ID=" & CStr(M機関ID) & ")"
+        Rdr = Cmd.ExecuteReader
+        Do While Rdr.Read
+            w枚数(Chk_施術録表) += 1
+            w枚数(Chk_施術録裏) += 1
+            Dim wIndex As Integer = Array.IndexOf(レセプト保険種別CD, CInt(Rdr("保険種別ｺｰﾄﾞ")))
+            If wIndex >= 0 Then w枚数(レセプト保険種別Chk()(wIndex)) += 1
+            If Rdr("往療種別") = 1 Then w枚数(Chk_往療内訳表) += 1
+        Loop
+        Rdr.Close()
+
+        repDataSet.Clear()
+        施術報告書データ作成("")
+        状態記入書データ作成("")
+        w枚数(Chk_施術報告書) = repDataSet.tbl施術報告書.Rows.Count
+        w枚数(Chk_状態記入書) = repDataSet.tbl状態記入書.Rows.Count
+        repDataSet.Clear()
+
+        For Each wChk As CheckBox In w枚数.Keys
+            Dim wLbl As Control = Me.Controls("lbl_枚数_" & Mid(wChk.Name, 5))
+            wLbl.Text = w枚数(wChk) & "枚"
+            ' Load has struck 往療内訳表 out for months after 2024/09.
+            If wChk Is Chk_往療内訳表 AndAlso M月度 > "2024/09/01" Then Continue For
+            wChk.Enabled = (w枚数(wChk) > 0)
+            wLbl.Enabled = (w枚数(wChk) > 0)
+            If w枚数(wChk) = 0 Then wChk.Checked = False
+        Next
+        ' The counts under boxes already ticked may have changed.
+        Chk_印刷物_CheckedChanged(Chk_施術録表, Nothing)
+    End Sub
+
+    ''' <summary>The batch's items in tab order, the claim groups last.</summary>
+    Private Function 印刷物Chk() As CheckBox()
+        Return {Chk_施術録表, Chk_施術録裏, Chk_施術報告書, Chk_往療内訳表, Chk_状態記入書}.Concat(レセプト保険種別Chk()).ToArray()
+    End Function
+
+    ''' <summary>The claim groups' boxes in tab order, and their M_保険種別.保険種別ｺｰﾄﾞ.</summary>
+    Private Function レセプト保険種別Chk() As CheckBox()
+        Return {Chk_国保, Chk_退職者, Chk_後高, Chk_協会, Chk_組合, Chk_共済}
+    End Function
+    Private ReadOnly レセプト保険種別CD() As Integer = {2, 3, 1, 4, 5, 7}
+
 End Class

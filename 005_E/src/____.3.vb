@@ -41,6 +41,109 @@ Partial Public Class 連続印刷
         Next
     End Sub
 
+    ''' <summary>The four margins of the 余白設定.INI section 用紙 (-1 where one is missing).</summary>
+    Private Sub 余白設定(ByVal 用紙 As String)
+        w上余白 = 余白設定読込(用紙, "TOPMARGIN")
+        w左余白 = 余白設定読込(用紙, "LEFTMARGIN")
+        w下余白 = 余白設定読込(用紙, "BOTTOMMARGIN")
+        w右余白 = 余白設定読込(用紙, "RIGHTMARGIN")
+    End Sub
+
+    ''' <summary>
+    ''' The batch: every patient of this practitioner with 連続発行FLG=1 built into repDataSet, then
+    ''' each ticked item in tab order previewed or printed, until a Cancel sets 連続印刷中断FLG.
+    ''' </summary>
+    Private Sub Btn_プレビュー_Click(sender As Object, e As EventArgs) Handles Btn_プレビュー.Click, Btn_印刷.Click
+        Dim w印刷物() As CheckBox = 印刷物Chk()
+        If Not w印刷物.Any(Function(c) c.Checked) Then
+            MessageBox.Show("[印刷物]を確認してください。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+        連続印刷中断FLG = 0
+
+        Module_Calculate.repDataSet.Clear()
+        ToolStripStatusLabel.Text = "連続印刷データ作成中..."
+        Application.DoEvents()
+        Dim table As New DataTable()
+        Using adapter As New OleDbDataAdapter("SELECT 患者ID FROM [Q_連続印刷（その他）]", Module_ALL.Cnn)
+            adapter.Fill(table)
+        End Using
+        For Each row As DataRow In table.Rows
+            Module_連続印刷共通.レセプト印刷データ作成(row("患者ID").ToString())
+        Next
+
+        Dim R処理 As String = sender.Name
+        For Each wChk As CheckBox In w印刷物
+            If 連続印刷中断FLG = 1 Then Exit For
+            If Not wChk.Checked Then Continue For
+            Dim rpt As New ReportDocument()
+            Select Case wChk.Name
+                Case "Chk_施術録表"
+                    余白設定("施術録(表面)")
+                    rpt.FileName = Module_ALL.Report_Path & "R施術録表面.rpt"
+                    印刷処理(rpt, R処理, "施術録(表面)")
+                Case "Chk_施術録裏"
+                    余白設定("施術録(裏面)")
+                    rpt.FileName = Module_ALL.Report_Path & "R施術録裏面.rpt"
+                    印刷処理(rpt, R処理, "施術録(裏面)")
+                Case "Chk_施術報告書"
+                    Module_連続印刷共通.施術報告書データ作成("")
+                    rpt.FileName = Module_ALL.Report_Path & "R施術報告書.rpt"
+                    印刷処理(rpt, R処理, "施術報告書")
+                Case "Chk_往療内訳表"
+                    For n As Integer = 0 To Module_Calculate.repDataSet.tblレセプト患者.Rows.Count - 1
+                        Module_Calculate.往療内訳表データ作成(n)
+                    Next
+                    rpt.FileName = Module_ALL.Report_Path & "R往療内訳表.rpt"
+                    印刷処理(rpt, R処理, "往療内訳表")
+                Case "Chk_状態記入書"
+                    Module_連続印刷共通.状態記入書データ作成("")
+                    rpt.FileName = Module_ALL.Report_Path & "R状態記入書.rpt"
+                    印刷処理(rpt, R処理, "状態記入書")
+                Case Else
+                    連続印刷レセプト_印刷FLG更新(レセプト保険種別CD(Array.IndexOf(レセプト保険種別Chk(), wChk)))
+                    連続印刷レセプト_印刷("Rレセプト", "療養費支給申請書（" & wChk.Text & "）", R処理)
+            End Select
+        Next
+        ToolStripStatusLabel.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' 連続印刷 設定: a patient chosen in M患者Dialog is put into the batch or taken out of it
+    ''' (E_患者シート.連続発行FLG, the patient sheet's 連続印刷 ON/OFF), and the counts are made again.
+    ''' </summary>
+    Private Sub Btn_連続発行FLG_Click(sender As Object, e As EventArgs) Handles Btn_連続発行FLG.Click
+        Module_ALL.検索結果CD = ""
+        F患者Dialog.ShowDialog()
+        Application.DoEvents()
+        ' Mono leaves this form disabled when the dialog hides itself (it enables forms again on close only).
+        Me.Enabled = True
+        If String.IsNullOrEmpty(Module_ALL.検索結果CD.Trim()) Then Exit Sub
+        Dim wCmd As OleDbCommand = Module_ALL.Cnn.CreateCommand()
+        wCmd.CommandText = "SELECT 患者名, 連続発行FLG FROM [E_患者シート] WHERE 患者ID=?"
+        wCmd.Parameters.AddWithValue("@患者ID", Module_ALL.検索結果CD)
+        Module_ALL.Rdr = wCmd.ExecuteReader()
+        Module_ALL.Rdr.Read()
+        Dim w患者名 As String = Module_ALL.Rdr("患者名").ToString()
+        Dim w現在 As String = IIf(Module_ALL.Rdr("連続発行FLG") = 1, "ON", "OFF")
+        Module_ALL.Rdr.Close()
+        Dim wFLG As Integer
+        Select Case MessageBox.Show(w患者名 & " 様を連続印刷しますか？（現在 連続印刷 " & w現在 & "）" & vbCrLf & vbCrLf & "※いいえを選択すると、連続印刷から外します。", "連続印刷 設定", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question)
+            Case DialogResult.Yes
+                wFLG = 1
+            Case DialogResult.No
+                wFLG = 0
+            Case Else
+                Exit Sub
+        End Select
+        wCmd.CommandText = "UPDATE [E_患者シート] SET 連続発行FLG=? WHERE 患者ID=?"
+        wCmd.Parameters.Clear()
+        wCmd.Parameters.AddWithValue("@連続発行FLG", wFLG)
+        wCmd.Parameters.AddWithValue("@患者ID", Module_ALL.検索結果CD)
+        wCmd.ExecuteNonQuery()
+        印刷枚数()
+    End Sub
+
     Private Sub 印刷処理(RepDocument As ReportDocument, R処理 As String, Rレポート名 As String)
         ToolStripStatusLabel.Text = Rレポート名 & "／レポート初期化中..."
         Application.DoEvents()
@@ -317,6 +420,8 @@ Partial Public Class 連続印刷
         ' 検索結果CD is cleared first so that closing the dialog without a choice leaves it empty.
         F患者Dialog.ShowDialog()
         Application.DoEvents()
+        ' Mono leaves this form disabled when the dialog hides itself (it enables forms again on close only).
+        Me.Enabled = True
         If String.IsNullOrEmpty(Module_ALL.検索結果CD.Trim()) Then
             txt_患者ID.Focus()
             Exit Sub
@@ -343,6 +448,8 @@ Partial Public Class 連続印刷
     End Sub
 
     Private Sub HScrollBar_ValueChanged(sender As Object, e As EventArgs) Handles HScrollBar.ValueChanged
+        ' The designer's Minimum = 1 raises this (under Mono) before Load has opened the database.
+        If Module_ALL.Cmd Is Nothing Then Exit Sub
         Dim 対象患者ID As String = ""
         ' The TOP N rows are read through to the last one, so the Nth patient in ﾌﾘｶﾞﾅ, 患者ID order
         ' is the one shown. A value of 0 drops TOP, which selects the last patient overall.

@@ -123,6 +123,7 @@ Partial Public Class 施術カレンダー入力
             lbl_施術者名.Text = "？？施術者を確認して下さい"
         Else
             lbl_施術者名.Text = Rdr.Item("施術者名").ToString
+            M施術者名 = Rdr.Item("施術者名").ToString
             lbl_当月度.Text = " [ " & DateTime.Parse(M月度).ToString("ggy", CI_jaJP) & "年" & DateTime.Parse(M月度).Month & "月分 ]"
         End If
         ' CInt and CDec throw on a DBNull column, so both settings must be filled in the master.
@@ -393,7 +394,8 @@ Partial Public Class 施術カレンダー入力
             ' day 2 uses 15 to 20.
             wTabIndex += 6S
         Next
-        Me.Controls.AddRange(Ctrl_日)
+        ' The day labels go behind the day's inputs (adding them again does this on .NET, not on Mono).
+        Array.ForEach(Ctrl_日, Sub(c) c.SendToBack())
 
         ' A zero-based row 5 means the month needs a sixth row. For example, a 31-day month
         ' starting on Friday puts day 31 in row 5, so the 経過所見 area is shrunk and moved down.

@@ -29,6 +29,7 @@ Partial Public Class 施術カレンダー入力
                 検索結果CD = ""
 
                 F患者Dialog.ShowDialog()
+                Me.Enabled = True       ' Mono leaves the owner disabled when a modal dialog ends by Hide
                 Application.DoEvents()
 
                 If Not (String.IsNullOrEmpty(検索結果CD.Trim)) Then
@@ -45,6 +46,14 @@ Partial Public Class 施術カレンダー入力
 
         ' ロードへ
         If Rockey_READ() = -999 Then Exit Sub
+        患者データ読込()
+    End Sub
+
+    ''' <summary>
+    ''' The patient load that follows the USB-key check of 患者ID_KeyDown: the patient of 患者ID
+    ''' onto the screen and into the calendar.
+    ''' </summary>
+    Friend Sub 患者データ読込()
 
         ' DoEvents lets the status text repaint before the blocking queries run.
         ToolStripStatusLabel.Text = "患者データ 読込中..."
@@ -78,6 +87,9 @@ Partial Public Class 施術カレンダー入力
         lbl_患者名.Text = Rdr("患者名").ToString                                                '患者名
         db保険種別.Text = Rdr("保険種別ｺｰﾄﾞ")                                                    '保険種別
         db負担割合.Text = Rdr("負担割合")                                                       '負担割合
+        dbまる福種別.Text = Rdr("まる福種別")                                                   'まる福種別
+        dbまる福自己負担.Text = Rdr("（まる福）自己負担")                                          'まる福自己負担
+        dbまる福自己負担額.Text = Rdr("（まる福）自己負担額")                                      'まる福自己負担額
         ' Only 0 is judo; any other value is loaded as acupuncture.
         If Rdr("施術種別") = 0 Then '0:柔整
             '施術別

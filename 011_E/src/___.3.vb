@@ -270,6 +270,9 @@ Partial Public Class 日計表
         Dim scrollLines As Integer
         Dim lastRow As Integer
 
+        ' While the date box has focus the rows (and their scroll bar) are disabled: nothing to scroll.
+        If mPanel.Enabled = False Then Exit Sub
+
         ' Store what is on screen into Mデータ before the scroll moves the rows.
         Call 明細格納()
 

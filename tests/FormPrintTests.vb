@@ -164,8 +164,16 @@ Friend Class PrintCatcher
                 seen.Add(f)
                 Dim viewer As Object = f.GetType().GetProperty("CrystalReportViewer", flags).GetValue(f)
                 Reports.Add(New ReportShot(CType(viewer.ReportSource, ReportDocument)))
-                If PrintFromPreview Then CType(f.GetType().GetProperty("Btn_印刷", flags).GetValue(f), Button).PerformClick()
-                f.DialogResult = DialogResult.Cancel
+                If PrintFromPreview Then
+                    ' clicked from the preview's own loop, so that this timer answers the question it asks
+                    Dim print = CType(f.GetType().GetProperty("Btn_印刷", flags).GetValue(f), Button)
+                    f.BeginInvoke(Sub()
+                                      print.PerformClick()
+                                      f.DialogResult = DialogResult.Cancel
+                                  End Sub)
+                Else
+                    f.DialogResult = DialogResult.Cancel
+                End If
             End If
         Next
     End Sub

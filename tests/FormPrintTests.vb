@@ -168,7 +168,11 @@ Friend Class PrintCatcher
                     ' clicked from the preview's own loop, so that this timer answers the question it asks
                     Dim print = CType(f.GetType().GetProperty("Btn_印刷", flags).GetValue(f), Button)
                     f.BeginInvoke(Sub()
-                                      print.PerformClick()
+                                      Try
+                                          print.PerformClick()
+                                      Catch ex As Exception       ' e.g. no printer: recorded, not left to the loop
+                                          Messages.Add(ex.GetType().Name)
+                                      End Try
                                       f.DialogResult = DialogResult.Cancel
                                   End Sub)
                 Else

@@ -107,12 +107,17 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
-    Public Sub Start_WithoutTheMonthFolder_SaysSoAndMarksTheMonth()
+    Public Sub Start_WithoutTheMonthFolderOrItsRow_SaysSo()
         Using install As New TestInstall(), answers As New 応答()
             install.WriteIni("環境設定.INI", "DATASOURCE", "NAME", "202409")
             Dim menu = 起動(install)
             Assert.StartsWith("データベース読み込みに失敗しました。(202409)", answers.文.Single())
             Assert.Equal("鍼フォニー [ ** 月度不正 ** ]", menu.lbl_見出.Text)
+
+            install.WriteIni("環境設定.INI", "DATASOURCE", "NAME", "202410")
+            install.Sql("DELETE FROM [M_管理]")
+            menu = 起動(install)
+            Assert.Equal("【管理マスタ】に不備があります。システムを起動できません。", answers.文(1))
         End Using
     End Sub
 

@@ -22,6 +22,7 @@ Public Class PatientSheetTests
         Public ReadOnly Reports As New List(Of Shot)
         Public ReadOnly Picks As New Queue(Of String)
         Private ReadOnly answers As Queue(Of DialogResult)
+        Private misses As Integer
         Private WithEvents timer As New Timer() With {.Interval = 50}
         Public Sub New(ParamArray replies() As DialogResult)
             answers = New Queue(Of DialogResult)(replies)
@@ -43,10 +44,20 @@ Public Class PatientSheetTests
                     f.DialogResult = DialogResult.Cancel
                 ElseIf name.EndsWith("Dialog") Then
                     Dim grid = CType(Member(f, "DataGridView"), DataGridView)
-                    Dim row = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) Picks.Count > 0 AndAlso CStr(r.Cells(0).Value) = Picks.Peek())
+                    Dim row = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) Picks.Count > 0 AndAlso r.Cells.Cast(Of DataGridViewCell).Any(Function(c) Convert.ToString(c.Value) = Picks.Peek()))
                     If row Is Nothing Then
-                        f.DialogResult = DialogResult.Cancel
+                        ' The dialog shows itself before its list is filled; a list filled only on a search
+                        ' gets the pick typed into the search box of its first column.
+                        misses += 1
+                        If misses = 5 AndAlso Picks.Count > 0 AndAlso f.GetType().GetMethod("リスト表示", BindingFlags.Instance Or BindingFlags.NonPublic) IsNot Nothing Then
+                            CType(Member(f, "Sch_" & grid.Columns(0).Name), TextBox).Text = Picks.Peek()
+                            f.GetType().GetMethod("リスト表示", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
+                        ElseIf misses > 20 Then
+                            f.DialogResult = DialogResult.Cancel
+                            misses = 0
+                        End If
                     Else
+                        misses = 0
                         Picks.Dequeue()
                         grid.CurrentCell = row.Cells(0)
                         f.GetType().GetMethod("DataGridView_CellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {grid, New DataGridViewCellEventArgs(0, row.Index)})
@@ -137,7 +148,7 @@ Public Class PatientSheetTests
         f.患者名.Focus()
     End Sub
 
-    ''' <summary>Modes 2-4 after the key check (the ID box opened), then Enter in the ID box.</summary>
+    ''' <summary>Modes 2-4 after the key check (the ID box opened), then Enter in the ID box when an ID is given.</summary>
     Private Shared Sub OpenAfterKeyCheck(f As 患者シート, modeIndex As Integer, id As String)
         f.処理区分.SelectedIndex = modeIndex
         f.Btn_検索.Enabled = True
@@ -145,7 +156,7 @@ Public Class PatientSheetTests
         f.患者ID.Enabled = True
         f.lbl_患者ID.Enabled = True
         f.患者ID.Text = id
-        GetType(患者シート).GetMethod("患者ID_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.患者ID, New KeyEventArgs(Keys.Enter)})
+        If id <> "" Then GetType(患者シート).GetMethod("患者ID_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.患者ID, New KeyEventArgs(Keys.Enter)})
     End Sub
 
     Private Shared Sub SelectItem(c As ComboBox, text As String)
@@ -594,6 +605,161 @@ Public Class PatientSheetTests
                     Assert.Empty(answers.Reports)
                 End Using
                 p.Close()
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewPatient_SearchDialogsFillTheDoctorInsurerWelfareNumberAndPostcode()
+        Using install As New TestInstall()
+            install.Sql("INSERT INTO [M_医師] VALUES('001','鈴木花子','ｽｽﾞｷﾊﾅｺ','岐阜大学病院','岐阜市柳戸','')")
+            install.Sql("INSERT INTO [M_保険者番号（後期高齢者）] VALUES('39210001','岐阜県後期高齢者医療広域連合','岐阜市','岐阜市薮田')")
+            install.Sql("INSERT INTO [M_福祉番号] VALUES('81211111','大垣市')")
+            TestInstall.Execute(install.ZipFile, "INSERT INTO [M_郵便番号] VALUES('500-8570','岐阜県岐阜市司町','ｷﾞﾌｹﾝｷﾞﾌｼﾂｶｻﾏﾁ')")
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                f.患者名.Text = "山田太郎"
+                SelectItem(f.まる福, "乳児")
+                f.Btn_傷病.PerformClick()
+                Using answers As New Answerer()
+                    answers.Picks.Enqueue("鈴木花子")
+                    F傷病シート.Btn_同意検索.PerformClick()
+                    F傷病シート.Btn_保険証.PerformClick()
+                    For Each pick In {"39210001", "81211111", "500-8570"}
+                        answers.Picks.Enqueue(pick)
+                    Next
+                    With F保険証シート
+                        .Btn_保険者番号検索.PerformClick()
+                        GetType(保険証シート).GetMethod("保険者番号_Validated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F保険証シート, {.保険者番号, EventArgs.Empty})
+                        .Btn_まる福検索.PerformClick()
+                        GetType(保険証シート).GetMethod("福祉番号_Validated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F保険証シート, {.福祉番号, EventArgs.Empty})
+                        .Btn_郵便番号.PerformClick()
+                    End With
+                    Assert.Empty(answers.Picks)
+                End Using
+                Assert.Equal({"鈴木花子", "岐阜大学病院", "岐阜市柳戸"}, {F傷病シート.同意医師名.Text, F傷病シート.同意病院名.Text, F傷病シート.同意住所.Text})
+                With F保険証シート
+                    Assert.Equal({"39210001", "岐阜県後期高齢者医療広域連合", "岐阜市", "岐阜市薮田"}, {.保険者番号.Text, .保険者名.Text, .後高_市町村名.Text, .所在地.Text})
+                    Assert.Equal({"81211111", "大垣市"}, {.福祉番号.Text, .市町村名.Text})
+                    Assert.Equal({"500-8570", "岐阜県岐阜市司町"}, {.郵便番号.Text, .住所.Text})
+                End With
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Search_F1_OpensThePatientDialogAndLoadsThePickedPatient()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 1, "")
+                Using answers As New Answerer()
+                    answers.Picks.Enqueue("山田太郎")
+                    f.Btn_検索.PerformClick()
+                    Assert.Empty(answers.Picks)
+                End Using
+                Assert.Equal("0001", f.患者ID.Text)
+                Assert.Equal("腰痛症", F傷病シート.傷病名.Text)
+                Assert.True(f.Panel左.Enabled)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub VisitRows_TheSameHomeTwice_IsRefused()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                f.Opt_往療あり.Checked = True
+                f.施術所_距離.Text = "1.0"
+                f.往療明細_前患家名0.Text = "自宅" : f.往療明細_距離0.Text = "5.0"
+                f.往療明細_前患家名1.Text = "長男宅" : f.往療明細_距離1.Text = "3.0"
+                f.往療明細_前患家名2.Text = "自宅" : f.往療明細_距離2.Text = "5.0"
+                Using answers As New Answerer()
+                    f.Btn_傷病.PerformClick()
+                    Assert.Equal({"入力エラー|往療明細 [前患家名]が重複しています。確認して下さい。" & vbCrLf & " 前患家名:自宅 (1行目、3行目)"}, answers.Messages)
+                End Using
+                Assert.False(F傷病シート.Visible)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TreatmentSheet_ReturnBoxesResetReportAndPrintButtons()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                EnterMassagePatient(f, "山田太郎")
+                f.Btn_施術.PerformClick()
+                With F施術シート
+                    Assert.False(.Chk_返戻会.Enabled)
+                    .集計月度.SelectedIndex = 1
+                    .Chk_返戻会.Checked = True
+                    Assert.Equal(Color.Red, .Chk_返戻会.ForeColor)
+                    .Chk_返戻保.Checked = True
+                    Assert.False(.Chk_返戻会.Checked)
+                    .集計月度.SelectedIndex = 0
+                    Assert.False(.Chk_返戻保.Checked OrElse .Chk_返戻保.Enabled)
+
+                    Assert.Equal("4", .lbl_施術日数.Text)
+                    Using New Answerer(DialogResult.Yes)
+                        .Btn_リセット.PerformClick()
+                    End Using
+                    Assert.False(.Ctrl_施術A.Any(Function(c) c.Checked))
+                    Assert.Equal("0", .lbl_施術日数.Text)
+
+                    .Btn_報告書.PerformClick()
+                    Assert.True(F報告書シート.Visible)
+                    Assert.False(.Visible)
+                End With
+                F報告書シート.Btn_施術.PerformClick()
+                Using New Answerer(DialogResult.No)
+                    F施術シート.Btn_印刷.PerformClick()
+                End Using
+                Assert.Equal("山田太郎", Application.OpenForms.OfType(Of 印刷シート).Single().lbl_患者名.Text)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sheets_ClosingOne_GoesBackToThePatientSheetAndItOpensAgain()
+        Using install As New TestInstall()
+            Dim f = StartWithPatient()
+            Try
+                OpenAfterKeyCheck(f, 1, "1")
+                f.Btn_傷病.PerformClick()
+                F傷病シート.Close()
+                Pump()
+                Assert.False(F傷病シート.IsDisposed OrElse F傷病シート.Visible)
+                Assert.True(f.Visible)
+                f.Btn_傷病.PerformClick()
+                Assert.True(F傷病シート.Visible)
+                F傷病シート.Btn_患者.PerformClick()
+
+                ' The print sheet closes for good, writing its receipt day back for データ保存.
+                Dim p = OpenPrintSheet(f)
+                p.領収日.Text = "25"
+                p.Btn_保険証.PerformClick()
+                Assert.True(p.IsDisposed)
+                Assert.True(F保険証シート.Visible)
+                Assert.Equal("25", K領収書日)
+                F保険証シート.Close()
+                Pump()
+                Assert.True(f.Visible)
+                Assert.False(F保険証シート.IsDisposed)
             Finally
                 Finish(f)
             End Try

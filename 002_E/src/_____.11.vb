@@ -279,8 +279,8 @@ Partial Public Class 施術シート
             findidx += 6
         Next
 
-        ' The day labels are added again as a batch after the loop.
-        Me.Controls.AddRange(Ctrl_日)
+        ' The day labels go behind the day's inputs (adding them again does this on .NET, not on Mono).
+        Array.ForEach(Ctrl_日, Sub(c) c.SendToBack())
 
         ' cntY = 5 means the days run into a sixth row. For example, a 31-day month starting on
         ' Friday fills 5 + 31 = 36 cells. In that case 経過所見 is made 42 scaled units shorter and

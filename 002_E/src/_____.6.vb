@@ -244,39 +244,31 @@ Partial Public Class 患者シート
         End If
 
         ' 初回呼び出しによる遅延解消
-        ' ShowInTaskbar is set back while each sheet is still shown: Mono remakes the window for it and
-        ' would leave a hidden sheet's new window on the screen.
+        ' The sheets keep their ShowInTaskbar: changing it on a made window makes Mono remake the window,
+        ' which leaves the old child windows on screen (over the calendar's buttons) and the sheet shown.
         TopMost = True
         ToolStripStatusLabel.Text = " " & "施術シート調整中...しばらくお待ち下さい"
         Application.DoEvents()
-        F施術シート.ShowInTaskbar = False
         F施術シート.Opacity = 0
         F施術シート.Show()
-        F施術シート.ShowInTaskbar = True
         F施術シート.Hide()
         F施術シート.Opacity = 1
         ToolStripStatusLabel.Text = " " & "傷病シート調整中...しばらくお待ち下さい"
         Application.DoEvents()
-        F傷病シート.ShowInTaskbar = False
         F傷病シート.Opacity = 0
         F傷病シート.Show()
-        F傷病シート.ShowInTaskbar = True
         F傷病シート.Hide()
         F傷病シート.Opacity = 1
         ToolStripStatusLabel.Text = " " & "保険証シート調整中...しばらくお待ち下さい"
         Application.DoEvents()
-        F保険証シート.ShowInTaskbar = False
         F保険証シート.Opacity = 0
         F保険証シート.Show()
-        F保険証シート.ShowInTaskbar = True
         F保険証シート.Hide()
         F保険証シート.Opacity = 1
         ToolStripStatusLabel.Text = " " & "報告書シート調整中...しばらくお待ち下さい"
         Application.DoEvents()
-        F報告書シート.ShowInTaskbar = False
         F報告書シート.Opacity = 0
         F報告書シート.Show()
-        F報告書シート.ShowInTaskbar = True
         F報告書シート.Hide()
         F報告書シート.Opacity = 1
         TopMost = False

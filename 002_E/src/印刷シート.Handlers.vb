@@ -64,6 +64,9 @@ Partial Public Class 印刷シート
         'レセプト・施術録などの印刷データ
         ToolStripStatusLabel.Text = "印刷データ作成中..."
         Application.DoEvents()
+        ' レセプト印刷データ作成 sets the reimbursement flag for this patient only when it applies (as
+        ' 005_E clears it per patient), so the previous patient's flag is cleared first.
+        Z_償還払FLG = 0
         Call レセプト印刷データ作成()
         lbl_償還払い.Visible = (Z_償還払FLG = 1)
 

@@ -110,6 +110,14 @@ if ! fc-list :lang=ja family 2>/dev/null | grep -q .; then
   need_packages fonts-ipafont-gothic || say "no Japanese font could be installed"
 fi
 
+# The culture the programs run under needs the C library's ja_JP.UTF-8 locale too (keyboard input).
+if ! locale -a 2>/dev/null | grep -qi '^ja_JP\.utf-\?8$'; then
+  { command -v locale-gen >/dev/null || need_packages locales; } &&
+    { sudo=""; [ "$(id -u)" -eq 0 ] || sudo="sudo"
+      $sudo sed -i 's/^# *ja_JP.UTF-8/ja_JP.UTF-8/' /etc/locale.gen && $sudo locale-gen >/dev/null; } ||
+    say "the ja_JP.UTF-8 locale could not be made"
+fi
+
 # 6. Run it. The code formats dates by the culture and builds paths with "\".
 export LANG=ja_JP.UTF-8
 export MONO_IOMAP=all

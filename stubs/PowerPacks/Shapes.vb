@@ -4,7 +4,6 @@
 ' own code: a cleared shape gets FillStyle -2 (no fill, only its border), a shape marked from the
 ' database gets FillStyle 2, the same navy hatch the first check box gives it.
 Imports System.Drawing.Drawing2D
-Imports System.Windows.Forms
 
 Namespace Microsoft.VisualBasic.PowerPacks
 

@@ -1,5 +1,4 @@
 Imports System.Reflection
-Imports CrystalDecisions.CrystalReports.Engine
 Imports Xunit
 Imports E_施術カレンダー入力
 Imports Calc = E_施術カレンダー入力.Module_Calculate
@@ -11,50 +10,6 @@ Imports Calc = E_施術カレンダー入力.Module_Calculate
 ''' The installation's month is 2024/10 (the 1st a Tuesday, 31 days).
 ''' </summary>
 Public Class CalendarTests
-
-    ''' <summary>
-    ''' While alive, answers each message box with the next answer (else OK / Yes) and records
-    ''' "caption|text"; keeps the tables of each report preview and closes it; in the patient search
-    ''' dialog, double-clicks the row of the patient ID in Pick.
-    ''' </summary>
-    Private Class Answerer
-        Implements IDisposable
-        Public ReadOnly Messages As New List(Of String)
-        Public ReadOnly Reports As New List(Of Dictionary(Of String, DataTable))
-        Public Pick As String = ""
-        Private ReadOnly answers As Queue(Of DialogResult)
-        Private WithEvents timer As New Timer() With {.Interval = 50}
-        Public Sub New(ParamArray replies() As DialogResult)
-            answers = New Queue(Of DialogResult)(replies)
-            timer.Start()
-        End Sub
-        Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
-            Dim member = Function(o As Object, name As String) o.GetType().GetProperty(name, flags Or BindingFlags.Public).GetValue(o)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If Not f.Visible Then Continue For
-                Select Case f.GetType().Name
-                    Case "MessageBoxForm"
-                        Messages.Add(f.Text & "|" & CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
-                        Dim buttons = CType(f.GetType().GetField("msgbox_buttons", flags).GetValue(f), MessageBoxButtons)
-                        f.DialogResult = If(answers.Count > 0, answers.Dequeue(), If(buttons = MessageBoxButtons.OK, DialogResult.OK, DialogResult.Yes))
-                    Case "Preview_Frm"
-                        Dim r = CType(CObj(member(f, "CrystalReportViewer")).ReportSource, ReportDocument)
-                        Reports.Add(r.Tables().ToDictionary(Function(t) t.TableName, Function(t) t.Copy()))
-                        f.DialogResult = DialogResult.Cancel
-                    Case "M患者Dialog"
-                        Dim grid = CType(member(f, "DataGridView"), DataGridView)
-                        Dim row = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(x) CStr(x.Cells("患者ID").Value) = Pick)
-                        If row Is Nothing Then Continue For
-                        grid.CurrentCell = row.Cells(0)
-                        f.GetType().GetMethod("DataGridView_CellDoubleClick", flags).Invoke(f, {grid, New DataGridViewCellEventArgs(0, row.Index)})
-                End Select
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
 
     ''' <summary>
     ''' The practitioner and two staff, and a massage patient of 後期高齢者 (負担割合 code 1 = 3割) with
@@ -89,18 +44,6 @@ Public Class CalendarTests
         f.画面クリア()
         f.患者データ読込()
         Pump()
-    End Sub
-
-    Private Shared Sub Pump()
-        For i As Integer = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
-    ''' <summary>A user's click: a toggle flips (where it does so itself) and Click is raised.</summary>
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
     End Sub
 
     Private Shared Function Save(f As 施術カレンダー入力) As List(Of String)
@@ -160,7 +103,7 @@ Public Class CalendarTests
                     f.患者ID.Text = "1"
                     keyDown.Invoke(f, {f.患者ID, New KeyEventArgs(Keys.Enter)})
                     Assert.Equal("0001", f.患者ID.Text)
-                    answers.Pick = "0001"
+                    answers.Picks.Enqueue("0001")
                     f.患者ID.Text = ""
                     f.Btn_検索.PerformClick()
                     Assert.Equal("0001", f.患者ID.Text)
@@ -366,17 +309,17 @@ Public Class CalendarTests
                 For i As Integer = 1 To 4
                     Click(f.Ctrl_訪問(16))
                 Next
-                Dim report As Dictionary(Of String, DataTable)
+                Dim report As ReportShot
                 Using answers As New Answerer()
                     f.Btn_金額確認.PerformClick()
                     report = answers.Reports.Single()
                 End Using
-                Dim days = report("tbl施術明細").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", {r("日"), r("料金1"), r("料金2"), r("料金3"), r("往療料金"), r("特別地域料金"), r("訪問FLG"), r("合計金額"), r("まる福負担額")}.Select(Function(v) CDec(v).ToString("0"))))
+                Dim days = report.Tables("tbl施術明細").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", {r("日"), r("料金1"), r("料金2"), r("料金3"), r("往療料金"), r("特別地域料金"), r("訪問FLG"), r("合計金額"), r("まる福負担額")}.Select(Function(v) CDec(v).ToString("0"))))
                 Assert.Equal({"3 1350 940 0 0 0 0 2290 180", "10 2050 940 180 0 0 2 3170 950", "17 1350 0 180 2300 250 0 4080 1220"}, days)
-                Dim claim = report("tblレセプト施術").Rows(0)
+                Dim claim = report.Tables("tblレセプト施術").Rows(0)
                 Assert.Equal({9540D, 2870D}, {CDec(claim("施術合計額")), CDec(claim("一部負担金"))})
                 Assert.Equal(500D, Calc.Z_自己負担金)
-                Assert.Equal("岐阜一郎", report("tblレセプト患者").Rows(0)("患者名"))
+                Assert.Equal("岐阜一郎", report.Tables("tblレセプト患者").Rows(0)("患者名"))
             Finally
                 Finish(f)
             End Try

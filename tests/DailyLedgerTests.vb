@@ -3,10 +3,6 @@ Imports E_日計入力
 
 ''' <summary>011_E E_日計入力: a day's takings (E_日計表), 15 rows on screen.</summary>
 Public Class DailyLedgerTests
-    Private Shared Sub Wheel(f As Form, delta As Integer)
-        GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, delta)})
-    End Sub
-
     Private Shared Sub Row(f As 日計表, n As String, name As String, kind As Integer, rate As String, ins As String, other As String, total As String)
         CType(f.mPanel.Controls("txt_患者名" & n), TextBox).Text = name
         CType(f.mPanel.Controls("cmb_保険種別" & n), ComboBox).SelectedIndex = kind
@@ -23,17 +19,17 @@ Public Class DailyLedgerTests
             f.Show()
             Application.DoEvents()
             Try
-                Wheel(f, -120)                              ' the date box has focus: nothing scrolls
+                Raise(f, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, -120))   ' the date box has focus: nothing scrolls
                 Assert.Equal(0, f.VScrollBar.Value)
                 For Each day In {"", "32"}
                     f.txt_日付.Text = day
-                    Using answers As New MessageBoxAnswers()
-                        MessageBoxAnswers.KeyDown(f.txt_日付, Keys.Enter)
+                    Using answers As New Answerer()
+                        KeyDown(f.txt_日付, Keys.Enter)
                         Assert.Equal({"[日付]を入力してください。"}, answers.Texts)
                     End Using
                 Next
                 f.txt_日付.Text = "05"
-                MessageBoxAnswers.KeyDown(f.txt_日付, Keys.Enter)
+                KeyDown(f.txt_日付, Keys.Enter)
                 Assert.True(f.mPanel.Enabled)
                 Assert.Equal("5", f.txt_日付.Text)
 
@@ -45,7 +41,7 @@ Public Class DailyLedgerTests
                 Assert.Equal({"", "鈴木"}, {f.txt_患者名01.Text, f.txt_患者名02.Text})
                 Row(f, "01", "佐藤", 4, "2", "300", "100", "400")
                 f.ActiveControl = f.txt_患者名00
-                Using answers As New MessageBoxAnswers(DialogResult.Yes)
+                Using answers As New Answerer(DialogResult.Yes)
                     f.Btn_行削除.PerformClick()
                 End Using
                 Assert.Equal({"佐藤", "鈴木", ""}, {f.txt_患者名00.Text, f.txt_患者名01.Text, f.txt_患者名02.Text})
@@ -60,14 +56,14 @@ Public Class DailyLedgerTests
                     New With {.Fill = Sub() f.txt_給付割合02.Text = "10", .Text = "[徴収金額]"},
                     New With {.Fill = Sub() f.txt_保険外02.Text = "500", .Text = "[合計金額]"}}
                     c.Fill.Invoke()
-                    Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+                    Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                         f.Btn_保存.PerformClick()
                         Assert.Equal(c.Text & "を確認してください。(3行目)", answers.Texts.Last())
                     End Using
                     Assert.True(f.mPanel.Enabled)
                 Next
                 f.txt_合計金額02.Text = "500"
-                Using answers As New MessageBoxAnswers(DialogResult.Yes)
+                Using answers As New Answerer(DialogResult.Yes)
                     f.Btn_保存.PerformClick()
                     Assert.Equal({"登録"}, answers.Captions)
                 End Using
@@ -77,9 +73,9 @@ Public Class DailyLedgerTests
                              rows.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
 
                 f.ActiveControl = f.txt_日付
-                Wheel(f, -120)                              ' after a save: still nothing to scroll
+                Raise(f, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, -120))   ' after a save: still nothing to scroll
                 f.txt_日付.Text = "5"
-                MessageBoxAnswers.KeyDown(f.txt_日付, Keys.Enter)
+                KeyDown(f.txt_日付, Keys.Enter)
                 Assert.Equal({"鈴木", "佐藤", "田中"}, {f.txt_患者名00.Text, f.txt_患者名01.Text, f.txt_患者名02.Text})
                 Assert.Equal({"1,800", "600", "2,400"}, {f.lbl_G保険.Text, f.lbl_G保険外.Text, f.lbl_G合計金額.Text})
                 Assert.Equal({"", ""}, {f.txt_保険外00.Text, f.txt_保険02.Text})   ' a stored 0 shows blank

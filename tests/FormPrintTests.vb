@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.Reflection
-Imports CrystalDecisions.CrystalReports.Engine
 Imports Xunit
 Imports E_様式印刷
 
@@ -13,7 +11,7 @@ Public Class FormPrintTests
     Private Shared Function Start() As 様式印刷
         Dim f As New 様式印刷()
         f.Show()
-        PrintCatcher.Pump()
+        Pump()
         Return f
     End Function
 
@@ -48,7 +46,7 @@ Public Class FormPrintTests
             Try
                 f.RBtn_鍼灸.Checked = True
                 f.Btn_チェックON.PerformClick()
-                Using catcher As New PrintCatcher()
+                Using catcher As New Answerer()
                     f.Btn_プレビュー.PerformClick()
                     Assert.Empty(catcher.Messages)
                     Dim r = catcher.Reports
@@ -88,7 +86,7 @@ Public Class FormPrintTests
             Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", folder)
             Dim f = Start()
             Try
-                Using catcher As New PrintCatcher()
+                Using catcher As New Answerer()
                     f.Btn_プレビュー.PerformClick()
                     f.Chk_施術録表.Checked = True
                     f.印刷枚数.Text = "0"
@@ -114,82 +112,5 @@ Public Class FormPrintTests
                 f.Close()
             End Try
         End Using
-    End Sub
-End Class
-
-''' <summary>What a report preview was given: file, parameters ("name" or "name/subreport") and tables.</summary>
-Friend Class ReportShot
-    Public ReadOnly FileName As String
-    Public ReadOnly Params As New Dictionary(Of String, Object)
-    Public ReadOnly Tables As New Dictionary(Of String, DataTable)
-    Public Sub New(r As ReportDocument)
-        FileName = Path.GetFileName(r.FileName.Replace("\", "/"))
-        For Each p In r.Parameters
-            Params(p.Name & If(p.Subreport = "", "", "/" & p.Subreport)) = p.Value
-        Next
-        For Each t In r.Tables()
-            Tables(t.TableName) = t.Copy()
-        Next
-    End Sub
-End Class
-
-''' <summary>
-''' While alive, answers each message box with the next answer (then OK, or Yes for a question)
-''' and records "caption|text"; takes what each report preview was given, prints it from the
-''' preview's 印刷 button when PrintFromPreview is set, and closes it.
-''' </summary>
-Friend Class PrintCatcher
-    Implements IDisposable
-    Public ReadOnly Messages As New List(Of String)
-    Public ReadOnly Reports As New List(Of ReportShot)
-    Public PrintFromPreview As Boolean
-    Private ReadOnly answers As Queue(Of DialogResult)
-    Private ReadOnly seen As New HashSet(Of Form)
-    Private WithEvents timer As New Timer() With {.Interval = 50}
-
-    Public Sub New(ParamArray replies() As DialogResult)
-        answers = New Queue(Of DialogResult)(replies)
-        timer.Start()
-    End Sub
-
-    Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-        Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If Not f.Visible OrElse f.DialogResult <> DialogResult.None OrElse seen.Contains(f) Then Continue For
-            If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(f.Text & "|" & CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
-                Dim buttons = CType(f.GetType().GetField("msgbox_buttons", flags).GetValue(f), MessageBoxButtons)
-                f.DialogResult = If(answers.Count > 0, answers.Dequeue(), If(buttons = MessageBoxButtons.OK, DialogResult.OK, DialogResult.Yes))
-            ElseIf f.GetType().Name = "Preview_Frm" Then
-                seen.Add(f)
-                Dim viewer As Object = f.GetType().GetProperty("CrystalReportViewer", flags).GetValue(f)
-                Reports.Add(New ReportShot(CType(viewer.ReportSource, ReportDocument)))
-                If PrintFromPreview Then
-                    ' clicked from the preview's own loop, so that this timer answers the question it asks
-                    Dim print = CType(f.GetType().GetProperty("Btn_印刷", flags).GetValue(f), Button)
-                    f.BeginInvoke(Sub()
-                                      Try
-                                          print.PerformClick()
-                                      Catch ex As Exception       ' e.g. no printer: recorded, not left to the loop
-                                          Messages.Add(ex.GetType().Name)
-                                      End Try
-                                      f.DialogResult = DialogResult.Cancel
-                                  End Sub)
-                Else
-                    f.DialogResult = DialogResult.Cancel
-                End If
-            End If
-        Next
-    End Sub
-
-    Public Shared Sub Pump()
-        For i As Integer = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        timer.Dispose()
     End Sub
 End Class

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 Imports 鍼フォニー
 
@@ -10,40 +9,6 @@ Imports 鍼フォニー
 ''' </summary>
 Public Class MainMenuTests
 
-    ''' <summary>
-    ''' Answers the modal windows the code opens: message boxes get the answer (their text is kept),
-    ''' any other modal form is handed once to OnForm, which must close it.
-    ''' </summary>
-    Private Class 応答
-        Implements IDisposable
-        Public ReadOnly 文 As New List(Of String)
-        Public Answer As DialogResult = DialogResult.OK
-        Public OnForm As Action(Of Form)
-        Private ReadOnly handled As New HashSet(Of Form)
-        Private WithEvents timer As New Timer() With {.Interval = 100}
-        Public Sub New(Optional onForm As Action(Of Form) = Nothing)
-            Me.OnForm = onForm
-            timer.Start()
-        End Sub
-        Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            Dim forms = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).ToList()
-            For Each f In forms.Where(Function(x) x.GetType().Name = "MessageBoxForm")
-                文.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = Answer
-                Return
-            Next
-            For Each f In forms.Where(Function(x) Not handled.Contains(x))
-                handled.Add(f)
-                ' posted, so that the message boxes it opens are answered by later ticks
-                f.BeginInvoke(If(OnForm, Sub(x) x.Close()), f)
-                Return
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
     ''' <summary>The menu the modules write to, started from behind the key check.</summary>
     Private Shared Function 起動(install As TestInstall) As メインメニュー
         鍼フォニー.My.MyProject.Forms.メインメニュー = Nothing
@@ -51,11 +16,6 @@ Public Class MainMenuTests
         menu.起動処理()
         Return menu
     End Function
-
-    ''' <summary>The menu is never shown (its Load checks the key), so its buttons are clicked as Click does.</summary>
-    Private Shared Sub クリック(b As Button)
-        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
-    End Sub
 
     Private Shared Function Ini(install As TestInstall, name As String) As String
         Return File.ReadAllText(Path.Combine(install.Root, "Exe", name)).Replace(vbCr, "")
@@ -78,12 +38,12 @@ Public Class MainMenuTests
 
     <Fact>
     Public Sub Start_StopsAtTheUsbKeyCheck()
-        Using install As New TestInstall(), answers As New 応答()
+        Using install As New TestInstall(), answers As New Answerer()
             鍼フォニー.My.MyProject.Forms.メインメニュー = Nothing
             Dim menu = 鍼フォニー.My.MyProject.Forms.メインメニュー
             menu.Show()
             Application.DoEvents()
-            Assert.Contains("【認証失敗】USBキーが認証できません", answers.文.Single())
+            Assert.Contains("【認証失敗】USBキーが認証できません", answers.Texts.Single())
             Assert.True(menu.IsDisposed)
             Assert.Equal("鍼フォニー　起動中・・・", menu.lbl_見出.Text)
         End Using
@@ -108,16 +68,16 @@ Public Class MainMenuTests
 
     <Fact>
     Public Sub Start_WithoutTheMonthFolderOrItsRow_SaysSo()
-        Using install As New TestInstall(), answers As New 応答()
+        Using install As New TestInstall(), answers As New Answerer()
             install.WriteIni("環境設定.INI", "DATASOURCE", "NAME", "202409")
             Dim menu = 起動(install)
-            Assert.StartsWith("データベース読み込みに失敗しました。(202409)", answers.文.Single())
+            Assert.StartsWith("データベース読み込みに失敗しました。(202409)", answers.Texts.Single())
             Assert.Equal("鍼フォニー [ ** 月度不正 ** ]", menu.lbl_見出.Text)
 
             install.WriteIni("環境設定.INI", "DATASOURCE", "NAME", "202410")
             install.Sql("DELETE FROM [M_管理]")
             menu = 起動(install)
-            Assert.Equal("【管理マスタ】に不備があります。システムを起動できません。", answers.文(1))
+            Assert.Equal("【管理マスタ】に不備があります。システムを起動できません。", answers.Texts(1))
         End Using
     End Sub
 
@@ -128,14 +88,14 @@ Public Class MainMenuTests
             install.AddMonth("202409")
             Dim menu = 起動(install)
             Dim shown As New List(Of String)
-            Using answers As New 応答(Sub(f)
+            Using answers As New Answerer() With {.OnForm = Sub(f)
                                         Dim d = DirectCast(f, 月度切替Dialog)
                                         shown.AddRange(DirectCast(d.Cmb_月度.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("月度"))))
                                         Assert.Equal("2024/10/01", d.Cmb_月度.SelectedValue)
                                         d.Cmb_月度.SelectedValue = "2024/09/01"
                                         d.Btn_月度切替.PerformClick()
-                                    End Sub)
-                クリック(menu.Btn_月度切替)
+                                    End Sub}
+                Click(menu.Btn_月度切替)
             End Using
             Assert.Equal({"令和6年10月度", "令和6年9月度", "令和6年8月度"}, shown)
             Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202409", Ini(install, "環境設定.INI"))
@@ -152,13 +112,13 @@ Public Class MainMenuTests
             install.Sql("INSERT INTO [M_機関] (機関ID, 施術者名) VALUES (2, '鍼　花子')")
             Dim menu = 起動(install)
             Dim names As New List(Of String)
-            Using answers As New 応答(Sub(f)
+            Using answers As New Answerer() With {.OnForm = Sub(f)
                                         Dim d = DirectCast(f, 施術者切替Dialog)
                                         names.AddRange(DirectCast(d.Cmb_施術者.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r("施術者名"))))
                                         d.Cmb_施術者.SelectedValue = 2
                                         d.Btn_施術者切替.PerformClick()
-                                    End Sub)
-                クリック(menu.Btn_施術者切替)
+                                    End Sub}
+                Click(menu.Btn_施術者切替)
             End Using
             Assert.Equal({"", "鍼　花子"}, names)
             Assert.Contains("[PERSON]" & vbLf & "NO=2", Ini(install, "環境設定.INI"))
@@ -171,9 +131,9 @@ Public Class MainMenuTests
     Public Sub ExpiryLists_SayWhenEmpty_AndPreviewBothReports()
         Using install As New TestInstall()
             Dim menu = 起動(install)
-            Using answers As New 応答()
-                クリック(menu.Btn_期限切れリスト)
-                Assert.Equal({"「要加療期間期限切れリスト」データはありません。", "「満65歳、満70歳及び満75歳到達者」データはありません。"}, answers.文)
+            Using answers As New Answerer()
+                Click(menu.Btn_期限切れリスト)
+                Assert.Equal({"「要加療期間期限切れリスト」データはありません。", "「満65歳、満70歳及び満75歳到達者」データはありません。"}, answers.Texts)
             End Using
 
             ' consent ends in 11 and 12 (listed) and 2025/1 (not); born 1959/10/15 turns 65 in 11
@@ -183,17 +143,15 @@ Public Class MainMenuTests
                 install.Sql("INSERT INTO [E_患者シート（傷病）] (患者ID, 同意要加療期間_至（年号）, 同意要加療期間_至（年）, 同意要加療期間_至（月）, 同意要加療期間_至（日）) VALUES (?, ?, ?, ?, 20)",
                             p(0), p(1), CInt(p(2)), CInt(p(3)))
             Next
-            Dim reports As New List(Of CrystalDecisions.CrystalReports.Engine.ReportDocument)
-            Using answers As New 応答(Sub(f)
-                                        reports.Add(DirectCast(DirectCast(f, Preview_Frm).CrystalReportViewer.ReportSource, CrystalDecisions.CrystalReports.Engine.ReportDocument))
-                                        f.Close()
-                                    End Sub)
-                クリック(menu.Btn_期限切れリスト)
-                Assert.Empty(answers.文)
+            Dim reports As List(Of ReportShot)
+            Using answers As New Answerer()
+                Click(menu.Btn_期限切れリスト)
+                Assert.Empty(answers.Texts)
+                reports = answers.Reports
             End Using
-            Assert.IsType(Of R要加療期間期限切れリスト)(reports(0))
-            Assert.IsType(Of R満年齢リスト)(reports(1))
-            Dim ds = DirectCast(reports(0).DataSource, DataSet_期限切れリスト)
+            Assert.IsType(Of R要加療期間期限切れリスト)(reports(0).Document)
+            Assert.IsType(Of R満年齢リスト)(reports(1).Document)
+            Dim ds = DirectCast(reports(0).Document.DataSource, DataSet_期限切れリスト)
             Assert.Equal({"0001", "0002"}, ds.tbl期限切れリスト.Select(Function(r) r.患者ID))
             Assert.Equal("令和6年11月", ds.tbl期限切れリスト(0).R年月)
             Dim age = ds.tbl満年齢リスト.Single()
@@ -217,7 +175,7 @@ Public Class MainMenuTests
             Next
             Dim before = 子プロセス()
             Dim menu = 起動(install)
-            クリック(menu.Btn_日計表)
+            Click(menu.Btn_日計表)
             Dim sheet As New 基本業務
             sheet.Show()
             sheet.Btn_傷病名.PerformClick()
@@ -226,12 +184,12 @@ Public Class MainMenuTests
                 Assert.Equal(2, started.Count)
                 Threading.Thread.Sleep(2000)
                 Assert.True(started.All(Function(p) Not p.HasExited))
-                Using answers As New 応答()
+                Using answers As New Answerer()
                     sheet.Btn_同意医師.PerformClick()   ' M_医師.exe is not part of the suite
-                    Assert.StartsWith("「M_医師」を起動できません。", answers.文.Single())
+                    Assert.StartsWith("「M_医師」を起動できません。", answers.Texts.Single())
                     ' back to the menu, whose start stops at the key check and closes it
                     sheet.Btn_戻る.PerformClick()
-                    Assert.Contains("【認証失敗】USBキーが認証できません", answers.文(1))
+                    Assert.Contains("【認証失敗】USBキーが認証できません", answers.Texts(1))
                 End Using
                 Assert.True(started.All(Function(p) p.WaitForExit(10000)))
             Finally
@@ -245,14 +203,13 @@ Public Class MainMenuTests
         Using install As New TestInstall()
             起動(install)
             Dim dlg As New バックアップDialog
-            Using answers As New 応答()
-                answers.Answer = DialogResult.Yes
+            Using answers As New Answerer()
                 dlg.Show()
                 ' the drives DriveInfo lists here ("/") hold the installation itself
                 Assert.Empty(dlg.Cmb_ドライブ.Items)
                 Assert.Equal("D", dlg.BKドライブ名)
                 dlg.Btn_BUp.PerformClick()
-                Assert.Equal({"バックアップを開始しますが、よろしいですか？", "バックアップ先を確認して下さい"}, answers.文)
+                Assert.Equal({"バックアップを開始しますが、よろしいですか？", "バックアップ先を確認して下さい"}, answers.Texts)
                 dlg.Close()
             End Using
             Assert.Contains("[BACKUP]" & vbLf & "DRIVE=D", Ini(install, "環境設定.INI"))
@@ -268,17 +225,16 @@ Public Class MainMenuTests
             起動(install)
             Dim sheet As New 基本業務
             sheet.Show()
-            Using answers As New 応答(Sub(f)
+            Using answers As New Answerer() With {.OnForm = Sub(f)
                                         Dim d = DirectCast(f, データ削除Dialog)
                                         d.Cmb_削除年.SelectedIndex = 0
                                         d.Btn_データ削除.PerformClick()
-                                    End Sub)
-                answers.Answer = DialogResult.Yes
+                                    End Sub}
                 sheet.Btn_データ削除.PerformClick()
-                Assert.Contains("【 2019年10月 】以前のデータが削除されます。", answers.文(0))
-                Assert.Contains("【 3件 】", answers.文(1))
+                Assert.Contains("【 2019年10月 】以前のデータが削除されます。", answers.Texts(0))
+                Assert.Contains("【 3件 】", answers.Texts(1))
             End Using
-            Using answers As New 応答()
+            Using answers As New Answerer()
                 sheet.Close()   ' shows the menu again: its start stops at the key check
             End Using
             Assert.Equal({"201911", "202410"}, Directory.GetDirectories(Path.Combine(install.Root, "Data")).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))

@@ -34,15 +34,15 @@ Public Class MastersTests
 
     ''' <summary>Turns the mouse wheel down by two notches: 2 × MouseWheelScrollLines rows.</summary>
     Private Shared Function WheelDown(f As Form) As Integer
-        GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {New MouseEventArgs(MouseButtons.None, 0, 0, 0, -240)})
+        Raise(f, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, -240))
         Assert.Equal(2 * SystemInformation.MouseWheelScrollLines, Bar(f).Value)
         Return Bar(f).Value
     End Function
 
     ''' <summary>F12, answered Yes (then OK); returns the texts of the message boxes.</summary>
     Private Shared Function F12(f As Form) As List(Of String)
-        Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
-            MessageBoxAnswers.KeyDown(f, Keys.F12)
+        Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
+            KeyDown(f, Keys.F12)
             Return answers.Texts
         End Using
     End Function
@@ -78,7 +78,7 @@ Public Class MastersTests
             Assert.Equal("", Box(f, "txt_CD00").Text)
             Box(f, "txt_CD00").Text = "215000"
             Box(f, "txt_名称00").Text = "挿入"
-            Using answers As New MessageBoxAnswers(DialogResult.Yes)
+            Using answers As New Answerer(DialogResult.Yes)
                 Click(f, "Btn_行削除", "txt_所在地01")
             End Using
             Assert.Equal((210000 + top + 2).ToString(), Box(f, "txt_CD01").Text)
@@ -90,7 +90,7 @@ Public Class MastersTests
 
             f = Open(New M_保険者番号.M保険者番号())
             For i = 1 To 6
-                MessageBoxAnswers.KeyDown(Box(f, "txt_CD19"), Keys.Down)
+                KeyDown(Box(f, "txt_CD19"), Keys.Down)
             Next
             Assert.Equal({"215000", "220001"}, {Box(f, "txt_CD18").Text, Box(f, "txt_CD19").Text})
             f.Close()
@@ -116,7 +116,7 @@ Public Class MastersTests
             Box(f, "txt_CD04").Text = "39215000"
             Box(f, "txt_名称04").Text = "挿入"
             Box(f, "txt_市町村名04").Text = "挿入市"
-            Using answers As New MessageBoxAnswers(DialogResult.Yes)
+            Using answers As New Answerer(DialogResult.Yes)
                 Click(f, "Btn_行削除", "txt_CD00")              ' row 21
             End Using
             Assert.Equal({"39210022", "39215000"}, {Box(f, "txt_CD00").Text, Box(f, "txt_CD03").Text})
@@ -154,7 +154,7 @@ Public Class MastersTests
                                    dlg.Sch_保険者名.Text = name
                                    dlg.Sch_所在地.Text = place
                                    dlg.ActiveControl = dlg.Sch_保険者名
-                                   MessageBoxAnswers.KeyDown(dlg, Keys.Enter)
+                                   KeyDown(dlg, Keys.Enter)
                                    Return String.Join(",", dlg.DataGridView.Rows.Cast(Of DataGridViewRow).Select(Function(g) CStr(g.Cells("保険者番号").Value)))
                                End Function
                     seen.Add(list("", "", ""))
@@ -163,10 +163,10 @@ Public Class MastersTests
                     seen.Add(list("", "", "東京") & "|" & dlg.ToolStripStatusLabel.Text & "|" & dlg.ActiveControl.Name)
                     seen.Add(list("", "", "岐阜"))
                     dlg.DataGridView.CurrentCell = dlg.DataGridView.Rows(1).Cells(0)
-                    MessageBoxAnswers.KeyDown(dlg.DataGridView, Keys.Enter)
+                    KeyDown(dlg.DataGridView, Keys.Enter)
                 End Sub
             pick.Start()
-            MessageBoxAnswers.KeyDown(f.txt_CD00, Keys.F1)
+            KeyDown(f.txt_CD00, Keys.F1)
             pick.Dispose()
             Assert.Equal({"21000,210001,210002,6210003", "21000,210001,210002", "210002", "|データ件数 0件|Sch_保険者番号", "210001,6210003"}, seen)
             Assert.Equal("6210003", f.txt_CD00.Text)
@@ -187,7 +187,7 @@ Public Class MastersTests
             Box(f, "txt_名称" & (45 - top).ToString("00")).Text = "新傷病"
             Click(f, "Btn_行挿入", "txt_名称00")
             Box(f, "txt_名称00").Text = "挿入"
-            Using answers As New MessageBoxAnswers(DialogResult.Yes)
+            Using answers As New Answerer(DialogResult.Yes)
                 Click(f, "Btn_行削除", "txt_名称02")
             End Using
             Assert.Equal("保存が完了しました。", F12(f).Last())
@@ -216,7 +216,7 @@ Public Class MastersTests
             Box(f, "txt_名称" & (45 - top).ToString("00")).Text = "新記号"
             Click(f, "Btn_行挿入", "txt_名称00")
             Box(f, "txt_名称00").Text = "挿入"
-            Using answers As New MessageBoxAnswers(DialogResult.Yes)
+            Using answers As New Answerer(DialogResult.Yes)
                 Click(f, "Btn_行削除", "txt_名称02")
             End Using
             Assert.Equal("保存が完了しました。", F12(f).Last())
@@ -256,7 +256,7 @@ Public Class MastersTests
             Click(f, "Btn_行挿入", "txt_名称00")
             Box(f, "txt_CD00").Text = "8150"
             Box(f, "txt_名称00").Text = "挿入町"
-            Using answers As New MessageBoxAnswers(DialogResult.Yes)
+            Using answers As New Answerer(DialogResult.Yes)
                 Click(f, "Btn_行削除", "txt_CD01")
             End Using
             Assert.Equal((8100 + top + 2).ToString(), Box(f, "txt_CD01").Text)

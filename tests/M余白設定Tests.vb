@@ -39,7 +39,7 @@ Public Class M余白設定Tests
             f.txt_左余白4.Text = "0.25"
             f.RBtn_領収書A4.Checked = True
             f.RBtn_レセ旧様式.Checked = True
-            Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+            Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                 f.Btn_F12.PerformClick()
                 Assert.Equal({"保存", "余白設定"}, answers.Captions)
             End Using
@@ -71,7 +71,7 @@ Public Class M余白設定Tests
             Try
                 For Each bad In {"abc", "1.6"}
                     f.txt_左余白4.Text = bad
-                    Using answers As New MessageBoxAnswers(DialogResult.OK)
+                    Using answers As New Answerer(DialogResult.OK)
                         f.Btn_F12.PerformClick()
                         Assert.Equal({"入力エラー"}, answers.Captions)
                     End Using
@@ -82,41 +82,5 @@ Public Class M余白設定Tests
                 f.Close()
             End Try
         End Using
-    End Sub
-End Class
-
-''' <summary>
-''' Answers each message box that opens (MessageBox.Show is modal) with the next of the given
-''' answers (then OK), from a timer; records each box's caption and text.
-''' </summary>
-Friend Class MessageBoxAnswers
-    Implements IDisposable
-    Public ReadOnly Captions As New List(Of String)
-    Public ReadOnly Texts As New List(Of String)
-    Private ReadOnly answers As Queue(Of DialogResult)
-    Private WithEvents timer As New System.Windows.Forms.Timer() With {.Interval = 100}
-
-    Public Sub New(ParamArray replies() As DialogResult)
-        answers = New Queue(Of DialogResult)(replies)
-        timer.Start()
-    End Sub
-
-    Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then
-                Captions.Add(f.Text)
-                Texts.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
-                f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
-            End If
-        Next
-    End Sub
-
-    ''' <summary>Raises a key press on a control as the keyboard would (its KeyDown handlers run).</summary>
-    Public Shared Sub KeyDown(target As Control, key As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, {New KeyEventArgs(key)})
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        timer.Dispose()
     End Sub
 End Class

@@ -29,22 +29,22 @@ Public Class M印刷設定Tests
                 Assert.Equal({"210001", "保険者1", "代理人（会長）"}, {f.txt_CD00.Text, f.lbl_名称00.Text, f.Cmb_委任00.Text})
                 Assert.True(f.chk_総括票00.Checked)
                 Assert.Equal("210020", f.txt_CD19.Text)
-                MessageBoxAnswers.KeyDown(f.txt_CD19, Keys.Down)
-                MessageBoxAnswers.KeyDown(f.txt_CD19, Keys.Down)
+                KeyDown(f.txt_CD19, Keys.Down)
+                KeyDown(f.txt_CD19, Keys.Down)
                 Assert.Equal(2, f.VScrollBar.Value)
                 Assert.Equal("210022", f.txt_CD19.Text)
-                MessageBoxAnswers.KeyDown(f.chk_総括票00, Keys.Up)
+                KeyDown(f.chk_総括票00, Keys.Up)
                 Assert.Equal(1, f.VScrollBar.Value)
                 Assert.Equal("210002", f.txt_CD00.Text)
 
                 Dim press = Function(c As Char)
                                 Dim e As New KeyPressEventArgs(c)
-                                GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txt_CD05, {e})
+                                Raise(f.txt_CD05, "OnKeyPress", e)
                                 Return e.Handled
                             End Function
                 Assert.Equal({False, True, False}, {press("7"c), press("a"c), press(ChrW(8))})
 
-                MessageBoxAnswers.KeyDown(f.Cmb_委任00, Keys.Delete)
+                KeyDown(f.Cmb_委任00, Keys.Delete)
                 Assert.Equal(-1, f.Cmb_委任00.SelectedIndex)
             Finally
                 f.Close()
@@ -58,11 +58,11 @@ Public Class M印刷設定Tests
             install.Sql("INSERT INTO [M_保険者番号] (保険者番号,保険者名) VALUES ('210099','保険者99')")
             Dim f = OpenForm()
             For i = 1 To 3
-                MessageBoxAnswers.KeyDown(f.txt_CD19, Keys.Down)
+                KeyDown(f.txt_CD19, Keys.Down)
             Next
             Assert.Equal("", f.txt_CD19.Text)          ' the row after the last
             f.txt_CD19.Text = "99999999"
-            Using answers As New MessageBoxAnswers(DialogResult.OK)
+            Using answers As New Answerer(DialogResult.OK)
                 f.Btn_F12.PerformClick()
                 Assert.Equal({"該当する[保険者番号]は登録されていません。"}, answers.Texts)
             End Using
@@ -75,16 +75,16 @@ Public Class M印刷設定Tests
                                       pick.Stop()
                                       Dim row = dlg.DataGridView.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("保険者番号").Value) = "210099")
                                       dlg.DataGridView.CurrentCell = row.Cells(0)
-                                      MessageBoxAnswers.KeyDown(dlg.DataGridView, Keys.Enter)
+                                      KeyDown(dlg.DataGridView, Keys.Enter)
                                   End Sub
             pick.Start()
-            MessageBoxAnswers.KeyDown(f.txt_CD19, Keys.F1)
+            KeyDown(f.txt_CD19, Keys.F1)
             pick.Dispose()
             Assert.Equal("210099", f.txt_CD19.Text)
             f.Cmb_委任19.SelectedIndex = 2
 
             f.ActiveControl = f.txt_CD00                ' 210004
-            Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+            Using answers As New Answerer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
                 f.Btn_行削除.PerformClick()
                 Assert.Equal("210005", f.txt_CD00.Text)
                 Assert.Equal("210099", f.txt_CD18.Text)
@@ -108,7 +108,7 @@ Public Class M印刷設定Tests
                 New With {.Code = "210002", .Agent = 0, .Text = "[印刷設定]が重複しています。確認してください。" & vbCrLf & "（2行目 － 3行目）"}}
                 f.txt_CD02.Text = c.Code
                 f.Cmb_委任02.SelectedIndex = c.Agent
-                Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+                Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                     f.Btn_F12.PerformClick()
                     Assert.Equal(c.Text, answers.Texts.Last())
                 End Using
@@ -118,7 +118,7 @@ Public Class M印刷設定Tests
 
             f.txt_CD02.Text = "39210010"
             f.Cmb_委任02.SelectedIndex = 2
-            Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+            Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                 f.Btn_F12.PerformClick()
                 Assert.Equal({"保存", "印刷設定"}, answers.Captions)
             End Using

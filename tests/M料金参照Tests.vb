@@ -43,7 +43,7 @@ Public Class M料金参照Tests
             f.txt_労往療1.Text = "2,800"
             f.txt_交付料.Text = "500"
             f.comb_端数日.SelectedIndex = 0
-            Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+            Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                 f.Btn_F12.PerformClick()
                 Assert.Equal({"保存", "料金参照"}, answers.Captions)
             End Using
@@ -77,7 +77,7 @@ Public Class M料金参照Tests
             Try
                 install.Sql("DROP TABLE [M_往療料金]")
                 f.txt_H施術1.Text = "1700"
-                Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+                Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                     f.Btn_F12.PerformClick()
                     Assert.Equal({"保存", "保存エラー"}, answers.Captions)
                 End Using

@@ -15,10 +15,10 @@ Public Class M機関登録Tests
     ''' <summary>Chooses 処理区分 (0 新規, 1 修正, 2 削除) with Enter, then, but for 新規, the ID with Enter.</summary>
     Private Shared Sub Choose(f As M機関登録, mode As Integer, Optional id As String = Nothing)
         f.処理区分.SelectedIndex = mode
-        MessageBoxAnswers.KeyDown(f.処理区分, Keys.Enter)
+        KeyDown(f.処理区分, Keys.Enter)
         If id IsNot Nothing Then
             f.機関ID.Text = id
-            MessageBoxAnswers.KeyDown(f.機関ID, Keys.Enter)
+            KeyDown(f.機関ID, Keys.Enter)
         End If
     End Sub
 
@@ -35,7 +35,7 @@ Public Class M機関登録Tests
 
                 f.施術者名.Text = "見本太郎"
                 f.郵便番号.Text = "500-8570"
-                GetType(Control).GetMethod("OnValidated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.郵便番号, {EventArgs.Empty})
+                Raise(f.郵便番号, "OnValidated", EventArgs.Empty)
                 Assert.Equal("岐阜県岐阜市薮田南", f.所在地.Text)
                 f.県外番号1.SelectedIndex = 12
                 f.県外機関コード1.Text = "1234567"
@@ -50,7 +50,7 @@ Public Class M機関登録Tests
                                                   usable.Add(sheet.Enabled AndAlso sheet.施術者名1.Enabled)
                                                   sheet.施術者名1.Text = "見本一郎"
                                                   sheet.略称1.Text = "一郎"
-                                                  MessageBoxAnswers.KeyDown(sheet, Keys.Escape)
+                                                  KeyDown(sheet, Keys.Escape)
                                               End If
                                           End Sub
                     fill.Start()
@@ -60,7 +60,7 @@ Public Class M機関登録Tests
                 Assert.Equal({True, True}, usable)
                 Assert.Equal("従事する施術者 （１人）", f.Btn_従事施術者.Text)
 
-                Using answers As New MessageBoxAnswers(DialogResult.Yes)
+                Using answers As New Answerer(DialogResult.Yes)
                     f.Btn_F12.PerformClick()
                     Assert.Equal({"保存"}, answers.Captions)
                 End Using
@@ -93,13 +93,13 @@ Public Class M機関登録Tests
             Try
                 Choose(f, 1, "1")
                 f.施術者名.Text = ""
-                Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+                Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                     f.Btn_F12.PerformClick()
                     Assert.Equal("[施術者名]を確認してください。", answers.Texts(1))
                 End Using
                 f.施術者名.Text = "見本太郎"
                 f.県外番号1.SelectedIndex = 20    ' 21:岐阜県, M_管理.県番号
-                Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+                Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                     f.Btn_F12.PerformClick()
                     Assert.Contains("自県は指定できません", answers.Texts(1))
                 End Using
@@ -119,7 +119,7 @@ Public Class M機関登録Tests
             Try
                 Choose(f, 2, "2")
                 Assert.Equal("削除 太郎", f.施術者名.Text)
-                Using answers As New MessageBoxAnswers(DialogResult.Yes)
+                Using answers As New Answerer(DialogResult.Yes)
                     f.Btn_F11.PerformClick()
                     Assert.Equal({"削除"}, answers.Captions)
                 End Using
@@ -137,7 +137,7 @@ Public Class M機関登録Tests
         Using install As New TestInstall()
             Dim f = OpenForm()
             Try
-                Using answers As New MessageBoxAnswers()
+                Using answers As New Answerer()
                     Choose(f, 0)
                     Assert.Equal({"USBキー認証エラー"}, answers.Captions)
                 End Using
@@ -160,7 +160,7 @@ Public Class M機関登録Tests
                 Assert.Equal("1", f.機関ID.Text)
                 Assert.True(f.Panel.Enabled)
                 f.施術者名.Text = "新規 太郎"
-                Using answers As New MessageBoxAnswers(DialogResult.Yes)
+                Using answers As New Answerer(DialogResult.Yes)
                     f.Btn_F12.PerformClick()
                 End Using
                 Assert.True(f.処理区分.Enabled)

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports CrystalDecisions.CrystalReports.Engine
 Imports Xunit
 Imports E_患者シート
 
@@ -10,88 +9,6 @@ Imports E_患者シート
 ''' set the state that Enter sets after the check (AfterKeyCheck) and go on from there.
 ''' </summary>
 Public Class PatientSheetTests
-
-    ''' <summary>
-    ''' While alive, answers each message box with the next answer (Yes, or OK, when none is left)
-    ''' and records "caption|text"; closes each report preview, keeping what it was given; in a
-    ''' search dialog, double-clicks the row whose first cell is the next pick.
-    ''' </summary>
-    Private Class Answerer
-        Implements IDisposable
-        Public ReadOnly Messages As New List(Of String)
-        Public ReadOnly Reports As New List(Of Shot)
-        Public ReadOnly Picks As New Queue(Of String)
-        Private ReadOnly answers As Queue(Of DialogResult)
-        Private misses As Integer
-        Private WithEvents timer As New Timer() With {.Interval = 50}
-        Public Sub New(ParamArray replies() As DialogResult)
-            answers = New Queue(Of DialogResult)(replies)
-            timer.Start()
-        End Sub
-        Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If Not f.Visible Then Continue For
-                Dim name As String = f.GetType().Name
-                If name = "MessageBoxForm" Then
-                    Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic
-                    Messages.Add(f.Text & "|" & CStr(f.GetType().GetField("msgbox_text", flags).GetValue(f)))
-                    Dim buttons = CType(f.GetType().GetField("msgbox_buttons", flags).GetValue(f), MessageBoxButtons)
-                    Dim fallback = If(buttons = MessageBoxButtons.OK, DialogResult.OK, DialogResult.Yes)
-                    f.DialogResult = If(answers.Count > 0, answers.Dequeue(), fallback)
-                ElseIf name = "Preview_Frm" Then
-                    Dim viewer As Object = Member(f, "CrystalReportViewer")
-                    Reports.Add(New Shot(CType(viewer.ReportSource, ReportDocument)))
-                    f.DialogResult = DialogResult.Cancel
-                ElseIf name.EndsWith("Dialog") Then
-                    Dim grid = CType(Member(f, "DataGridView"), DataGridView)
-                    Dim row = grid.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) Picks.Count > 0 AndAlso r.Cells.Cast(Of DataGridViewCell).Any(Function(c) Convert.ToString(c.Value) = Picks.Peek()))
-                    If row Is Nothing Then
-                        ' The dialog shows itself before its list is filled; a list filled only on a search
-                        ' gets the pick typed into the search box of its first column.
-                        misses += 1
-                        If misses = 5 AndAlso Picks.Count > 0 AndAlso f.GetType().GetMethod("リスト表示", BindingFlags.Instance Or BindingFlags.NonPublic) IsNot Nothing Then
-                            CType(Member(f, "Sch_" & grid.Columns(0).Name), TextBox).Text = Picks.Peek()
-                            f.GetType().GetMethod("リスト表示", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, Nothing)
-                        ElseIf misses > 20 Then
-                            f.DialogResult = DialogResult.Cancel
-                            misses = 0
-                        End If
-                    Else
-                        misses = 0
-                        Picks.Dequeue()
-                        grid.CurrentCell = row.Cells(0)
-                        f.GetType().GetMethod("DataGridView_CellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {grid, New DataGridViewCellEventArgs(0, row.Index)})
-                    End If
-                End If
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
-    ''' <summary>A form's control by name, whatever its access (the designers declare them Friend or Public).</summary>
-    Private Shared Function Member(o As Object, name As String) As Object
-        Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim prop = o.GetType().GetProperty(name, flags)
-        Return If(prop IsNot Nothing, prop.GetValue(o), o.GetType().GetField(name, flags).GetValue(o))
-    End Function
-
-    ''' <summary>What a report preview was given: file, parameters ("name" or "name/subreport") and tables.</summary>
-    Private Class Shot
-        Public ReadOnly FileName As String
-        Public ReadOnly Params As New Dictionary(Of String, Object)
-        Public ReadOnly Tables As New Dictionary(Of String, DataTable)
-        Public Sub New(r As ReportDocument)
-            FileName = Path.GetFileName(r.FileName.Replace("\", "/"))
-            For Each p In r.Parameters
-                Params(p.Name & If(p.Subreport = "", "", "/" & p.Subreport)) = p.Value
-            Next
-            For Each t In r.Tables()
-                Tables(t.TableName) = t.Copy()
-            Next
-        End Sub
-    End Class
 
     ''' <summary>Starts E_患者シート's main window as the program does (its sheets made anew, as a new process has them).</summary>
     Private Shared Function Start() As 患者シート
@@ -106,13 +23,6 @@ Public Class PatientSheetTests
         Pump()
         Return f
     End Function
-
-    Private Shared Sub Pump()
-        For i As Integer = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
-    End Sub
 
     Private Shared Sub Finish(f As 患者シート)
         Using New Answerer()
@@ -440,7 +350,7 @@ Public Class PatientSheetTests
     End Function
 
     ''' <summary>Clicks the buttons in turn and returns what the previews were given.</summary>
-    Private Shared Function Previews(ParamArray buttons() As Button) As List(Of Shot)
+    Private Shared Function Previews(ParamArray buttons() As Button) As List(Of ReportShot)
         Using answers As New Answerer()
             For Each b In buttons
                 b.PerformClick()

@@ -42,7 +42,7 @@ Public Class SerialPrintTests
         Module_ALL.Cmd = Nothing
         Dim f As New 連続印刷()
         f.Show()
-        PrintCatcher.Pump()
+        Pump()
         Return f
     End Function
 
@@ -55,29 +55,6 @@ Public Class SerialPrintTests
     Private Shared Function Ids(shot As ReportShot, table As String, Optional filter As String = "") As String
         Return String.Join(" ", shot.Tables(table).Select(filter).Select(Function(r) r("患者ID").ToString))
     End Function
-
-    ''' <summary>While alive, picks the patient in M患者Dialog each time it is shown.</summary>
-    Private Class Picker
-        Implements IDisposable
-        Private ReadOnly id As String
-        Private WithEvents timer As New Timer() With {.Interval = 50}
-        Public Sub New(patient As String)
-            id = patient
-            timer.Start()
-        End Sub
-        Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            For Each d As M患者Dialog In Application.OpenForms.OfType(Of M患者Dialog).Where(Function(x) x.Visible).ToList()
-                ' the list is filled by the dialog's Load
-                Dim row = d.DataGridView.Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells("患者ID").Value) = id)
-                If row Is Nothing Then Continue For
-                d.DataGridView.CurrentCell = row.Cells(0)
-                d.GetType().GetMethod("DataGridView_CellDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(d, {d.DataGridView, New DataGridViewCellEventArgs(0, row.Index)})
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
 
     <Fact>
     Public Sub Start_CountsPerItem_FirstPatient_PrintStyleAndOldFormCaptions()
@@ -115,7 +92,8 @@ Public Class SerialPrintTests
                 enter()
                 Assert.Equal({"0003", "上田次郎", "3", "True"}, {f.txt_患者ID.Text, f.lbl_患者名.Text, f.HScrollBar.Value.ToString, f.Btn_状態記入書.Enabled.ToString})
 
-                Using New Picker("0004")
+                Using answers As New Answerer()
+                    answers.Picks.Enqueue("0004")
                     f.Btn_検索.PerformClick()
                 End Using
                 Assert.Equal({"0004", "江本三郎", "4"}, {f.txt_患者ID.Text, f.lbl_患者名.Text, f.HScrollBar.Value.ToString})
@@ -131,7 +109,7 @@ Public Class SerialPrintTests
         Using install = MakeInstall()
             Dim f = Start()
             Try
-                Using c As New PrintCatcher()
+                Using c As New Answerer()
                     For Each b In {f.Btn_施術録表面, f.Btn_施術録裏面, f.Btn_レセプト, f.Btn_施術報告書, f.Btn_領収書施術, f.Btn_データ入力, f.Btn_様式用紙}
                         b.PerformClick()
                     Next
@@ -162,7 +140,7 @@ Public Class SerialPrintTests
         Using install = MakeInstall()
             Dim f = Start()
             Try
-                Using c As New PrintCatcher()
+                Using c As New Answerer()
                     f.Btn_発行一覧表.PerformClick()
                     f.Btn_他データ入力用シート.PerformClick()
                     f.Btn_様式用紙連続.PerformClick()
@@ -215,7 +193,7 @@ Public Class SerialPrintTests
         Using install = MakeInstall()
             Dim f = Start()
             Try
-                Using c As New PrintCatcher()
+                Using c As New Answerer()
                     f.Btn_プレビュー.PerformClick()
                     Assert.Equal({"入力エラー|[印刷物]を確認してください。"}, c.Messages)
 
@@ -247,12 +225,12 @@ Public Class SerialPrintTests
                 f.Chk_施術録表.Checked = True
                 f.Chk_国保.Checked = True
                 f.Chk_協会.Checked = True
-                Using c As New PrintCatcher(DialogResult.Yes, DialogResult.Cancel)
+                Using c As New Answerer(DialogResult.Yes, DialogResult.Cancel)
                     f.Btn_印刷.PerformClick()
                     Assert.Equal({"施術録(表面)", "療養費支給申請書（国民健保）"}, c.Messages.Select(Function(m) m.Substring(5, m.IndexOf("の印刷") - 5)))
                     Assert.StartsWith("連続印刷|施術録(表面)の印刷を開始します。" & vbCrLf & "用紙を [", c.Messages(0))
                 End Using
-                Using c As New PrintCatcher(DialogResult.No, DialogResult.Yes, DialogResult.Yes)
+                Using c As New Answerer(DialogResult.No, DialogResult.Yes, DialogResult.Yes)
                     f.Btn_印刷.PerformClick()
                     Assert.Equal(3, c.Messages.Count)
                 End Using
@@ -277,18 +255,21 @@ Public Class SerialPrintTests
             Dim f = Start()
             Try
                 f.Chk_後高.Checked = True
-                Using p As New Picker("0004"), c As New PrintCatcher(DialogResult.Yes)
+                Using c As New Answerer(DialogResult.Yes)
+                    c.Picks.Enqueue("0004")
                     f.Btn_連続発行FLG.PerformClick()
                     Assert.Equal({"連続印刷 設定|江本三郎 様を連続印刷しますか？（現在 連続印刷 OFF）" & vbCrLf & vbCrLf & "※いいえを選択すると、連続印刷から外します。"}, c.Messages)
                 End Using
                 Assert.Equal("4 4 2 1- 1 2 0- 1 1 0- 0-", Counts(f))
                 Assert.True(f.Enabled)
-                Using p As New Picker("0002"), c As New PrintCatcher(DialogResult.No)
+                Using c As New Answerer(DialogResult.No)
+                    c.Picks.Enqueue("0002")
                     f.Btn_連続発行FLG.PerformClick()
                 End Using
                 ' 後期 has none left: unticked
                 Assert.Equal({"3 3 2 1- 1 2 0- 0- 1 0- 0-", "False", "0枚"}, {Counts(f), f.Chk_後高.Checked.ToString, f.lbl_必要枚数.Text})
-                Using p As New Picker("0001"), c As New PrintCatcher(DialogResult.Cancel)
+                Using c As New Answerer(DialogResult.Cancel)
+                    c.Picks.Enqueue("0001")
                     f.Btn_連続発行FLG.PerformClick()
                 End Using
                 Assert.Equal("0001 0003 0004", String.Join(" ", install.Query("SELECT 患者ID FROM [E_患者シート] WHERE 連続発行FLG=1 ORDER BY 患者ID").Rows.Cast(Of DataRow).Select(Function(r) r(0))))
@@ -305,7 +286,7 @@ Public Class SerialPrintTests
             Try
                 Assert.Equal({"連続印刷 【旧様式】", "レセプト【旧様式】", "False"}, {f.lbl_連続印刷見出.Text, f.Btn_レセプト.Text, f.Btn_様式用紙連続.Enabled.ToString})
                 Assert.Equal("3 3 1 1 1 1 0- 1 1 0- 0-", Counts(f))
-                Using c As New PrintCatcher()
+                Using c As New Answerer()
                     f.Chk_往療内訳表.Checked = True
                     f.Btn_プレビュー.PerformClick()
                     f.Btn_往療内訳表.PerformClick()

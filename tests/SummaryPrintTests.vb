@@ -41,7 +41,7 @@ Public Class SummaryPrintTests
     Private Shared Function Start() As 集計表
         Dim f As 集計表 = E_集計印刷.My.MyProject.Forms.集計表
         f.Show()
-        PrintCatcher.Pump()
+        Pump()
         Return f
     End Function
 
@@ -51,8 +51,8 @@ Public Class SummaryPrintTests
             Function(r) String.Join(" ", r("保険者番号"), r("件数"), r("施術金額"), r("請求金額"), r("区分"))).ToArray()
     End Function
 
-    Private Shared Function Run(f As 集計表, button As Button, Optional print As Boolean = False) As PrintCatcher
-        Dim catcher As New PrintCatcher() With {.PrintFromPreview = print}
+    Private Shared Function Run(f As 集計表, button As Button, Optional print As Boolean = False) As Answerer
+        Dim catcher As New Answerer() With {.PrintFromPreview = print}
         button.PerformClick()
         catcher.Dispose()
         Return catcher

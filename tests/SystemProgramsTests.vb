@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
@@ -7,30 +6,6 @@ Imports Xunit
 ''' update is driven from behind that check), 016_Install アップデート and 020_Z システム復元.
 ''' </summary>
 Public Class SystemProgramsTests
-
-    ''' <summary>Answers Yes / OK to each message box that opens and keeps its text.</summary>
-    Private Class 応答
-        Implements IDisposable
-        Public ReadOnly 文 As New List(Of String)
-        Private WithEvents timer As New Timer() With {.Interval = 100}
-        Public Sub New()
-            timer.Start()
-        End Sub
-        Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
-            For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm" AndAlso x.Visible).ToList()
-                文.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                Dim b = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = DialogResult.Yes)
-                f.DialogResult = If(b Is Nothing, DialogResult.OK, DialogResult.Yes)
-            Next
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            timer.Dispose()
-        End Sub
-    End Class
-
-    Private Shared Sub クリック(b As Button)
-        GetType(Button).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(b, {EventArgs.Empty})
-    End Sub
 
     ''' <summary>All rows of a query on another month's database.</summary>
     Private Shared Function 表(file As String, text As String) As DataTable
@@ -65,11 +40,11 @@ Public Class SystemProgramsTests
 
     <Fact>
     Public Sub MonthlyUpdate_Start_StopsAtTheUsbKeyCheck()
-        Using install As New TestInstall(), answers As New 応答()
+        Using install As New TestInstall(), answers As New Answerer()
             Dim f = G_月次更新.My.MyProject.Forms.月次更新
             f.Show()
             Application.DoEvents()
-            Assert.Contains("【認証失敗】USBキーが認証できません", answers.文.Single())
+            Assert.Contains("【認証失敗】USBキーが認証できません", answers.Texts.Single())
             Assert.True(f.IsDisposed)
             Assert.False(Directory.Exists(Path.Combine(install.Root, "Data", "202411")))
         End Using
@@ -85,9 +60,9 @@ Public Class SystemProgramsTests
             install.Sql("INSERT INTO [E_患者シート（施術）] (患者ID, 施術A1) VALUES ('0001', 1)")
 
             Dim f = 月次更新を開く()
-            Using answers As New 応答()
-                クリック(f.Btn_更新開始)
-                Assert.Equal({"月次更新を開始しますが、よろしいですか？", "月次更新は、正常に終了しました。"}, answers.文)
+            Using answers As New Answerer()
+                Click(f.Btn_更新開始)
+                Assert.Equal({"月次更新を開始しますが、よろしいですか？", "月次更新は、正常に終了しました。"}, answers.Texts)
             End Using
             Assert.True(f.IsDisposed)
 
@@ -109,9 +84,9 @@ Public Class SystemProgramsTests
             Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202411", Ini(install, "環境設定.INI"))
 
             f = 月次更新を開く()
-            Using answers As New 応答()
-                クリック(f.Btn_更新開始)
-                Assert.Equal("令和6年11月分は、既に更新済みです。" & vbNewLine & "月次更新は出来ません", answers.文(1))
+            Using answers As New Answerer()
+                Click(f.Btn_更新開始)
+                Assert.Equal("令和6年11月分は、既に更新済みです。" & vbNewLine & "月次更新は出来ません", answers.Texts(1))
             End Using
             f.Close()
         End Using
@@ -122,10 +97,10 @@ Public Class SystemProgramsTests
         Using install As New TestInstall()
             install.Sql("DROP VIEW [Q_Z月次更新（年齢更新）]")
             Dim f = 月次更新を開く()
-            Using answers As New 応答()
-                クリック(f.Btn_更新開始)
-                Assert.StartsWith("エラーが発生しました。月次更新を中断します。", answers.文(1))
-                Assert.StartsWith("月次更新は、失敗しました。（datファイルがありません）", answers.文(2))
+            Using answers As New Answerer()
+                Click(f.Btn_更新開始)
+                Assert.StartsWith("エラーが発生しました。月次更新を中断します。", answers.Texts(1))
+                Assert.StartsWith("月次更新は、失敗しました。（datファイルがありません）", answers.Texts(2))
             End Using
             Assert.False(Directory.Exists(Path.Combine(install.Root, "Data", "202411")))
             Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202410", Ini(install, "環境設定.INI"))
@@ -150,13 +125,13 @@ Public Class SystemProgramsTests
                 File.WriteAllText(Path.Combine(更新元, f.Replace("\", "/")), "新版")
             Next
             Try
-                Using answers As New 応答()
+                Using answers As New Answerer()
                     Dim form As New Install_アップデート.アップデート
                     form.Show()
                     Application.DoEvents()
                     form.Btn_開始.PerformClick()
                     Assert.Equal({"アップデートを開始しますが　よろしいですか？",
-                                  "アップデートが完了しました" & vbCrLf & "シンフォニーを起動し　正常動作を確認して下さい"}, answers.文)
+                                  "アップデートが完了しました" & vbCrLf & "シンフォニーを起動し　正常動作を確認して下さい"}, answers.Texts)
                 End Using
                 For Each f In 更新
                     Assert.Equal("新版", File.ReadAllText(Path.Combine(install.Root, f.Replace("\", "/"))))
@@ -176,12 +151,12 @@ Public Class SystemProgramsTests
 
     <Fact>
     Public Sub Update_OutsideGifu_StopsWithItsMessage()
-        Using install As New TestInstall(), answers As New 応答()
+        Using install As New TestInstall(), answers As New Answerer()
             install.WriteIni("バージョン.INI", "SYSTEM", "PREFECTURE", "AICHI")
             Dim form As New Install_アップデート.アップデート
             form.Show()
             Application.DoEvents()
-            Assert.Equal("このシステムは【岐阜県バージョン】ではありません。" & vbCrLf & "アップデートは終了します。", answers.文.Single())
+            Assert.Equal("このシステムは【岐阜県バージョン】ではありません。" & vbCrLf & "アップデートは終了します。", answers.Texts.Single())
             Assert.True(form.IsDisposed)
         End Using
     End Sub
@@ -204,15 +179,15 @@ Public Class SystemProgramsTests
                 File.WriteAllText(Path.Combine(install.Root, "Exe", "後から.exe"), "")
 
                 Dim form As New Z_システム復元.Z_システム復元
-                Using answers As New 応答()
+                Using answers As New Answerer()
                     form.Show()
                     Application.DoEvents()
                     form.Btn_復元.PerformClick()
-                    Assert.Equal({"バックアップ元を確認して下さい"}, answers.文)
+                    Assert.Equal({"バックアップ元を確認して下さい"}, answers.Texts)
                     form.Cmb_ドライブ.Items.Add("X：リムーバブルディスク")
                     form.Cmb_ドライブ.SelectedIndex = form.Cmb_ドライブ.Items.Count - 1
                     form.Btn_復元.PerformClick()
-                    Assert.Equal("システム復元が完了しました。", answers.文.Last())
+                    Assert.Equal("システム復元が完了しました。", answers.Texts.Last())
                 End Using
                 Assert.True(form.IsDisposed)
 

@@ -58,10 +58,10 @@ Public Class 患者コピーTests
             Dim f = OpenForm()
             Try
                 f.患者ID.Text = "1"
-                MessageBoxAnswers.KeyDown(f.患者ID, Keys.Return)
+                KeyDown(f.患者ID, Keys.Return)
                 Assert.Equal({"0001", "山田太郎", "国民健保", "鍼灸"}, {f.患者ID.Text, f.lbl_患者名.Text, f.lbl_保険種別.Text, f.lbl_施術種別.Text})
                 f.Cmb_月度.SelectedValue = "2024/11/01"
-                Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+                Using answers As New Answerer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
                     f.Btn_患者コピー.PerformClick()
                     Assert.Equal({"患者コピー", "患者ID番号", "患者コピー"}, answers.Captions)
                     Assert.Contains("【患者IDは 0002 です】", answers.Texts.Last())
@@ -88,15 +88,15 @@ Public Class 患者コピーTests
                 Dim f = OpenForm()
                 Try
                     If openMonth = "2024-10-01" Then
-                        Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+                        Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                             f.Btn_患者コピー.PerformClick()
                             Assert.Equal("コピー元の患者を選択して下さい", answers.Texts.Last())
                         End Using
                     End If
                     f.患者ID.Text = "0001"
-                    MessageBoxAnswers.KeyDown(f.患者ID, Keys.Return)
+                    KeyDown(f.患者ID, Keys.Return)
                     Assert.Equal(If(openMonth = "2024-10-01", "※月度を選択※", ""), f.Cmb_月度.Text)
-                    Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+                    Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                         f.Btn_患者コピー.PerformClick()
                         Assert.Equal("コピー先の月度を選択して下さい", answers.Texts.Last())
                     End Using
@@ -117,7 +117,7 @@ Public Class 患者コピーTests
                                           Dim dlg = Application.OpenForms.OfType(Of M患者Dialog)().FirstOrDefault(Function(d) d.Visible)
                                           If dlg Is Nothing OrElse dlg.DataGridView.RowCount = 0 Then Exit Sub
                                           pick.Stop()
-                                          MessageBoxAnswers.KeyDown(dlg.DataGridView, Keys.Enter)
+                                          KeyDown(dlg.DataGridView, Keys.Enter)
                                       End Sub
                 pick.Start()
                 f.Btn_検索.PerformClick()

@@ -61,8 +61,8 @@ Public Class 要加療期間確認Tests
             Assert.Equal("1", f.lbl_頻回02.Text)          ' September: 16 days or more
             Assert.Equal("06年 5月10日", f.lbl_期間S02.Text)
             Assert.Equal("-", f.lbl_頻回00.Text)
-            Using answers As New MessageBoxAnswers(DialogResult.Yes)
-                MessageBoxAnswers.KeyDown(f, Keys.Escape)
+            Using answers As New Answerer(DialogResult.Yes)
+                KeyDown(f, Keys.Escape)
                 Assert.Equal({"終了しますが、よろしいですか？"}, answers.Texts)
             End Using
             Assert.False(f.Visible)
@@ -76,13 +76,13 @@ Public Class 要加療期間確認Tests
             f.ckb_許可03.Checked = True       ' 0002 permitted
             f.ckb_許可01.Checked = False      ' 0003 no longer
             For i = 1 To 4
-                GetType(Control).GetMethod("OnPreviewKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.ckb_許可19, {New PreviewKeyDownEventArgs(Keys.Down)})
+                Raise(f.ckb_許可19, "OnPreviewKeyDown", New PreviewKeyDownEventArgs(Keys.Down))
             Next
             Assert.Equal(4, f.VScrollBar.Value)
             Assert.Equal("0024", f.lbl_患者ID19.Text)
             f.VScrollBar.Value = 0
             Assert.Equal(CheckState.Checked, f.ckb_許可03.CheckState)
-            Using answers As New MessageBoxAnswers(DialogResult.Yes, DialogResult.OK)
+            Using answers As New Answerer(DialogResult.Yes, DialogResult.OK)
                 f.Btn_F12.PerformClick()
                 Assert.Equal({"保存", "要加療期間 確認"}, answers.Captions)
             End Using

@@ -133,7 +133,7 @@ Public Class M患者Dialog
                 ' hides the form.
                 If Me.ActiveControl.Name = "Sch_患者名" Then
                     '非表示
-                    Me.Hide()
+                    Me.DialogResult = DialogResult.Cancel
                 Else
                     Sch_患者名.Focus()
                 End If
@@ -146,14 +146,14 @@ Public Class M患者Dialog
         Get
             Dim Param As CreateParams = MyBase.CreateParams
             ' &H200 is the CS_NOCLOSE class style, which disables the close box. The dialog is
-            ' left by Hide and keeps its filters.
+            ' left by its DialogResult, which hides it without disposing it, and keeps its filters.
             Param.ClassStyle = Param.ClassStyle Or &H200
             Return Param
         End Get
     End Property
     Private Sub Btn_ESC_Click(sender As Object, e As EventArgs) Handles Btn_ESC.Click
         '非表示
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub Btn_F11_Click(sender As Object, e As EventArgs) Handles Btn_F11.Click
@@ -274,7 +274,7 @@ Public Class M患者Dialog
                 '戻し変数
                 検索結果CD = .CurrentRow.Cells("患者ID").Value
 
-                Me.Hide()
+                Me.DialogResult = DialogResult.OK
             End If
         End With
     End Sub
@@ -290,7 +290,7 @@ Public Class M患者Dialog
 
                         '確定
                         検索結果CD = .CurrentRow.Cells("患者ID").Value
-                        Me.Hide()
+                        Me.DialogResult = DialogResult.OK
                     End If
                 End With
             Case Else

@@ -45,7 +45,6 @@ Partial Public Class 患者シート
                 ' 検索結果CD is cleared first, so an empty value after the dialog closes means nothing
                 ' was picked.
                 Call F患者Dialog.ShowDialog()
-                Me.Enabled = True       ' Mono leaves the owner disabled when a modal dialog ends by Hide
                 Application.DoEvents()
 
                 If String.IsNullOrEmpty(検索結果CD.Trim) = False Then

@@ -386,7 +386,6 @@ Partial Public Class 患者シート
 			Case Keys.F1
 				検索結果CD = ""
 				F患者Dialog.ShowDialog()
-				Me.Enabled = True       ' Mono leaves the owner disabled when a modal dialog ends by Hide
 				Application.DoEvents()
 				If Not String.IsNullOrEmpty(検索結果CD.Trim) Then
 					Sender.Text = 検索結果CD

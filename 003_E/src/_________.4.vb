@@ -29,7 +29,6 @@ Partial Public Class 施術カレンダー入力
                 検索結果CD = ""
 
                 F患者Dialog.ShowDialog()
-                Me.Enabled = True       ' Mono leaves the owner disabled when a modal dialog ends by Hide
                 Application.DoEvents()
 
                 If Not (String.IsNullOrEmpty(検索結果CD.Trim)) Then

@@ -116,8 +116,6 @@ Partial Public Class 連続印刷
         Module_ALL.検索結果CD = ""
         F患者Dialog.ShowDialog()
         Application.DoEvents()
-        ' Mono leaves this form disabled when the dialog hides itself (it enables forms again on close only).
-        Me.Enabled = True
         If String.IsNullOrEmpty(Module_ALL.検索結果CD.Trim()) Then Exit Sub
         Dim wCmd As OleDbCommand = Module_ALL.Cnn.CreateCommand()
         wCmd.CommandText = "SELECT 患者名, 連続発行FLG FROM [E_患者シート] WHERE 患者ID=?"
@@ -420,8 +418,6 @@ Partial Public Class 連続印刷
         ' 検索結果CD is cleared first so that closing the dialog without a choice leaves it empty.
         F患者Dialog.ShowDialog()
         Application.DoEvents()
-        ' Mono leaves this form disabled when the dialog hides itself (it enables forms again on close only).
-        Me.Enabled = True
         If String.IsNullOrEmpty(Module_ALL.検索結果CD.Trim()) Then
             txt_患者ID.Focus()
             Exit Sub

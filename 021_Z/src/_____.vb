@@ -201,8 +201,6 @@ Partial Public Class 患者コピー
             Case Keys.F1                                    'F1：患者DIALOG
                 検索結果CD = ""
                 F患者Dialog.ShowDialog() : Application.DoEvents()
-                ' Mono leaves this form disabled when the dialog hides itself (it enables forms again on close only).
-                Me.Enabled = True
                 If String.IsNullOrEmpty(検索結果CD.Trim) = False Then
                     患者ID.Text = 検索結果CD
                 Else

@@ -26,9 +26,8 @@ Public Class 従事施術者Dialog
         Next
     End Sub
 
-    ' Mono's ShowDialog disables every open form, this sheet too once it has been shown, and enables
-    ' them again only when a form is closed, not hidden: the sheet enables itself whenever it is shown
-    ' or hidden, and M機関登録 enables itself after the sheet.
+    ' Under Mono the sheet, shown and hidden once at the start, comes up disabled the first time it is
+    ' shown with ShowDialog: it enables itself whenever it is shown or hidden.
     Private Sub 従事施術者Dialog_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         Me.Enabled = True
     End Sub
@@ -44,8 +43,9 @@ Public Class 従事施術者Dialog
                     Me.SelectNextControl(Me.ActiveControl, True, True, True, True)  'NextFocus
                     e.SuppressKeyPress = True
                 Case Keys.Escape
-                    ' Hide keeps the form and the entered text alive for the caller to read.
-                    Me.Hide()
+                    ' DialogResult hides the form (without disposing it), so the entered text stays
+                    ' for the caller to read.
+                    Me.DialogResult = DialogResult.Cancel
             End Select
 
     End Sub
@@ -78,7 +78,7 @@ Public Class 従事施術者Dialog
     End Sub
 
     Private Sub Btn_ESC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_ESC.Click
-        Me.Hide()
+        Me.DialogResult = DialogResult.Cancel
     End Sub
 
     Private Sub TextBox_Enter(ByVal Sender As Object, ByVal e As System.EventArgs)

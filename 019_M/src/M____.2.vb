@@ -452,8 +452,6 @@ ESC_KUBUN:
         ' The count is rebuilt from the slots after the dialog, because names may have been added
         ' or removed there.
         F施術者シート.ShowDialog()
-        ' Mono leaves this form disabled when the sheet hides itself (see 従事施術者Dialog).
-        Me.Enabled = True
 
         Dim Ctr_数 As Integer = 0
         Dim Ctr_内 As Integer = 0

@@ -190,14 +190,8 @@ Public Class 集計表
         集計()
         総括表集計()
 
-        ToolStripStatusLabel.Text = "総括表／レポート初期化中..."
-        Application.DoEvents()
-        Dim CrRepDocument As New ReportDocument()
+        Dim CrRepDocument As ReportDocument = レポート作成("R集計表（総括表）.rpt", "総括表")
         With CrRepDocument
-            .FileName = Report_Path & "R集計表（総括表）.rpt"
-            .SetDataSource(syuDataSet)
-            .Refresh()
-
             Dim CrMargin As PageMargins = .PrintOptions.PageMargins
             CrMargin.topMargin = Margin(0) * 10 * 56.6929
             CrMargin.leftMargin = Margin(1) * 10 * 56.6929
@@ -205,9 +199,6 @@ Public Class 集計表
             CrMargin.rightMargin = Margin(3) * 10 * 56.6929
             .PrintOptions.ApplyPageMargins(CrMargin)
 
-            .SetParameterValue("月度（年号）", Date.Parse(M月度).ToString("gg", CI_jaJP))
-            .SetParameterValue("月度（年）", Date.Parse(M月度).ToString("yy", CI_jaJP))
-            .SetParameterValue("月度（月）", Date.Parse(M月度).Month)
             .SetParameterValue("機関番号", M機関CD_マ)
             .SetParameterValue("施術者名", M施術者名)
 
@@ -228,16 +219,8 @@ Public Class 集計表
         集計()
         If 総括票1国保集計() = False Then Exit Sub
 
-        ToolStripStatusLabel.Text = "総括票(Ⅰ)国保連合／レポート初期化中..."
-        Application.DoEvents()
-        Dim CrRepDocument As New ReportDocument()
+        Dim CrRepDocument As ReportDocument = レポート作成("R集計表（総括票１国連）.rpt", "総括票(Ⅰ)国保連合")
         With CrRepDocument
-            .FileName = Report_Path & "R集計表（総括票１国連）.rpt"
-            .SetDataSource(syuDataSet)
-            .Refresh()
-            .SetParameterValue("月度（年号）", Date.Parse(M月度).ToString("gg", CI_jaJP))
-            .SetParameterValue("月度（年）", Date.Parse(M月度).ToString("yy", CI_jaJP))
-            .SetParameterValue("月度（月）", Date.Parse(M月度).Month)
             .SetParameterValue("会社名", M会社名1 & M会社名2)
             .SetParameterValue("登録記号番号", M施術者登録番号)
             .SetParameterValue("施術所名", M施術所名)
@@ -253,16 +236,8 @@ Public Class 集計表
         集計()
         If 総括票2国保集計() = False Then Exit Sub
 
-        ToolStripStatusLabel.Text = "総括票(Ⅱ)国保連合／レポート初期化中..."
-        Application.DoEvents()
-        Dim CrRepDocument As New ReportDocument()
+        Dim CrRepDocument As ReportDocument = レポート作成("R集計表（総括票２国連）.rpt", "総括票(Ⅱ)国保連合")
         With CrRepDocument
-            .FileName = Report_Path & "R集計表（総括票２国連）.rpt"
-            .SetDataSource(syuDataSet)
-            .Refresh()
-            .SetParameterValue("月度（年号）", Date.Parse(M月度).ToString("gg", CI_jaJP))
-            .SetParameterValue("月度（年）", Date.Parse(M月度).ToString("yy", CI_jaJP))
-            .SetParameterValue("月度（月）", Date.Parse(M月度).Month)
             .SetParameterValue("会社名", M会社名1 & M会社名2)
             .SetParameterValue("登録記号番号", M施術者登録番号)
             .SetParameterValue("施術所名", M施術所名)
@@ -280,16 +255,8 @@ Public Class 集計表
         集計()
         If 総括票2その他集計() = False Then Exit Sub
 
-        ToolStripStatusLabel.Text = "総括票(Ⅱ)その他／レポート初期化中..."
-        Application.DoEvents()
-        Dim CrRepDocument As New ReportDocument()
+        Dim CrRepDocument As ReportDocument = レポート作成("R集計表（総括票２その他）.rpt", "総括票(Ⅱ)その他")
         With CrRepDocument
-            .FileName = Report_Path & "R集計表（総括票２その他）.rpt"
-            .SetDataSource(syuDataSet)
-            .Refresh()
-            .SetParameterValue("月度（年号）", Date.Parse(M月度).ToString("gg", CI_jaJP))
-            .SetParameterValue("月度（年）", Date.Parse(M月度).ToString("yy", CI_jaJP))
-            .SetParameterValue("月度（月）", Date.Parse(M月度).Month)
             .SetParameterValue("会社名", M会社名1 & M会社名2)
             .SetParameterValue("登録記号番号", M施術者登録番号)
             .SetParameterValue("施術所名", M施術所名)
@@ -299,6 +266,22 @@ Public Class 集計表
         プレビュー(CrRepDocument, "総括票（Ⅱ）")
 
     End Sub
+
+    '集計表のレポート：syuDataSet と月度（年号・年・月）のパラメータ
+    Private Function レポート作成(ByVal ファイル名 As String, ByVal 帳票名 As String) As ReportDocument
+        ToolStripStatusLabel.Text = 帳票名 & "／レポート初期化中..."
+        Application.DoEvents()
+        Dim CrRepDocument As New ReportDocument()
+        With CrRepDocument
+            .FileName = Report_Path & ファイル名
+            .SetDataSource(syuDataSet)
+            .Refresh()
+            .SetParameterValue("月度（年号）", Date.Parse(M月度).ToString("gg", CI_jaJP))
+            .SetParameterValue("月度（年）", Date.Parse(M月度).ToString("yy", CI_jaJP))
+            .SetParameterValue("月度（月）", Date.Parse(M月度).Month)
+        End With
+        Return CrRepDocument
+    End Function
 
     'プレビュー画面に表示（印刷はプレビュー画面から）
     Private Sub プレビュー(ByVal CrRepDocument As ReportDocument, ByVal レポート名 As String)

@@ -390,9 +390,7 @@ Module Module_Calculate
         Next
 
         '施術明細（1施術日1行）
-        For Each r As DataRow In repDataSet.tbl施術明細.Select("患者ID='" & Replace(z患者ID, "'", "''") & "'")
-            repDataSet.tbl施術明細.Rows.Remove(r)
-        Next
+        患者行削除(repDataSet.tbl施術明細)
         Dim 行 As Integer = 0
         For Each d As 日計算 In P_日計算
             Dim 日明細 As 施術日データ = Z_施術明細(d.日 - 1)
@@ -623,8 +621,7 @@ Module Module_Calculate
         患者行削除(repDataSet.tblレセプト施術内容)
         Dim r As DataRow = repDataSet.tblレセプト施術内容.NewRow
         r("患者ID") = z患者ID
-        r("初検料FLG") = IIf(s.初検, 1, 0)
-        r("初検料") = s.初検料
+        施術料列設定(r, s, "マ")
         For k As Integer = 0 To 4
             r("施術料" & k & "単価") = 施術単価(1, k)
             r("施術料" & k & "回数") = s.施術料回数(1, k)
@@ -635,16 +632,6 @@ Module Module_Calculate
         Next
         r("マ部位数") = Z_部位数
         r("マ部位数2") = Z_部位数2
-        r("マ単価") = P_マ料金(1, 0)
-        Dim 部位名() As String = {"", "躰幹", "右上肢", "左上肢", "右下肢", "左下肢"}
-        For k As Integer = 1 To 5
-            r("マ回数" & 部位名(k)) = s.マ回数(k)
-            r("マ金額" & 部位名(k)) = s.マ回数(k) * P_マ料金(1, 0)
-        Next
-        r("変形徒手肢数") = Z_肢数
-        r("変形徒手単価") = P_変形徒手単価 * Z_肢数
-        r("変形徒手回数") = s.変形徒手回数
-        r("変形徒手金額") = s.変形徒手金額
         r("変単価") = P_変形徒手単価
         Dim 肢() As Integer = {Z_変右上肢, Z_変左上肢, Z_変右下肢, Z_変左下肢}
         Dim 肢名() As String = {"右上肢", "左上肢", "右下肢", "左下肢"}
@@ -652,24 +639,6 @@ Module Module_Calculate
             r("変形徒手回数" & 肢名(k)) = IIf(肢(k) = 1, s.変形徒手回数, 0)
             r("変形徒手金額" & 肢名(k)) = IIf(肢(k) = 1, s.変形徒手回数 * P_変形徒手単価, 0)
         Next
-        r("温罨単価") = P_温罨単価
-        r("温罨回数") = s.温罨回数
-        r("温罨金額") = s.温罨金額
-        r("温電単価") = P_温電単価
-        r("温電回数") = s.温電回数
-        r("温電金額") = s.温電金額
-        Dim 鍼灸名() As String = {"", "鍼", "灸", "鍼灸"}
-        For k As Integer = 1 To 3
-            r(鍼灸名(k) & "単価") = P_鍼料金(IIf(k = 3, 2, 1), 0)
-            r(鍼灸名(k) & "回数") = s.鍼灸回数(k)
-            r(鍼灸名(k) & "金額") = s.鍼灸金額(k)
-        Next
-        r("電気鍼FLG") = F_電気鍼FLG
-        r("電気温灸器FLG") = F_電気温灸器FLG
-        r("電気光線器具FLG") = F_電気光線器具FLG
-        r("電療単価") = P_電療単価
-        r("電療回数") = s.電療回数
-        r("電療金額") = s.電療金額
         repDataSet.tblレセプト施術内容.Rows.Add(r)
 
         '施術日
@@ -797,24 +766,32 @@ Module Module_Calculate
         r("往療単価_超") = s.加算単価
         r("往療回数_超") = s.加算回数
         r("往療金額_超") = s.加算金額
-        r("ﾏｯｻｰｼﾞ単価") = P_マ料金(1, 0)
+        施術料列設定(r, s, "ﾏｯｻｰｼﾞ")
+    End Sub
+
+    ''' <summary>
+    ''' The fee columns that tblレセプト施術内容 and tbl領収書旧明細書 both hold (初検料, massage by body
+    ''' part, 変形徒手, 温罨, 温電, 鍼灸, 電療); the massage columns begin with マ列名.
+    ''' </summary>
+    Private Sub 施術料列設定(ByVal r As DataRow, ByVal s As 内訳, ByVal マ列名 As String)
+        r("初検料FLG") = IIf(s.初検, 1, 0)
+        r("初検料") = s.初検料
+        r(マ列名 & "単価") = P_マ料金(1, 0)
         Dim 部位名() As String = {"", "躰幹", "右上肢", "左上肢", "右下肢", "左下肢"}
         For k As Integer = 1 To 5
-            r("ﾏｯｻｰｼﾞ回数" & 部位名(k)) = s.マ回数(k)
-            r("ﾏｯｻｰｼﾞ金額" & 部位名(k)) = s.マ回数(k) * P_マ料金(1, 0)
+            r(マ列名 & "回数" & 部位名(k)) = s.マ回数(k)
+            r(マ列名 & "金額" & 部位名(k)) = s.マ回数(k) * P_マ料金(1, 0)
         Next
+        r("変形徒手肢数") = Z_肢数
+        r("変形徒手単価") = P_変形徒手単価 * Z_肢数
+        r("変形徒手回数") = s.変形徒手回数
+        r("変形徒手金額") = s.変形徒手金額
         r("温罨単価") = P_温罨単価
         r("温罨回数") = s.温罨回数
         r("温罨金額") = s.温罨金額
         r("温電単価") = P_温電単価
         r("温電回数") = s.温電回数
         r("温電金額") = s.温電金額
-        r("変形徒手単価") = P_変形徒手単価 * Z_肢数
-        r("変形徒手肢数") = Z_肢数
-        r("変形徒手回数") = s.変形徒手回数
-        r("変形徒手金額") = s.変形徒手金額
-        r("初検料FLG") = IIf(s.初検, 1, 0)
-        r("初検料") = s.初検料
         Dim 鍼灸名() As String = {"", "鍼", "灸", "鍼灸"}
         For k As Integer = 1 To 3
             r(鍼灸名(k) & "単価") = P_鍼料金(IIf(k = 3, 2, 1), 0)

@@ -718,25 +718,7 @@ FROM (
 );
 
 -- Form_Update.vb Ver201201 (the same as Q_状態記入書・頻回確認（施術）).
-CREATE VIEW [Q_要加療期間確認（施術）] AS
-SELECT E施術.患者ID,
-    iif(E施術.施術A1 + E施術.施術B1 >= 1, 1, 0) AS A1, iif(E施術.施術A2 + E施術.施術B2 >= 1, 1, 0) AS A2,
-    iif(E施術.施術A3 + E施術.施術B3 >= 1, 1, 0) AS A3, iif(E施術.施術A4 + E施術.施術B4 >= 1, 1, 0) AS A4,
-    iif(E施術.施術A5 + E施術.施術B5 >= 1, 1, 0) AS A5, iif(E施術.施術A6 + E施術.施術B6 >= 1, 1, 0) AS A6,
-    iif(E施術.施術A7 + E施術.施術B7 >= 1, 1, 0) AS A7, iif(E施術.施術A8 + E施術.施術B8 >= 1, 1, 0) AS A8,
-    iif(E施術.施術A9 + E施術.施術B9 >= 1, 1, 0) AS A9, iif(E施術.施術A10 + E施術.施術B10 >= 1, 1, 0) AS A10,
-    iif(E施術.施術A11 + E施術.施術B11 >= 1, 1, 0) AS A11, iif(E施術.施術A12 + E施術.施術B12 >= 1, 1, 0) AS A12,
-    iif(E施術.施術A13 + E施術.施術B13 >= 1, 1, 0) AS A13, iif(E施術.施術A14 + E施術.施術B14 >= 1, 1, 0) AS A14,
-    iif(E施術.施術A15 + E施術.施術B15 >= 1, 1, 0) AS A15, iif(E施術.施術A16 + E施術.施術B16 >= 1, 1, 0) AS A16,
-    iif(E施術.施術A17 + E施術.施術B17 >= 1, 1, 0) AS A17, iif(E施術.施術A18 + E施術.施術B18 >= 1, 1, 0) AS A18,
-    iif(E施術.施術A19 + E施術.施術B19 >= 1, 1, 0) AS A19, iif(E施術.施術A20 + E施術.施術B20 >= 1, 1, 0) AS A20,
-    iif(E施術.施術A21 + E施術.施術B21 >= 1, 1, 0) AS A21, iif(E施術.施術A22 + E施術.施術B22 >= 1, 1, 0) AS A22,
-    iif(E施術.施術A23 + E施術.施術B23 >= 1, 1, 0) AS A23, iif(E施術.施術A24 + E施術.施術B24 >= 1, 1, 0) AS A24,
-    iif(E施術.施術A25 + E施術.施術B25 >= 1, 1, 0) AS A25, iif(E施術.施術A26 + E施術.施術B26 >= 1, 1, 0) AS A26,
-    iif(E施術.施術A27 + E施術.施術B27 >= 1, 1, 0) AS A27, iif(E施術.施術A28 + E施術.施術B28 >= 1, 1, 0) AS A28,
-    iif(E施術.施術A29 + E施術.施術B29 >= 1, 1, 0) AS A29, iif(E施術.施術A30 + E施術.施術B30 >= 1, 1, 0) AS A30,
-    iif(E施術.施術A31 + E施術.施術B31 >= 1, 1, 0) AS A31
-FROM [E_患者シート（施術）] AS E施術;
+CREATE VIEW [Q_要加療期間確認（施術）] AS SELECT * FROM [Q_状態記入書・頻回確認（施術）];
 
 -- Form_Update.vb Ver201201. 009_Z reads it from earlier months' files too and matches rows by
 -- 患者名 and @生年月日.

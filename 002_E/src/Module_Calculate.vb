@@ -126,7 +126,6 @@ Module Module_Calculate
     Private P_電療単価 As Decimal
     Private P_特別地域単価 As Decimal
     Private P_往療開始距離 As New List(Of Double)   '料金ID順
-    Private P_往療終了距離 As New List(Of Double)
     Private P_往療料金 As New List(Of Decimal)
 
     Private Sub 料金表読込(ByVal 料金FLG As Integer)
@@ -140,7 +139,6 @@ Module Module_Calculate
         P_電療単価 = 0
         P_特別地域単価 = 0
         P_往療開始距離.Clear()
-        P_往療終了距離.Clear()
         P_往療料金.Clear()
 
         Cmd.Parameters.Clear()
@@ -184,7 +182,6 @@ Module Module_Calculate
         Rdr = Cmd.ExecuteReader
         Do While Rdr.Read
             P_往療開始距離.Add(CDbl(Rdr("開始距離")))
-            P_往療終了距離.Add(CDbl(Rdr("終了距離")))
             P_往療料金.Add(CDec(Rdr("往療料金")))
             '特別地域加算は料金ID=1の行
             If CInt(Rdr("料金ID")) = 1 Then P_特別地域単価 = CDec(Rdr("特別地域加算"))
@@ -242,7 +239,6 @@ Module Module_Calculate
         Public 領収金額 As Decimal
         Public まる福負担額 As Decimal
         Public 施術A As Integer
-        Public 施術B As Integer
     End Class
     Private P_日計算 As New List(Of 日計算)
     Private P_患者ID As String = ""
@@ -281,7 +277,6 @@ Module Module_Calculate
                 Dim d As New 日計算
                 d.日 = .日
                 d.施術A = .施術A
-                d.施術B = .施術B
 
                 '往療（前患家名のある日。"－" は同一住所）
                 d.往療 = (F_往療FLG = 1 AndAlso Not String.IsNullOrEmpty(.前患家名) AndAlso .前患家名 <> "－")
@@ -297,13 +292,14 @@ Module Module_Calculate
                     If .特別地域 = 1 AndAlso (d.往療料金 > 0 OrElse d.訪問区分 > 0) Then d.特別地域料金 = P_特別地域単価
                 End If
 
+                Dim 初検日 As Boolean = (Z_初検料FLG = 1 AndAlso Z_初療日 > 0 AndAlso Not 初検済 AndAlso .日 >= Z_初療日)
                 If Z_施術別 = 0 Then
                     'マッサージ（A の値で部位数の組）
                     d.組 = IIf(.施術A = 2 AndAlso Z_部位数2 > 0, 2, 1)
                     Dim 部位数 As Integer = IIf(d.組 = 2, Z_部位数2, Z_部位数)
                     If 部位数 >= 1 AndAlso 部位数 <= 5 Then
                         If .施術A > 0 Then d.施術料 = P_マ料金(部位数, d.訪問区分)
-                        If Z_初検料FLG = 1 AndAlso Z_初療日 > 0 AndAlso Not 初検済 AndAlso .日 >= Z_初療日 Then
+                        If 初検日 Then
                             d.初検 = True
                             d.初検料 = P_マ初回料金(部位数)
                         End If
@@ -328,7 +324,7 @@ Module Module_Calculate
                     d.組 = IIf(d.鍼灸区分 = 3, 2, 1)
                     d.施術料 = P_鍼料金(d.組, d.訪問区分)
                     d.料金(d.鍼灸区分) = d.施術料
-                    If Z_初検料FLG = 1 AndAlso Z_初療日 > 0 AndAlso Not 初検済 AndAlso .日 >= Z_初療日 Then
+                    If 初検日 Then
                         d.初検 = True
                         d.初検料 = P_鍼初回料金(d.組)
                     End If
@@ -619,8 +615,7 @@ Module Module_Calculate
 
         '施術内容
         患者行削除(repDataSet.tblレセプト施術内容)
-        Dim r As DataRow = repDataSet.tblレセプト施術内容.NewRow
-        r("患者ID") = z患者ID
+        Dim r As DataRow = 患者行(repDataSet.tblレセプト施術内容)
         施術料列設定(r, s, "マ")
         For k As Integer = 0 To 4
             r("施術料" & k & "単価") = 施術単価(1, k)
@@ -639,19 +634,15 @@ Module Module_Calculate
             r("変形徒手回数" & 肢名(k)) = IIf(肢(k) = 1, s.変形徒手回数, 0)
             r("変形徒手金額" & 肢名(k)) = IIf(肢(k) = 1, s.変形徒手回数 * P_変形徒手単価, 0)
         Next
-        repDataSet.tblレセプト施術内容.Rows.Add(r)
 
         '施術日
         患者行削除(repDataSet.tblレセプト施術日)
-        r = repDataSet.tblレセプト施術日.NewRow
-        r("患者ID") = z患者ID
+        r = 患者行(repDataSet.tblレセプト施術日)
         施術日設定(r, 0)
-        repDataSet.tblレセプト施術日.Rows.Add(r)
 
         '往療（基準距離まで／基準距離超）
         患者行削除(repDataSet.tblレセプト往療)
-        r = repDataSet.tblレセプト往療.NewRow
-        r("患者ID") = z患者ID
+        r = 患者行(repDataSet.tblレセプト往療)
         r("往療距離") = s.往療距離
         r("往療単価") = s.往療単価
         r("往療回数") = s.往療回数
@@ -663,12 +654,10 @@ Module Module_Calculate
         r("特別地域単価") = P_特別地域単価
         r("特別地域回数") = s.特別地域回数
         r("特別地域金額") = s.特別地域金額
-        repDataSet.tblレセプト往療.Rows.Add(r)
 
         '旧様式の往療（基準距離まで、基準距離を超える料金帯ごとの距離・回数・往療日）
         患者行削除(repDataSet.tblレセプト旧往療)
-        r = repDataSet.tblレセプト旧往療.NewRow
-        r("患者ID") = z患者ID
+        r = 患者行(repDataSet.tblレセプト旧往療)
         r("往療距離_基準") = s.往療距離
         r("往療回数_基準") = s.往療回数
         For n As Integer = 1 To 7
@@ -676,7 +665,6 @@ Module Module_Calculate
             r("往療回数_加算" & n) = s.旧加算回数(n)
             r("往療日" & n) = s.旧往療日(n)
         Next
-        repDataSet.tblレセプト旧往療.Rows.Add(r)
     End Sub
 #End Region
 

@@ -27,6 +27,15 @@ Module Module_患者シート共有
     Public F報告書シート As New 報告書シート
     Public F印刷シート As New 印刷シート
 
+    ' Mono leaves the close box working despite CS_NOCLOSE: closing a sheet on screen goes back to
+    ' the patient sheet (its 戻る button), as Alt+F4 does, and the shared instance stays usable.
+    Friend Sub シート閉じる(ByVal シート As Form, ByVal e As FormClosingEventArgs, ByVal 戻る As Button)
+        If e.CloseReason = CloseReason.UserClosing AndAlso シート.Visible AndAlso Not 患者シート.Visible Then
+            e.Cancel = True
+            戻る.PerformClick()
+        End If
+    End Sub
+
     Public cmbDataSet As New DataSet_Combo
 
     'repデータ関連

@@ -205,12 +205,7 @@ Partial Public Class 傷病シート
 
 
     Private Sub 傷病シート_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Mono leaves the close box working despite CS_NOCLOSE: closing the sheet on screen goes back
-        ' to the patient sheet, as Alt+F4 does, and the shared instance stays usable.
-        If e.CloseReason = CloseReason.UserClosing AndAlso Me.Visible AndAlso Not 患者シート.Visible Then
-            e.Cancel = True
-            Btn_患者.PerformClick()
-        End If
+        シート閉じる(Me, e, Btn_患者)
     End Sub
 
     Private Sub 傷病シート_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

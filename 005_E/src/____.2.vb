@@ -378,28 +378,22 @@ Partial Public Class 連続印刷
 
         '必要 用紙枚数：チェックされた印刷物の枚数（lbl_枚数_○○）の合計
         Dim w必要枚数 As Integer = 0
-        For Each myControl As Control In Me.Controls
-            If TypeOf myControl Is CheckBox AndAlso DirectCast(myControl, CheckBox).Checked Then
-                w必要枚数 += Val(Me.Controls("lbl_枚数_" & Mid(myControl.Name, 5)).Text)
-            End If
+        For Each wChk As CheckBox In 印刷物Chk()
+            If wChk.Checked Then w必要枚数 += Val(Me.Controls("lbl_枚数_" & Mid(wChk.Name, 5)).Text)
         Next
         lbl_必要枚数.Text = w必要枚数 & "枚"
     End Sub
 
     Private Sub Btn_チェックON_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_チェックON.Click
         ' Only the enabled boxes: groups without patients, and 往療内訳表 after 2024/09, stay off.
-        For Each myControl As Control In Me.Controls
-            If TypeOf myControl Is CheckBox AndAlso myControl.Enabled Then
-                DirectCast(myControl, CheckBox).Checked = True
-            End If
+        For Each wChk As CheckBox In 印刷物Chk()
+            If wChk.Enabled Then wChk.Checked = True
         Next
     End Sub
 
     Private Sub Btn_チェックOFF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_チェックOFF.Click
-        For Each myControl As Control In Me.Controls
-            If TypeOf myControl Is CheckBox Then
-                DirectCast(myControl, CheckBox).Checked = False
-            End If
+        For Each wChk As CheckBox In 印刷物Chk()
+            wChk.Checked = False
         Next
     End Sub
 

@@ -76,9 +76,7 @@ Public Class 集計表
             lbl_施術者名.Text = Rdr.Item("施術者名").ToString
             M機関ID = Rdr.Item("機関ID")
             M機関CD_マ = Rdr.Item("機関ｺｰﾄﾞ").ToString
-            M機関CD_鍼 = Rdr.Item("機関ｺｰﾄﾞ").ToString
             M施術者登録番号 = Rdr.Item("施術者登録番号").ToString
-            M登録記号番号 = Rdr.Item("施術者登録番号").ToString
             M施術所名 = Rdr.Item("施術所名").ToString
             M施術者名 = Rdr.Item("施術者名").ToString
             M施術所住所 = Rdr.Item("所在地").ToString

@@ -9,7 +9,7 @@
  * bytes are copied (cut at a character boundary). It returns the number of characters copied.
  * WritePrivateProfileString replaces the key's value, or adds the key at the end of its section, or
  * the section at the end of the file (made when missing), and keeps every other line. It returns 1
- * on success and 0 on failure. The A and W names are the same functions (both take UTF-8 here). */
+ * on success and 0 on failure. */
 
 #include <stdio.h>
 #include <stdlib.h>
@@ -195,18 +195,6 @@ unsigned int GetPrivateProfileString(const char *section, const char *key, const
     return copy_out(s, e, out, size);
 }
 
-unsigned int GetPrivateProfileStringA(const char *section, const char *key, const char *deflt,
-                                      char *out, unsigned int size, const char *file)
-{
-    return GetPrivateProfileString(section, key, deflt, out, size, file);
-}
-
-unsigned int GetPrivateProfileStringW(const char *section, const char *key, const char *deflt,
-                                      char *out, unsigned int size, const char *file)
-{
-    return GetPrivateProfileString(section, key, deflt, out, size, file);
-}
-
 static int write_parts(const char *file, const char *a, size_t an, const char *b, size_t bn,
                        const char *c, size_t cn)
 {
@@ -278,16 +266,4 @@ int WritePrivateProfileString(const char *section, const char *key, const char *
     free(add);
     free(text);
     return ok;
-}
-
-int WritePrivateProfileStringA(const char *section, const char *key, const char *value,
-                               const char *file)
-{
-    return WritePrivateProfileString(section, key, value, file);
-}
-
-int WritePrivateProfileStringW(const char *section, const char *key, const char *value,
-                               const char *file)
-{
-    return WritePrivateProfileString(section, key, value, file);
 }

@@ -16,18 +16,27 @@
 #include <string.h>
 #include <strings.h>
 
-/* the file's bytes, NUL-terminated; NULL when it cannot be read */
-static char *read_file(const char *name, size_t *len)
+/* fopen with the Windows path's "\" taken as "/" */
+static FILE *open_file(const char *name, const char *mode)
 {
-    char *path = strdup(name), *p, *buf = NULL;
+    char *path = strdup(name), *p;
     FILE *f;
-    long n;
 
     for (p = path; *p; p++)
         if (*p == '\\')
             *p = '/';
-    f = fopen(path, "rb");
+    f = fopen(path, mode);
     free(path);
+    return f;
+}
+
+/* the file's bytes, NUL-terminated; NULL when it cannot be read */
+static char *read_file(const char *name, size_t *len)
+{
+    FILE *f = open_file(name, "rb");
+    char *buf = NULL;
+    long n;
+
     if (!f)
         return NULL;
     if (fseek(f, 0, SEEK_END) == 0 && (n = ftell(f)) >= 0 && fseek(f, 0, SEEK_SET) == 0) {
@@ -117,29 +126,28 @@ static int key_line(const struct line *l, const char *key, const char **s, const
 
 /* The section's lines: *first is its first line after the header, *limit where the next section
  * begins. 0 when there is no such section. */
-static int find_section(const char *text, size_t len, const char *section,
-                        const char **header, const char **first, const char **limit)
+static int find_section(const char *text, size_t len, const char *section, const char **first,
+                        const char **limit)
 {
-    const char *p = text, *end = text + len, *s, *e;
+    const char *p = text, *end = text + len, *header = NULL, *s, *e;
     struct line l;
-    *header = NULL;
     if (len >= 3 && memcmp(text, "\xEF\xBB\xBF", 3) == 0) /* a UTF-8 byte order mark stays */
         p += 3;
     while (next_line(p, end, &l)) {
         if (section_header(&l, &s, &e)) {
-            if (*header) {
+            if (header) {
                 *limit = l.start;
                 return 1;
             }
             if (same_name(s, e, section)) {
-                *header = l.start;
+                header = l.start;
                 *first = l.next;
             }
         }
         p = l.next;
     }
     *limit = end;
-    return *header != NULL;
+    return header != NULL;
 }
 
 static unsigned int copy_out(const char *s, const char *e, char *out, unsigned int size)
@@ -164,14 +172,14 @@ unsigned int GetPrivateProfileString(const char *section, const char *key, const
 {
     size_t len = 0;
     char *text;
-    const char *header, *p, *limit, *s, *e;
+    const char *p, *limit, *s, *e;
     struct line l;
     unsigned int n;
 
     if (!out || size == 0)
         return 0;
     text = (section && key && file) ? read_file(file, &len) : NULL;
-    if (text && find_section(text, len, section, &header, &p, &limit)) {
+    if (text && find_section(text, len, section, &p, &limit)) {
         while (next_line(p, limit, &l)) {
             if (key_line(&l, key, &s, &e)) {
                 if (e - s >= 2 && (*s == '"' || *s == '\'') && e[-1] == *s) {
@@ -198,14 +206,8 @@ unsigned int GetPrivateProfileString(const char *section, const char *key, const
 static int write_parts(const char *file, const char *a, size_t an, const char *b, size_t bn,
                        const char *c, size_t cn)
 {
-    char *path = strdup(file), *p;
-    FILE *f;
+    FILE *f = open_file(file, "wb");
     int ok;
-    for (p = path; *p; p++)
-        if (*p == '\\')
-            *p = '/';
-    f = fopen(path, "wb");
-    free(path);
     if (!f)
         return 0;
     ok = fwrite(a, 1, an, f) == an && fwrite(b, 1, bn, f) == bn && fwrite(c, 1, cn, f) == cn;
@@ -217,7 +219,7 @@ int WritePrivateProfileString(const char *section, const char *key, const char *
 {
     size_t len = 0, n;
     char *text, *add;
-    const char *eol, *header, *p, *limit, *insert, *s, *e;
+    const char *eol, *p, *limit, *insert, *s, *e;
     struct line l;
     int ok;
 
@@ -232,7 +234,7 @@ int WritePrivateProfileString(const char *section, const char *key, const char *
     n = strlen(section) + strlen(key) + strlen(value) + 16;
     add = malloc(n);
 
-    if (find_section(text, len, section, &header, &p, &limit)) {
+    if (find_section(text, len, section, &p, &limit)) {
         insert = p;
         while (next_line(p, limit, &l)) {
             if (key_line(&l, key, &s, &e)) { /* replace this line, keeping its line break */

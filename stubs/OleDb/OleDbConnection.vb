@@ -127,7 +127,6 @@ Namespace Global.System.Data.OleDb
 
     ''' <summary>BEGIN ... COMMIT / ROLLBACK on the connection it was begun on.</summary>
     Public Class OleDbTransaction
-        Implements IDisposable
 
         Private _connection As OleDbConnection
 
@@ -146,10 +145,6 @@ Namespace Global.System.Data.OleDb
             Finally
                 Finish()
             End Try
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            If _connection IsNot Nothing Then Rollback()
         End Sub
 
         Private ReadOnly Property Connection As OleDbConnection

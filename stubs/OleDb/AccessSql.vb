@@ -39,6 +39,7 @@ Namespace Global.System.Data.OleDb
             "yyyy/M/d", "yyyy/M/d H:m", "yyyy/M/d H:m:s", "yyyy-M-d", "yyyy-M-d H:m", "yyyy-M-d H:m:s",
             "yyyy-M-d H:m:s.FFFFFFF", "M/d/yyyy", "M/d/yyyy H:m", "M/d/yyyy H:m:s", "M/d/yyyy h:m:s tt"}
         Private Shared ReadOnly Comparisons As String() = {"=", "<>", "<", ">", "<=", ">=", "!="}
+        Private Shared ReadOnly TwoCharSymbols As String() = {"<>", "<=", ">=", "!=", "||"}
 
         ''' <summary>The SQLite text.</summary>
         Public ReadOnly Text As String
@@ -140,7 +141,7 @@ Namespace Global.System.Data.OleDb
                 ElseIf IsWordChar(c) Then
                     k = Kind.Word
                     While j < s.Length AndAlso IsWordChar(s(j)) : j += 1 : End While
-                ElseIf j < s.Length AndAlso Array.IndexOf({"<>", "<=", ">=", "!=", "||"}, s.Substring(i, 2)) >= 0 Then
+                ElseIf j < s.Length AndAlso Array.IndexOf(TwoCharSymbols, s.Substring(i, 2)) >= 0 Then
                     j += 1
                 End If
                 j = Math.Min(j, s.Length)

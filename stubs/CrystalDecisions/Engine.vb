@@ -17,7 +17,7 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Private ReadOnly _parameters As New List(Of ReportParameter)
         Private ReadOnly _printOptions As New PrintOptions
         Private ReadOnly _definition As New ReportDefinition
-        Private ReadOnly _formatEngine As New FormatEngine(Me)
+        Private ReadOnly _formatEngine As New FormatEngine
         Private _fileName As String = ""
 
         Public Property FileName As String
@@ -29,13 +29,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Set
         End Property
 
-        ''' <summary>The data handed over by SetDataSource: a DataSet or a DataTable.</summary>
-        Public ReadOnly Property DataSource As Object
+        ''' <summary>The DataSet handed over by SetDataSource.</summary>
+        Public ReadOnly Property DataSource As DataSet
             Get
                 Return _dataSource
             End Get
         End Property
-        Private _dataSource As Object
+        Private _dataSource As DataSet
 
         Public ReadOnly Property Parameters As IList(Of ReportParameter)
             Get
@@ -68,16 +68,8 @@ Namespace CrystalDecisions.CrystalReports.Engine
             End Get
         End Property
 
-        Public Sub Load(fileName As String)
-            Me.FileName = fileName
-        End Sub
-
         Public Sub SetDataSource(dataSet As DataSet)
             _dataSource = dataSet
-        End Sub
-
-        Public Sub SetDataSource(dataTable As DataTable)
-            _dataSource = dataTable
         End Sub
 
         ''' <summary>As in the real engine, a refresh drops the parameter values set before it.</summary>
@@ -94,15 +86,13 @@ Namespace CrystalDecisions.CrystalReports.Engine
             _parameters.Add(New ReportParameter(name, subreportName, value))
         End Sub
 
-        ''' <summary>The tables handed over, in order (those of the DataSet, or the one DataTable).</summary>
+        ''' <summary>The tables handed over, in order (those of the DataSet).</summary>
         Public Function Tables() As IList(Of DataTable)
             Dim list As New List(Of DataTable)
-            If TypeOf _dataSource Is DataSet Then
-                For Each t As DataTable In DirectCast(_dataSource, DataSet).Tables
+            If _dataSource IsNot Nothing Then
+                For Each t As DataTable In _dataSource.Tables
                     list.Add(t)
                 Next
-            ElseIf TypeOf _dataSource Is DataTable Then
-                list.Add(DirectCast(_dataSource, DataTable))
             End If
             Return list
         End Function
@@ -224,31 +214,17 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     ''' <summary>The report's sections, by position; a layout is not read, so any index gives a section.</summary>
     Public Class Sections
-        Private ReadOnly _items As New Dictionary(Of Integer, Section)
-
         Default Public ReadOnly Property Item(index As Integer) As Section
             Get
-                If Not _items.ContainsKey(index) Then _items(index) = New Section("Section" & (index + 1))
-                Return _items(index)
+                Return New Section
             End Get
         End Property
     End Class
 
     Public Class Section
-        Public ReadOnly Property Name As String
-
-        Public Sub New(name As String)
-            Me.Name = name
-        End Sub
     End Class
 
     Public Class FormatEngine
-        Private ReadOnly _report As ReportDocument
-
-        Public Sub New(report As ReportDocument)
-            _report = report
-        End Sub
-
         ''' <summary>Nothing is laid out: one page per report.</summary>
         Public Function GetLastPageNumber(reqContext As ReportPageRequestContext) As Integer
             Return 1

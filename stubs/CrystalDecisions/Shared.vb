@@ -12,11 +12,7 @@ Namespace CrystalDecisions.Shared
 
     Public Enum PaperSize
         DefaultPaperSize = 0
-        PaperA3 = 8
         PaperA4 = 9
-        PaperA5 = 11
-        PaperB4 = 12
-        PaperB5 = 13
     End Enum
 
     Public Enum PaperOrientation
@@ -25,20 +21,9 @@ Namespace CrystalDecisions.Shared
         Landscape = 2
     End Enum
 
+    ''' <summary>The suite sets it from a printer tray's RawKind number, which needs no name here.</summary>
     Public Enum PaperSource
-        Upper = 1
-        Lower = 2
-        Middle = 3
-        Manual = 4
-        Envelope = 5
-        EnvManual = 6
         Auto = 7
-        Tractor = 8
-        SmallFormat = 9
-        LargeFormat = 10
-        LargeCapacity = 11
-        Cassette = 14
-        FormSource = 15
     End Enum
 
     Public Class ExportOptions

@@ -8,7 +8,6 @@ Namespace CrystalDecisions.Windows.Forms
     Public Enum ToolPanelViewType
         None = 0
         GroupTree = 1
-        ParameterPanel = 2
     End Enum
 
     Public Class CrystalReportViewer
@@ -33,7 +32,6 @@ Namespace CrystalDecisions.Windows.Forms
         Public Property ShowRefreshButton As Boolean = True
         Public Property ShowTextSearchButton As Boolean = True
         Public Property ToolPanelView As ToolPanelViewType = ToolPanelViewType.GroupTree
-        Public ReadOnly Property ZoomFactor As Integer = 100
 
         Public Property ReportSource As Object
             Get
@@ -46,7 +44,6 @@ Namespace CrystalDecisions.Windows.Forms
         End Property
 
         Public Sub Zoom(zoomLevel As Integer)
-            _ZoomFactor = zoomLevel
         End Sub
 
         ''' <summary>The real viewer asks for a printer first; this one prints the report straight away.</summary>

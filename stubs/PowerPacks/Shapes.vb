@@ -33,16 +33,15 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Public Property Name As String = ""
 
-        ''' <summary>The container that draws the shape; setting it places the shape there.</summary>
+        ''' <summary>The container that draws the shape; setting it (once, as the designer code does)
+        ''' places the shape there.</summary>
         Public Property Parent As ShapeContainer
             Get
                 Return _parent
             End Get
             Set(value As ShapeContainer)
-                If _parent Is value Then Return
-                If _parent IsNot Nothing Then _parent.Remove(Me)
                 _parent = value
-                If _parent IsNot Nothing Then _parent.Add(Me)
+                _parent.Add(Me)
             End Set
         End Property
 
@@ -147,11 +146,6 @@ Namespace Microsoft.VisualBasic.PowerPacks
 
         Friend Sub Add(shape As OvalShape)
             _shapes.Add(shape)
-            Invalidate()
-        End Sub
-
-        Friend Sub Remove(shape As OvalShape)
-            _shapes.Remove(shape)
             Invalidate()
         End Sub
 

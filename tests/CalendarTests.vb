@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports Xunit
 Imports E_施術カレンダー入力
 Imports Calc = E_施術カレンダー入力.Module_Calculate
@@ -48,7 +47,7 @@ Public Class CalendarTests
 
     Private Shared Function Save(f As 施術カレンダー入力) As List(Of String)
         Using answers As New Answerer()
-            f.GetType().GetMethod("施術シート_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f, New KeyEventArgs(Keys.F12)})
+            KeyDown(f, Keys.F12)
             Return answers.Messages
         End Using
     End Function
@@ -96,12 +95,11 @@ Public Class CalendarTests
             AddPatient(install, "0001")
             Dim f = Start()
             Try
-                Dim keyDown = f.GetType().GetMethod("患者ID_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
                 Using answers As New Answerer()
                     f.患者ID.Text = " "
-                    keyDown.Invoke(f, {f.患者ID, New KeyEventArgs(Keys.Enter)})
+                    KeyDown(f.患者ID, Keys.Enter)
                     f.患者ID.Text = "1"
-                    keyDown.Invoke(f, {f.患者ID, New KeyEventArgs(Keys.Enter)})
+                    KeyDown(f.患者ID, Keys.Enter)
                     Assert.Equal("0001", f.患者ID.Text)
                     answers.Picks.Enqueue("0001")
                     f.患者ID.Text = ""
@@ -186,7 +184,7 @@ Public Class CalendarTests
             Try
                 Using answers As New Answerer(answer)
                     Load(f, "0001")
-                    Assert.Equal(If(caption = "", New String() {}, {caption}), answers.Messages.Select(Function(m) m.Split("|"c)(0)))
+                    Assert.Equal(If(caption = "", New String() {}, {caption}), answers.Captions)
                 End Using
                 Assert.Equal(If(loaded, "岐阜一郎", ""), f.lbl_患者名.Text)
                 Assert.Equal(loaded, f.Btn_保存.Enabled)
@@ -268,10 +266,9 @@ Public Class CalendarTests
                 Assert.Equal("連続印刷 ON", f.Btn_連続発行.Text)
                 f.経過所見.Text = New String("あ"c, 401)
                 Assert.Equal(New String("あ"c, 400), f.経過所見.Text)
-                Dim keyDown = f.GetType().GetMethod("経過所見_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic)
-                keyDown.Invoke(f, {f.経過所見, New KeyEventArgs(Keys.F4)})
+                KeyDown(f.経過所見, Keys.F4)
                 Assert.Equal(f.lbl_曜日.Top, f.経過所見.Top)
-                keyDown.Invoke(f, {f.経過所見, New KeyEventArgs(Keys.F4)})
+                KeyDown(f.経過所見, Keys.F4)
                 Assert.Equal(f.lbl_経過所見.Top, f.経過所見.Top)
                 Assert.Equal({"保存|データ保存しますが、よろしいですか？"}, Save(f))
                 Dim p = install.Query("SELECT 転帰, 集計月度, レセプト回数, 返戻FLG, 初検料FLG, 施術終了FLG, 連続発行FLG FROM [E_患者シート]").Rows(0)

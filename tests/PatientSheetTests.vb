@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 Imports E_患者シート
 
@@ -66,7 +65,7 @@ Public Class PatientSheetTests
         f.患者ID.Enabled = True
         f.lbl_患者ID.Enabled = True
         f.患者ID.Text = id
-        If id <> "" Then GetType(患者シート).GetMethod("患者ID_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.患者ID, New KeyEventArgs(Keys.Enter)})
+        If id <> "" Then KeyDown(f.患者ID, Keys.Enter)
     End Sub
 
     Private Shared Sub SelectItem(c As ComboBox, text As String)
@@ -543,9 +542,9 @@ Public Class PatientSheetTests
                     Next
                     With F保険証シート
                         .Btn_保険者番号検索.PerformClick()
-                        GetType(保険証シート).GetMethod("保険者番号_Validated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F保険証シート, {.保険者番号, EventArgs.Empty})
+                        Raise(.保険者番号, "OnValidated", EventArgs.Empty)
                         .Btn_まる福検索.PerformClick()
-                        GetType(保険証シート).GetMethod("福祉番号_Validated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(F保険証シート, {.福祉番号, EventArgs.Empty})
+                        Raise(.福祉番号, "OnValidated", EventArgs.Empty)
                         .Btn_郵便番号.PerformClick()
                     End With
                     Assert.Empty(answers.Picks)

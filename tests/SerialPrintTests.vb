@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 Imports E_連続印刷
 
@@ -86,10 +85,9 @@ Public Class SerialPrintTests
                 f.HScrollBar.Value = 2
                 Assert.Equal({"0002", "伊藤花子", "鍼", "False"}, {f.txt_患者ID.Text, f.lbl_患者名.Text, f.lbl_施術別.Text, f.Btn_施術報告書.Enabled.ToString})
 
-                Dim enter = Sub() f.GetType().GetMethod("txt_患者ID_KeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, {f.txt_患者ID, New KeyEventArgs(Keys.Return)})
                 f.txt_患者ID.Text = "3"
                 Assert.Equal("", f.lbl_患者名.Text)
-                enter()
+                KeyDown(f.txt_患者ID, Keys.Return)
                 Assert.Equal({"0003", "上田次郎", "3", "True"}, {f.txt_患者ID.Text, f.lbl_患者名.Text, f.HScrollBar.Value.ToString, f.Btn_状態記入書.Enabled.ToString})
 
                 Using answers As New Answerer()

@@ -10,7 +10,7 @@ Imports 鍼フォニー
 Public Class MainMenuTests
 
     ''' <summary>The menu the modules write to, started from behind the key check.</summary>
-    Private Shared Function 起動(install As TestInstall) As メインメニュー
+    Private Shared Function 起動() As メインメニュー
         鍼フォニー.My.MyProject.Forms.メインメニュー = Nothing
         Dim menu = 鍼フォニー.My.MyProject.Forms.メインメニュー
         menu.起動処理()
@@ -53,7 +53,7 @@ Public Class MainMenuTests
     Public Sub Start_ShowsMonthPractitionerVersion_AndOffersTheUpdateOnlyInTheLatestMonth()
         Using install As New TestInstall()
             install.Sql("UPDATE [M_機関] SET 施術者名='施術　太郎' WHERE 機関ID=1")
-            Dim menu = 起動(install)
+            Dim menu = 起動()
             Assert.Equal("鍼フォニー [令和6年 10月度]", menu.lbl_見出.Text)
             Assert.Equal("（施術者） 施術　太郎", menu.lbl_施術者名.Text)
             Assert.Equal("岐阜県版 Ver.241001", menu.lbl_Ver番号.Text)
@@ -61,7 +61,7 @@ Public Class MainMenuTests
             Assert.True(menu.Btn_月次更新.Enabled)
 
             install.AddMonth("202411")
-            menu = 起動(install)
+            menu = 起動()
             Assert.False(menu.Btn_月次更新.Enabled)
         End Using
     End Sub
@@ -70,13 +70,13 @@ Public Class MainMenuTests
     Public Sub Start_WithoutTheMonthFolderOrItsRow_SaysSo()
         Using install As New TestInstall(), answers As New Answerer()
             install.WriteIni("環境設定.INI", "DATASOURCE", "NAME", "202409")
-            Dim menu = 起動(install)
+            Dim menu = 起動()
             Assert.StartsWith("データベース読み込みに失敗しました。(202409)", answers.Texts.Single())
             Assert.Equal("鍼フォニー [ ** 月度不正 ** ]", menu.lbl_見出.Text)
 
             install.WriteIni("環境設定.INI", "DATASOURCE", "NAME", "202410")
             install.Sql("DELETE FROM [M_管理]")
-            menu = 起動(install)
+            menu = 起動()
             Assert.Equal("【管理マスタ】に不備があります。システムを起動できません。", answers.Texts(1))
         End Using
     End Sub
@@ -86,7 +86,7 @@ Public Class MainMenuTests
         Using install As New TestInstall()
             install.AddMonth("202408")
             install.AddMonth("202409")
-            Dim menu = 起動(install)
+            Dim menu = 起動()
             Dim shown As New List(Of String)
             Using answers As New Answerer() With {.OnForm = Sub(f)
                                         Dim d = DirectCast(f, 月度切替Dialog)
@@ -110,7 +110,7 @@ Public Class MainMenuTests
     Public Sub PractitionerSwitch_WritesTheIniAndTheDatabase_AndShowsTheName()
         Using install As New TestInstall()
             install.Sql("INSERT INTO [M_機関] (機関ID, 施術者名) VALUES (2, '鍼　花子')")
-            Dim menu = 起動(install)
+            Dim menu = 起動()
             Dim names As New List(Of String)
             Using answers As New Answerer() With {.OnForm = Sub(f)
                                         Dim d = DirectCast(f, 施術者切替Dialog)
@@ -130,7 +130,7 @@ Public Class MainMenuTests
     <Fact>
     Public Sub ExpiryLists_SayWhenEmpty_AndPreviewBothReports()
         Using install As New TestInstall()
-            Dim menu = 起動(install)
+            Dim menu = 起動()
             Using answers As New Answerer()
                 Click(menu.Btn_期限切れリスト)
                 Assert.Equal({"「要加療期間期限切れリスト」データはありません。", "「満65歳、満70歳及び満75歳到達者」データはありません。"}, answers.Texts)
@@ -174,7 +174,7 @@ Public Class MainMenuTests
                 File.Copy(Path.Combine(bin, "M_傷病名.exe.config"), Path.Combine(install.Root, "Exe", name & ".exe.config"))
             Next
             Dim before = 子プロセス()
-            Dim menu = 起動(install)
+            Dim menu = 起動()
             Click(menu.Btn_日計表)
             Dim sheet As New 基本業務
             sheet.Show()
@@ -201,7 +201,7 @@ Public Class MainMenuTests
     <Fact>
     Public Sub Backup_ListsNoDriveButTheSystemOne_AndNeedsADrive()
         Using install As New TestInstall()
-            起動(install)
+            起動()
             Dim dlg As New バックアップDialog
             Using answers As New Answerer()
                 dlg.Show()
@@ -222,7 +222,7 @@ Public Class MainMenuTests
             For Each m In {"201810", "201909", "201910", "201911"}
                 Directory.CreateDirectory(Path.Combine(install.Root, "Data", m))
             Next
-            起動(install)
+            起動()
             Dim sheet As New 基本業務
             sheet.Show()
             Using answers As New Answerer() With {.OnForm = Sub(f)

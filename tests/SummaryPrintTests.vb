@@ -51,7 +51,7 @@ Public Class SummaryPrintTests
             Function(r) String.Join(" ", r("保険者番号"), r("件数"), r("施術金額"), r("請求金額"), r("区分"))).ToArray()
     End Function
 
-    Private Shared Function Run(f As 集計表, button As Button, Optional print As Boolean = False) As Answerer
+    Private Shared Function Run(button As Button, Optional print As Boolean = False) As Answerer
         Dim catcher As New Answerer() With {.PrintFromPreview = print}
         button.PerformClick()
         catcher.Dispose()
@@ -69,7 +69,7 @@ Public Class SummaryPrintTests
                 Assert.Equal(8, f.Cmb_保険種別.Items.Count)
                 Assert.Equal({"212027", Nothing}, {Module_集計表共有.Kp_保険者番号(0), Module_集計表共有.Kp_保険者番号(1)})
 
-                Dim c = Run(f, f.Btn_総括表, print:=True)
+                Dim c = Run(f.Btn_総括表, print:=True)
                 Dim shot = c.Reports.Single()
                 Assert.Equal("R集計表（総括表）.rpt", shot.FileName)
                 Dim rows = shot.Tables("tbl集計表").Rows.Cast(Of DataRow).ToList()
@@ -99,12 +99,12 @@ Public Class SummaryPrintTests
             Dim f = Start()
             Try
                 Dim expected = {"212019 2 7200 5040 0", "39210000 1 4830 4340 0"}
-                Assert.Equal(expected, Claims(Run(f, f.Btn_総括票1国保).Reports.Single()))
-                Assert.Equal(expected, Claims(Run(f, f.Btn_総括票1国保).Reports.Single()))
+                Assert.Equal(expected, Claims(Run(f.Btn_総括票1国保).Reports.Single()))
+                Assert.Equal(expected, Claims(Run(f.Btn_総括票1国保).Reports.Single()))
                 f.RBtn_返戻.Checked = True                   ' collected this month: not September's returned claim
-                Assert.Equal({"212019 1 5400 3780 0", "39210000 1 4830 4340 0"}, Claims(Run(f, f.Btn_総括票1国保).Reports.Single()))
+                Assert.Equal({"212019 1 5400 3780 0", "39210000 1 4830 4340 0"}, Claims(Run(f.Btn_総括票1国保).Reports.Single()))
                 f.RBtn_全て.Checked = True
-                Assert.Equal(expected, Claims(Run(f, f.Btn_総括票1国保).Reports.Single()))
+                Assert.Equal(expected, Claims(Run(f.Btn_総括票1国保).Reports.Single()))
             Finally
                 f.Close()
             End Try
@@ -117,14 +117,14 @@ Public Class SummaryPrintTests
             Dim f = Start()
             Try
                 f.Cmb_保険種別.SelectedIndex = 2             ' 国民健保
-                Dim shot = Run(f, f.Btn_総括票2国保).Reports.Single()
+                Dim shot = Run(f.Btn_総括票2国保).Reports.Single()
                 Assert.Equal("R集計表（総括票２国連）.rpt", shot.FileName)
                 Assert.Equal({"212019 2 7200 5040 2"}, Claims(shot))
                 f.Cmb_保険種別.SelectedIndex = 0
                 f.保険者番号.Text = "39210000"
-                Assert.Equal({"39210000 1 4830 4340 6"}, Claims(Run(f, f.Btn_総括票2国保).Reports.Single()))
+                Assert.Equal({"39210000 1 4830 4340 6"}, Claims(Run(f.Btn_総括票2国保).Reports.Single()))
                 f.保険者番号.Text = "99999999"
-                Dim c = Run(f, f.Btn_総括票2国保)
+                Dim c = Run(f.Btn_総括票2国保)
                 Assert.Equal({"データなし|該当するデータはありません。"}, c.Messages)
                 Assert.Empty(c.Reports)
             Finally
@@ -138,11 +138,11 @@ Public Class SummaryPrintTests
         Using install = MakeInstall()
             Dim f = Start()
             Try
-                Dim shot = Run(f, f.Btn_総括票2その他).Reports.Single()
+                Dim shot = Run(f.Btn_総括票2その他).Reports.Single()
                 Assert.Equal("R集計表（総括票２その他）.rpt", shot.FileName)
                 Assert.Equal({"232017 1 900 630 1"}, Claims(shot))
                 f.Cmb_保険種別.SelectedIndex = 4             ' 健康保険（協）: totalled elsewhere
-                Assert.Equal({"データなし|該当するデータはありません。"}, Run(f, f.Btn_総括票2その他).Messages)
+                Assert.Equal({"データなし|該当するデータはありません。"}, Run(f.Btn_総括票2その他).Messages)
             Finally
                 f.Close()
             End Try

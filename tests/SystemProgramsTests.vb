@@ -7,19 +7,6 @@ Imports Xunit
 ''' </summary>
 Public Class SystemProgramsTests
 
-    ''' <summary>All rows of a query on another month's database.</summary>
-    Private Shared Function 表(file As String, text As String) As DataTable
-        Using cnn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file & ";FailIfMissing=True")
-            cnn.Open()
-            Using cmd = cnn.CreateCommand()
-                cmd.CommandText = text
-                Dim table As New DataTable()
-                table.Load(cmd.ExecuteReader())
-                Return table
-            End Using
-        End Using
-    End Function
-
     Private Shared Function Ini(install As TestInstall, name As String) As String
         Return File.ReadAllText(Path.Combine(install.Root, "Exe", name)).Replace(vbCr, "")
     End Function
@@ -67,17 +54,17 @@ Public Class SystemProgramsTests
             Assert.True(f.IsDisposed)
 
             Dim 翌月 As String = install.MonthFile("202411")
-            Assert.Equal(#11/1/2024#, CDate(表(翌月, "SELECT 月度 FROM [M_管理]").Rows(0)(0)))
-            Dim 患者 = 表(翌月, "SELECT 患者ID, 年齢, 集計月度, [領収書（年）], [領収書（その他）], 返戻FLG, 初検料FLG FROM [E_患者シート] ORDER BY 患者ID")
+            Assert.Equal(#11/1/2024#, CDate(TestInstall.QueryFile(翌月, "SELECT 月度 FROM [M_管理]").Rows(0)(0)))
+            Dim 患者 = TestInstall.QueryFile(翌月, "SELECT 患者ID, 年齢, 集計月度, [領収書（年）], [領収書（その他）], 返戻FLG, 初検料FLG FROM [E_患者シート] ORDER BY 患者ID")
             Assert.Equal({74, 73}, 患者.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("年齢"))))
             For Each r As DataRow In 患者.Rows
                 Assert.Equal(#11/1/2024#, CDate(r("集計月度")))
                 Assert.Equal("", r("領収書（年）"))
                 Assert.Equal(0, CInt(r("領収書（その他）")) + CInt(r("返戻FLG")) + CInt(r("初検料FLG")))
             Next
-            Dim 傷病 = 表(翌月, "SELECT 施術経過所見, 加療期間許可FLG, 施術報告書交付FLG, [交付日（月）] FROM [E_患者シート（傷病）]").Rows(0)
+            Dim 傷病 = TestInstall.QueryFile(翌月, "SELECT 施術経過所見, 加療期間許可FLG, 施術報告書交付FLG, [交付日（月）] FROM [E_患者シート（傷病）]").Rows(0)
             Assert.Equal({"", "0", "0", "0"}, 傷病.ItemArray.Select(Function(v) v.ToString()))
-            Assert.Equal(0, 表(翌月, "SELECT * FROM [E_患者シート（施術）]").Rows.Count)
+            Assert.Equal(0, TestInstall.QueryFile(翌月, "SELECT * FROM [E_患者シート（施術）]").Rows.Count)
             ' the month updated from is left as it was
             Assert.Equal(1, CInt(install.Scalar("SELECT COUNT(*) FROM [E_患者シート（施術）]")))
             Assert.Equal(1, CInt(install.Scalar("SELECT 返戻FLG FROM [E_患者シート] WHERE 患者ID='0001'")))
@@ -138,7 +125,7 @@ Public Class SystemProgramsTests
                 Next
                 ' Ver241001 would have split the name before 会長
                 For Each file In {"202409", "202410"}.Select(Function(m) install.MonthFile(m))
-                    Assert.Equal("岐阜県鍼灸マッサージ師会 会長 岐阜太郎", 表(file, "SELECT 代理人名 FROM [M_機関]").Rows(0)(0))
+                    Assert.Equal("岐阜県鍼灸マッサージ師会 会長 岐阜太郎", TestInstall.QueryFile(file, "SELECT 代理人名 FROM [M_機関]").Rows(0)(0))
                 Next
                 Assert.Contains("[レセプト様式]" & vbLf & "TYPE=1", Ini(install, "余白設定.INI"))
             Finally

@@ -82,7 +82,12 @@ Public Class TestInstall
 
     ''' <summary>All rows of a query on the month's database.</summary>
     Public Function Query(text As String, ParamArray values() As Object) As DataTable
-        Using cnn = Open(DataFile), cmd = Command(cnn, text, values), rdr = cmd.ExecuteReader()
+        Return QueryFile(DataFile, text, values)
+    End Function
+
+    ''' <summary>All rows of a query on a database file, e.g. another month's (MonthFile).</summary>
+    Public Shared Function QueryFile(file As String, text As String, ParamArray values() As Object) As DataTable
+        Using cnn = Open(file), cmd = Command(cnn, text, values), rdr = cmd.ExecuteReader()
             Dim table As New DataTable()
             table.Load(rdr)
             Return table

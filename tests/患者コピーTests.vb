@@ -22,14 +22,6 @@ Public Class 患者コピーTests
         Return install
     End Function
 
-    Private Shared Function Rows(file As String, sql As String) As DataRowCollection
-        Dim table As New DataTable()
-        Using adapter As New Mono.Data.Sqlite.SqliteDataAdapter(sql, "Data Source=" & file & ";FailIfMissing=True")
-            adapter.Fill(table)
-        End Using
-        Return table.Rows
-    End Function
-
     Private Shared Function OpenForm() As 患者コピー
         Dim f As 患者コピー = Z_患者コピー.My.MyProject.Forms.患者コピー
         f.Show()
@@ -70,13 +62,13 @@ Public Class 患者コピーTests
                 f.Close()
             End Try
             Dim file As String = install.MonthFile("202411")
-            Dim p = Rows(file, "SELECT 患者名,年齢,集計月度,[領収書（材料代）],機関ID FROM [E_患者シート] WHERE 患者ID='0002'")(0)
+            Dim p = TestInstall.QueryFile(file, "SELECT 患者名,年齢,集計月度,[領収書（材料代）],機関ID FROM [E_患者シート] WHERE 患者ID='0002'").Rows(0)
             Assert.Equal({"山田太郎", "79", "2024/11/01", "0", "1"}, {CStr(p(0)), CStr(p(1)), CDate(p(2)).ToString("yyyy/MM/dd"), CStr(p(3)), CStr(p(4))})
-            Dim d = Rows(file, "SELECT 傷病名,施術経過所見,加療期間許可FLG,初療年月日 FROM [E_患者シート（傷病）] WHERE 患者ID='0002'")(0)
+            Dim d = TestInstall.QueryFile(file, "SELECT 傷病名,施術経過所見,加療期間許可FLG,初療年月日 FROM [E_患者シート（傷病）] WHERE 患者ID='0002'").Rows(0)
             Assert.Equal({"腰痛症", "", "0", "2020/01/15"}, {CStr(d(0)), CStr(d(1)), CStr(d(2)), CDate(d(3)).ToString("yyyy/MM/dd")})
-            Assert.Equal("岐阜市1-1", Rows(file, "SELECT 住所 FROM [E_患者シート（保険証）] WHERE 患者ID='0002'")(0)(0))
-            Assert.Equal("自宅", Rows(file, "SELECT 前患家名 FROM [E_患者シート（往療）] WHERE 患者ID='0002'")(0)(0))
-            Assert.Equal("別人", Rows(file, "SELECT 患者名 FROM [E_患者シート] WHERE 患者ID='0001'")(0)(0))
+            Assert.Equal("岐阜市1-1", TestInstall.QueryFile(file, "SELECT 住所 FROM [E_患者シート（保険証）] WHERE 患者ID='0002'").Rows(0)(0))
+            Assert.Equal("自宅", TestInstall.QueryFile(file, "SELECT 前患家名 FROM [E_患者シート（往療）] WHERE 患者ID='0002'").Rows(0)(0))
+            Assert.Equal("別人", TestInstall.QueryFile(file, "SELECT 患者名 FROM [E_患者シート] WHERE 患者ID='0001'").Rows(0)(0))
         End Using
     End Sub
 

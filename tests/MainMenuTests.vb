@@ -17,10 +17,6 @@ Public Class MainMenuTests
         Return menu
     End Function
 
-    Private Shared Function Ini(install As TestInstall, name As String) As String
-        Return File.ReadAllText(Path.Combine(install.Root, "Exe", name)).Replace(vbCr, "")
-    End Function
-
     ''' <summary>The ids of this process's child processes (the programs the menu started).</summary>
     Private Shared Function 子プロセス() As List(Of Integer)
         Dim ids As New List(Of Integer)
@@ -98,7 +94,7 @@ Public Class MainMenuTests
                 Click(menu.Btn_月度切替)
             End Using
             Assert.Equal({"令和6年10月度", "令和6年9月度", "令和6年8月度"}, shown)
-            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202409", Ini(install, "環境設定.INI"))
+            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202409", install.ReadIni("環境設定.INI"))
             Assert.Equal("202409", Module_MENU.Dataフォルダ)
             Assert.Equal("2024/09/01", Module_ALL.M月度)
             Assert.Equal("鍼フォニー [令和6年 9月度]", menu.lbl_見出.Text)
@@ -121,7 +117,7 @@ Public Class MainMenuTests
                 Click(menu.Btn_施術者切替)
             End Using
             Assert.Equal({"", "鍼　花子"}, names)
-            Assert.Contains("[PERSON]" & vbLf & "NO=2", Ini(install, "環境設定.INI"))
+            Assert.Contains("[PERSON]" & vbLf & "NO=2", install.ReadIni("環境設定.INI"))
             Assert.Equal(2L, CLng(install.Scalar("SELECT 機関ID FROM [M_管理]")))
             Assert.Equal("（施術者） 鍼　花子", menu.lbl_施術者名.Text)
         End Using
@@ -212,7 +208,7 @@ Public Class MainMenuTests
                 Assert.Equal({"バックアップを開始しますが、よろしいですか？", "バックアップ先を確認して下さい"}, answers.Texts)
                 dlg.Close()
             End Using
-            Assert.Contains("[BACKUP]" & vbLf & "DRIVE=D", Ini(install, "環境設定.INI"))
+            Assert.Contains("[BACKUP]" & vbLf & "DRIVE=D", install.ReadIni("環境設定.INI"))
         End Using
     End Sub
 

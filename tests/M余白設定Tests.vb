@@ -45,10 +45,10 @@ Public Class M余白設定Tests
             End Using
             Assert.False(f.Visible)
 
-            Dim ini As String = File.ReadAllText(Path.Combine(install.Root, "Exe", "余白設定.INI"))
-            Assert.Contains("[施術録(表面)]" & vbLf & "TOPMARGIN=1.50" & vbLf & "LEFTMARGIN=1.00" & vbLf & "BOTTOMMARGIN=0.50", ini.Replace(vbCr, ""))
+            Dim ini As String = install.ReadIni("余白設定.INI")
+            Assert.Contains("[施術録(表面)]" & vbLf & "TOPMARGIN=1.50" & vbLf & "LEFTMARGIN=1.00" & vbLf & "BOTTOMMARGIN=0.50", ini)
             Assert.Contains("RIGHTMARGIN=1.25", ini)
-            Assert.Contains("[領収書]" & vbLf & "SIZE=4", ini.Replace(vbCr, ""))
+            Assert.Contains("[領収書]" & vbLf & "SIZE=4", ini)
 
             f = OpenForm()
             Try

@@ -1,4 +1,3 @@
-Imports System.IO
 Imports Xunit
 Imports M_料金参照
 
@@ -54,7 +53,7 @@ Public Class M料金参照Tests
             Assert.Equal(180, CInt(install.Scalar("SELECT 温罨料金 FROM [M_マッサージ料金] WHERE 料金FLG=0 AND 部位数=1")))
             Assert.Equal(2800, CInt(install.Scalar("SELECT 往療料金 FROM [M_往療料金] WHERE 料金FLG=1 AND 料金ID=2")))
             Assert.Equal(500, CInt(install.Scalar("SELECT 施術報告書交付料 FROM [M_管理]")))
-            Dim ini As String = File.ReadAllText(Path.Combine(install.Root, "Exe", "余白設定.INI")).Replace(vbCr, "")
+            Dim ini As String = install.ReadIni("余白設定.INI")
             Assert.Contains("[保険請求端数処理]" & vbLf & "DAY=0" & vbLf & "MONTH=1", ini)
 
             f = OpenForm()

@@ -7,10 +7,6 @@ Imports Xunit
 ''' </summary>
 Public Class SystemProgramsTests
 
-    Private Shared Function Ini(install As TestInstall, name As String) As String
-        Return File.ReadAllText(Path.Combine(install.Root, "Exe", name)).Replace(vbCr, "")
-    End Function
-
     ''' <summary>月次更新 as its Load leaves it after the key check: the open month's database, the month and the next one.</summary>
     Private Shared Function 月次更新を開く() As G_月次更新.月次更新
         Dim f = G_月次更新.My.MyProject.Forms.月次更新
@@ -68,7 +64,7 @@ Public Class SystemProgramsTests
             ' the month updated from is left as it was
             Assert.Equal(1, CInt(install.Scalar("SELECT COUNT(*) FROM [E_患者シート（施術）]")))
             Assert.Equal(1, CInt(install.Scalar("SELECT 返戻FLG FROM [E_患者シート] WHERE 患者ID='0001'")))
-            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202411", Ini(install, "環境設定.INI"))
+            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202411", install.ReadIni("環境設定.INI"))
 
             f = 月次更新を開く()
             Using answers As New Answerer()
@@ -90,7 +86,7 @@ Public Class SystemProgramsTests
                 Assert.StartsWith("月次更新は、失敗しました。（datファイルがありません）", answers.Texts(2))
             End Using
             Assert.False(Directory.Exists(Path.Combine(install.Root, "Data", "202411")))
-            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202410", Ini(install, "環境設定.INI"))
+            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202410", install.ReadIni("環境設定.INI"))
         End Using
     End Sub
 
@@ -127,7 +123,7 @@ Public Class SystemProgramsTests
                 For Each file In {"202409", "202410"}.Select(Function(m) install.MonthFile(m))
                     Assert.Equal("岐阜県鍼灸マッサージ師会 会長 岐阜太郎", TestInstall.QueryFile(file, "SELECT 代理人名 FROM [M_機関]").Rows(0)(0))
                 Next
-                Assert.Contains("[レセプト様式]" & vbLf & "TYPE=1", Ini(install, "余白設定.INI"))
+                Assert.Contains("[レセプト様式]" & vbLf & "TYPE=1", install.ReadIni("余白設定.INI"))
             Finally
                 For Each d In {"Exe", "Reports", "SysRestore"}
                     Directory.Delete(Path.Combine(更新元, d), True)

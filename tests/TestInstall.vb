@@ -121,6 +121,11 @@ Public Class TestInstall
         IO.File.WriteAllLines(file, lines, New UTF8Encoding(False))
     End Sub
 
+    ''' <summary>The text of an INI file in Exe, its line ends as vbLf.</summary>
+    Public Function ReadIni(fileName As String) As String
+        Return File.ReadAllText(Path.Combine(Root, "Exe", fileName)).Replace(vbCr, "")
+    End Function
+
     ''' <summary>The repository's setup folder (schema, INI files), found above the test binaries.</summary>
     Public Shared ReadOnly Property SetupFolder As String
         Get

@@ -234,10 +234,7 @@ Public Class CalculationTests
             Dim file As String = install.AddMonth(m)
             TestInstall.Execute(file, "INSERT INTO [E_患者シート] (患者ID, 患者名, 機関ID, 集計月度, ﾃﾞｰﾀ登録日, [生年月日（年号）], [生年月日（年）], [生年月日（月）], [生年月日（日）]) " &
                                 "VALUES ('0009', '山田花子', 1, '2024-08-01 00:00:00', '2024-08-01 00:00:00', 3, 20, 3, 5)")
-            TestInstall.Execute(file, "INSERT INTO [E_患者シート（施術）] (患者ID) VALUES ('0009')")
-            For d As Integer = 1 To If(m = "202408", 16, 10)
-                TestInstall.Execute(file, "UPDATE [E_患者シート（施術）] SET 施術A" & d & "=1 WHERE 患者ID='0009'")
-            Next
+            TestInstall.Treat(file, "0009", Enumerable.Range(1, If(m = "202408", 16, 10)))
         Next
         患者("0005", 0, 2, "2023-05-10 00:00:00", 追加)
         install.Sql("UPDATE [E_患者シート（傷病）] SET [初療年月日（日）]=10 WHERE 患者ID='0005'")

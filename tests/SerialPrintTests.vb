@@ -32,8 +32,7 @@ Public Class SerialPrintTests
         install.Sql("INSERT INTO [E_患者シート（傷病）] (患者ID, 初療年月日, [初療年月日（日）]) VALUES (?, ?, ?)", id, first & " 00:00:00", CInt(first.Substring(8)))
         install.Sql("INSERT INTO [E_患者シート（保険証）] (患者ID, 保険者番号, 住所) VALUES (?, '212001', '岐阜市5')", id)
         install.Sql("INSERT INTO [E_患者シート（人体図）] (患者ID, 前体幹) VALUES (?, 1)", id)
-        install.Sql("INSERT INTO [E_患者シート（施術）] (患者ID" & String.Concat(days.Select(Function(d) ", 施術A" & d)) & ") VALUES (?" &
-                    String.Concat(days.Select(Function(d) ", 1")) & ")", id)
+        TestInstall.Treat(install.DataFile, id, days)
     End Sub
 
     Private Shared Function Start() As 連続印刷

@@ -34,8 +34,7 @@ Public Class SummaryPrintTests
                     id, name, If(needle > 0, 1, 0), relation, insurance, share, parts, needle, month, returned)
         install.Sql("INSERT INTO [E_患者シート（傷病）] (患者ID, 初療年月日) VALUES (?, '2024-08-05 00:00:00')", id)
         install.Sql("INSERT INTO [E_患者シート（保険証）] (患者ID, 保険者番号, 保険者名, 被保険者名) VALUES (?,?,?,?)", id, insurer, "保険者" & insurer, name)
-        install.Sql("INSERT INTO [E_患者シート（施術）] (患者ID" & String.Concat(days.Select(Function(d) ", 施術A" & d)) & ") VALUES (?" &
-                    String.Concat(days.Select(Function(d) ", 1")) & ")", id)
+        TestInstall.Treat(install.DataFile, id, days)
     End Sub
 
     Private Shared Function Start() As 集計表

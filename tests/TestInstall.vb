@@ -100,6 +100,12 @@ Public Class TestInstall
         End Using
     End Function
 
+    ''' <summary>A patient's calendar row (E_患者シート（施術）) in a month file, with 施術A on the given days.</summary>
+    Public Shared Sub Treat(file As String, id As String, days As IEnumerable(Of Integer))
+        Execute(file, "INSERT INTO [E_患者シート（施術）] (患者ID," & String.Join(",", days.Select(Function(d) "施術A" & d)) &
+                ") VALUES (?" & String.Concat(days.Select(Function(d) ",1")) & ")", id)
+    End Sub
+
     ''' <summary>Sets key=value in [section] of an INI file in Exe (UTF-8), adding what is absent.</summary>
     Public Sub WriteIni(fileName As String, section As String, key As String, value As String)
         Dim file As String = Path.Combine(Root, "Exe", fileName)

@@ -5,12 +5,6 @@ Imports Z_要加療期間確認
 Public Class 要加療期間確認Tests
     Private Const Patient As String = "INSERT INTO [E_患者シート] (患者ID,患者名,ﾌﾘｶﾞﾅ,生年月日（年号）,生年月日（年）,生年月日（月）,生年月日（日）,機関ID,集計月度,ﾃﾞｰﾀ登録日) VALUES (?,?,?,3,20,1,2,1,'2024-10-01 00:00:00','2024-10-01 00:00:00')"
 
-    ''' <summary>A calendar row of a month file with treatments on days 1 to n.</summary>
-    Private Shared Sub Treat(file As String, id As String, n As Integer)
-        TestInstall.Execute(file, "INSERT INTO [E_患者シート（施術）] (患者ID," & String.Join(",", Enumerable.Range(1, n).Select(Function(d) "施術A" & d)) &
-                            ") VALUES (?" & String.Concat(Enumerable.Repeat(",1", n)) & ")", id)
-    End Sub
-
     ''' <summary>
     ''' 202410 with 24 patients, listed by end date: 0004 no period (日付不正), 0003 ended in August
     ''' (期限切れ, permitted), 0001 right (report issued in July, treated 10+17+6 days in Aug-Oct),
@@ -22,7 +16,7 @@ Public Class 要加療期間確認Tests
         For i = 1 To 24
             Dim id As String = i.ToString("0000")
             install.Sql(Patient, id, If(i <= 4, names(i), "患者" & i), "ｶﾅ" & id)
-            Treat(install.DataFile, id, If(i = 1, 6, 2))
+            TestInstall.Treat(install.DataFile, id, Enumerable.Range(1, If(i = 1, 6, 2)))
         Next
         install.Sql("INSERT INTO [E_患者シート（傷病）] (患者ID,初療年月日) SELECT 患者ID,'2020-01-15 00:00:00' FROM [E_患者シート]")
         Dim period = "UPDATE [E_患者シート（傷病）] SET 同意要加療期間_自（年号）='令和',同意要加療期間_自（年）=6,同意要加療期間_自（月）=?,同意要加療期間_自（日）=?," &
@@ -36,7 +30,7 @@ Public Class 要加療期間確認Tests
         For Each m In {"202408", "202409"}
             Dim file As String = install.AddMonth(m)
             TestInstall.Execute(file, Patient, "0001", "山田太郎", "ﾔﾏﾀﾞ")
-            Treat(file, "0001", If(m = "202408", 10, 17))
+            TestInstall.Treat(file, "0001", Enumerable.Range(1, If(m = "202408", 10, 17)))
         Next
         Return install
     End Function

@@ -82,8 +82,6 @@ Public Class FormPrintTests
     <Fact>
     Public Sub Print_NothingChecked_BadCount_ThenTheCopies()
         Using install As New TestInstall()
-            Dim folder = Path.Combine(install.Root, "Printed")
-            Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", folder)
             Dim f = Start()
             Try
                 Using catcher As New Answerer()
@@ -96,19 +94,18 @@ Public Class FormPrintTests
                     Assert.Equal({"入力エラー|[印刷物]を確認してください。", "印刷|印刷を開始しますが、よろしいですか？",
                                   "入力エラー|[印刷枚数]を確認してください。（1枚以上で指定）", "印刷|印刷を開始しますが、よろしいですか？",
                                   "入力エラー|[印刷枚数]を確認してください。"}, catcher.Messages)
-                    Assert.False(Directory.Exists(folder))
+                    Assert.False(Directory.Exists(install.PrintFolder))
 
                     f.Chk_総括票1国保.Checked = True
                     f.印刷枚数.Text = "2"
                     f.Btn_印刷.PerformClick()
                     Assert.Empty(catcher.Reports)
                 End Using
-                Dim printed = Directory.GetFiles(folder).OrderBy(Function(x) x).Select(Function(x) XDocument.Load(x).Root).ToList()
+                Dim printed = install.Printed()
                 Assert.Equal({"R施術録表面", "R施術録表面", "R集計表（総括票１国連）", "R集計表（総括票１国連）"}, printed.Select(Function(x) x.Attribute("Name").Value))
                 ' [施術録(表面)] margins 1.00 cm = 567 twips
                 Assert.Equal("567,567,567,567", printed(0).Element("PrintOptions").Attribute("Margins").Value)
             Finally
-                Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", Nothing)
                 f.Close()
             End Try
         End Using

@@ -448,8 +448,6 @@ Public Class PatientSheetTests
     <Fact>
     Public Sub PrintSheet_PrintAll_PrintsTheRecordsTheClaimAndTheEnabledReports()
         Using install As New TestInstall("202409")
-            Dim folder = Path.Combine(install.Root, "Printed")
-            Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", folder)
             Dim f = Start()
             Try
                 Dim p = OpenPrintSheetOfLongTermPatient(f)
@@ -457,14 +455,13 @@ Public Class PatientSheetTests
                     p.Btn_全印刷.PerformClick()
                     Assert.Equal(5, answers.Messages.Count)
                 End Using
-                Dim printed = Directory.GetFiles(folder).OrderBy(Function(x) x).Select(Function(x) XDocument.Load(x).Root).ToList()
+                Dim printed = install.Printed()
                 Assert.Equal({"R施術録表面.rpt", "R施術録裏面.rpt", "Rレセプト旧様式.rpt", "R往療内訳表.rpt", "R状態記入書.rpt"},
                              printed.Select(Function(x) Path.GetFileName(x.Attribute("FileName").Value.Replace("\", "/"))))
                 Dim patient = printed(2).Elements("Table").Single(Function(t) t.Attribute("Name").Value = "tblレセプト患者").Element("Row")
                 Assert.Equal("山田太郎", patient.Elements("Field").Single(Function(x) x.Attribute("Name").Value = "患者名").Value)
                 p.Close()
             Finally
-                Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", Nothing)
                 Finish(f)
             End Try
         End Using

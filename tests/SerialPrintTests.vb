@@ -1,4 +1,3 @@
-Imports System.IO
 Imports Xunit
 Imports E_連続印刷
 
@@ -215,8 +214,6 @@ Public Class SerialPrintTests
     <Fact>
     Public Sub BatchPrint_YesPrints_CancelStopsTheRun_NextRunStartsAgain()
         Using install = MakeInstall()
-            Dim folder = Path.Combine(install.Root, "Printed")
-            Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", folder)
             Dim f = Start()
             Try
                 f.Chk_施術録表.Checked = True
@@ -231,7 +228,7 @@ Public Class SerialPrintTests
                     f.Btn_印刷.PerformClick()
                     Assert.Equal(3, c.Messages.Count)
                 End Using
-                Dim printed = Directory.GetFiles(folder).OrderBy(Function(x) x).Select(Function(x) XDocument.Load(x).Root).ToList()
+                Dim printed = install.Printed()
                 Assert.Equal({"R施術録表面", "Rレセプト", "Rレセプト"}, printed.Select(Function(x) x.Attribute("Name").Value))
                 ' [施術録(表面)] 1.00 cm, [レセプト] 0.75 cm in twips
                 Assert.Equal({"567,567,567,567", "425,425,425,425"}, printed.Take(2).Select(Function(x) x.Element("PrintOptions").Attribute("Margins").Value))
@@ -240,7 +237,6 @@ Public Class SerialPrintTests
                     Select(Function(r) r.Elements("Field").First().Value))
                 Assert.Equal({"0001", "0003"}, printed.Skip(1).Select(flagged))
             Finally
-                Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", Nothing)
                 f.Close()
             End Try
         End Using

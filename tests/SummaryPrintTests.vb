@@ -1,4 +1,3 @@
-Imports System.IO
 Imports Xunit
 Imports E_集計印刷
 
@@ -60,8 +59,6 @@ Public Class SummaryPrintTests
     <Fact>
     Public Sub Start_ThenTheSummarySheet_PerPatient_WithTheFee_PrintedFromThePreview()
         Using install = MakeInstall()
-            Dim folder = Path.Combine(install.Root, "Printed")
-            Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", folder)
             Dim f = Start()
             Try
                 Assert.Equal({" [ 令和6年10月分 ]", "山田一郎", "（全て）"}, {f.lbl_当月度.Text, f.lbl_施術者名.Text, f.Cmb_保険種別.Text})
@@ -82,11 +79,10 @@ Public Class SummaryPrintTests
                 Assert.Equal(530, shot.Params("sub手数料額"))
                 Assert.Equal({"令和", "06", "10"}, {shot.Params("月度（年号）").ToString, shot.Params("月度（年）").ToString, shot.Params("月度（月）").ToString})
 
-                Dim printed = XDocument.Load(Directory.GetFiles(folder).Single()).Root
+                Dim printed = install.Printed().Single()
                 Assert.Equal("R集計表（総括表）", printed.Attribute("Name").Value)
                 Assert.Equal("567,425,567,425", printed.Element("PrintOptions").Attribute("Margins").Value)
             Finally
-                Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", Nothing)
                 f.Close()
             End Try
         End Using

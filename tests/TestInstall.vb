@@ -5,8 +5,9 @@ Imports Mono.Data.Sqlite
 ''' <summary>
 ''' A throwaway installation folder, laid out as start.sh lays one out: Exe with the INI files
 ''' (setup/Exe) and 郵便番号.dat (setup/zip.sql), Data\yyyyMM\鍼フォニー.dat made from setup/schema.sql
-''' with M_管理.月度 set to the month, 環境設定.INI [DATASOURCE] NAME pointing at it, Reports, and the
-''' registry value that GetAppPath reads pointing at the folder.
+''' with M_管理.月度 set to the month, 環境設定.INI [DATASOURCE] NAME pointing at it, Reports, the
+''' registry value that GetAppPath reads pointing at the folder, and CRYSTAL_PRINT_FOLDER naming
+''' its Printed folder (cleared again by Dispose).
 ''' </summary>
 Public Class TestInstall
     Implements IDisposable
@@ -34,6 +35,7 @@ Public Class TestInstall
         AddMonth(yearMonth)
         WriteIni("環境設定.INI", "DATASOURCE", "NAME", yearMonth)
         Microsoft.Win32.Registry.SetValue(RegistryKey, "ApplicationPath", Root)
+        Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", PrintFolder)
     End Sub
 
     ''' <summary>The month's database, Data\yyyyMM\鍼フォニー.dat.</summary>
@@ -49,6 +51,18 @@ Public Class TestInstall
             Return Path.Combine(Root, "Exe", "郵便番号.dat")
         End Get
     End Property
+
+    ''' <summary>The folder CRYSTAL_PRINT_FOLDER names, Printed: the Crystal stand-in writes what is printed there (made by the first print).</summary>
+    Public ReadOnly Property PrintFolder As String
+        Get
+            Return Path.Combine(Root, "Printed")
+        End Get
+    End Property
+
+    ''' <summary>The printed reports' XML roots, in the order they were printed (the file names begin with the time).</summary>
+    Public Function Printed() As List(Of XElement)
+        Return Directory.GetFiles(PrintFolder).OrderBy(Function(x) x).Select(Function(x) XDocument.Load(x).Root).ToList()
+    End Function
 
     Public Function MonthFile(yearMonth As String) As String
         Return Path.Combine(Root, "Data", yearMonth, "鍼フォニー.dat")
@@ -177,6 +191,7 @@ Public Class TestInstall
 
     Public Sub Dispose() Implements IDisposable.Dispose
         RemoveRegistryValue()
+        Environment.SetEnvironmentVariable("CRYSTAL_PRINT_FOLDER", Nothing)
         Try
             Directory.Delete(Root, True)
         Catch ex As IOException

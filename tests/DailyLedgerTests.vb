@@ -15,9 +15,7 @@ Public Class DailyLedgerTests
     <Fact>
     Public Sub Day_Opened_RowsEntered_InsertedDeleted_RefusedThenSaved_AndShownAgain()
         Using install As New TestInstall()
-            Dim f As New 日計表()
-            f.Show()
-            Application.DoEvents()
+            Dim f = Shown(New 日計表())
             Try
                 Raise(f, "OnMouseWheel", New MouseEventArgs(MouseButtons.None, 0, 0, 0, -120))   ' the date box has focus: nothing scrolls
                 Assert.Equal(0, f.VScrollBar.Value)

@@ -36,9 +36,7 @@ Public Class MainMenuTests
     Public Sub Start_StopsAtTheUsbKeyCheck()
         Using install As New TestInstall(), answers As New Answerer()
             鍼フォニー.My.MyProject.Forms.メインメニュー = Nothing
-            Dim menu = 鍼フォニー.My.MyProject.Forms.メインメニュー
-            menu.Show()
-            Application.DoEvents()
+            Dim menu = Shown(鍼フォニー.My.MyProject.Forms.メインメニュー)
             Assert.Contains("【認証失敗】USBキーが認証できません", answers.Texts.Single())
             Assert.True(menu.IsDisposed)
             Assert.Equal("鍼フォニー　起動中・・・", menu.lbl_見出.Text)

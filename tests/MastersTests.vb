@@ -12,12 +12,6 @@ Public Class MastersTests
         Return CType(Activator.CreateInstance(exe.GetType("M_保険者番号.M保険者番号")), Form)
     End Function
 
-    Private Shared Function Open(f As Form) As Form
-        f.Show()
-        Application.DoEvents()
-        Return f
-    End Function
-
     Private Shared Function Box(f As Form, name As String) As TextBox
         Return CType(f.Controls.Find(name, True).Single(), TextBox)
     End Function
@@ -57,7 +51,7 @@ Public Class MastersTests
             For i = 1 To 25
                 install.Sql("INSERT INTO [M_保険者番号] VALUES (?,?,?)", (210000 + i).ToString(), "保険者" & i, "所在地" & i)
             Next
-            Dim f = Open(New M_保険者番号.M保険者番号())
+            Dim f = Shown(New M_保険者番号.M保険者番号())
             For Each c In {
                 New With {.Cd = "", .Name = "保険者2", .Text = "[保険者番号]を確認してください。(2行目)"},
                 New With {.Cd = "210002", .Name = "", .Text = "[保険者名]を確認してください。(2行目)"},
@@ -88,7 +82,7 @@ Public Class MastersTests
             Assert.Null(install.Scalar("SELECT 保険者名 FROM [M_保険者番号] WHERE 保険者番号=?", (210000 + top + 1).ToString()))
             Assert.Equal({"215000 挿入 ", "220001 新保険者 "}, Column(install, "SELECT * FROM [M_保険者番号] WHERE 保険者番号>'210025'"))
 
-            f = Open(New M_保険者番号.M保険者番号())
+            f = Shown(New M_保険者番号.M保険者番号())
             For i = 1 To 6
                 KeyDown(Box(f, "txt_CD19"), Keys.Down)
             Next
@@ -103,7 +97,7 @@ Public Class MastersTests
             For i = 1 To 25
                 install.Sql("INSERT INTO [M_保険者番号（後期高齢者）] VALUES (?,?,?,?)", (39210000 + i).ToString(), "広域" & i, "市" & i, "所" & i)
             Next
-            Dim f = Open(New後高())
+            Dim f = Shown(New後高())
             Dim top = WheelDown(f)
             Dim n = (25 - top).ToString("00")                 ' row 26, the first empty one
             Box(f, "txt_CD" & n).Text = "39220001"
@@ -126,7 +120,7 @@ Public Class MastersTests
                          Column(install, "SELECT * FROM [M_保険者番号（後期高齢者）] WHERE 保険者番号 IN ('39210020','39210021','39210022')"))
             Assert.Equal({"39215000 挿入 挿入市 ", "39220001 新広域 新市 "}, Column(install, "SELECT * FROM [M_保険者番号（後期高齢者）] WHERE 保険者番号>'39210025'"))
 
-            f = Open(New後高())
+            f = Shown(New後高())
             top = WheelDown(f)
             Assert.Equal({"39215000", "39220001"}, {Box(f, "txt_CD" & (24 - top).ToString("00")).Text, Box(f, "txt_CD" & (25 - top).ToString("00")).Text})
             f.Close()
@@ -139,9 +133,7 @@ Public Class MastersTests
             For Each r In {({"210001", "保険者A", "岐阜市"}), ({"210002", "保険者B", "大垣市"}), ({"6210003", "組合C", "岐阜市"}), ({"21000", "短番号", "関市"})}
                 install.Sql("INSERT INTO [M_保険者番号] VALUES (?,?,?)", r(0), r(1), r(2))
             Next
-            Dim f As New M_印刷設定.M印刷設定()
-            f.Show()
-            Application.DoEvents()
+            Dim f = Shown(New M_印刷設定.M印刷設定())
             Dim seen As New List(Of String)
             Dim pick As New System.Windows.Forms.Timer() With {.Interval = 100}
             AddHandler pick.Tick,
@@ -180,7 +172,7 @@ Public Class MastersTests
             For i = 1 To 45
                 install.Sql("INSERT INTO [M_傷病] VALUES (?,?,0)", i + 9, "傷病" & i)
             Next
-            Dim f = Open(New M_傷病名.M傷病名())
+            Dim f = Shown(New M_傷病名.M傷病名())
             Assert.Equal("傷病1", Box(f, "txt_名称00").Text)       ' 鍼灸FLG 1 names are not listed
             Dim top = WheelDown(f)
             Assert.Equal("傷病45", Box(f, "txt_名称" & (44 - top).ToString("00")).Text)
@@ -197,7 +189,7 @@ Public Class MastersTests
             Assert.Equal({$"{id} 挿入", $"{id + 1} 傷病{top + 1}", $"{id + 2} 傷病{top + 3}", "55 新傷病"},
                          Column(install, $"SELECT 傷病ID, 傷病名 FROM [M_傷病] WHERE 傷病ID IN ({id},{id + 1},{id + 2},55)"))
 
-            f = Open(New M_傷病名.M傷病名())
+            f = Shown(New M_傷病名.M傷病名())
             top = WheelDown(f)
             Assert.Equal("新傷病", Box(f, "txt_名称" & (45 - top).ToString("00")).Text)
             f.Close()
@@ -210,7 +202,7 @@ Public Class MastersTests
             For i = 1 To 45
                 install.Sql("INSERT INTO [M_被保険者証記号] VALUES (?,?)", i, "記号" & i)
             Next
-            Dim f = Open(New M_被保険者証記号.M被保険者証記号())
+            Dim f = Shown(New M_被保険者証記号.M被保険者証記号())
             Dim top = WheelDown(f)
             Assert.Equal("記号45", Box(f, "txt_名称" & (44 - top).ToString("00")).Text)
             Box(f, "txt_名称" & (45 - top).ToString("00")).Text = "新記号"
@@ -224,7 +216,7 @@ Public Class MastersTests
             Assert.Equal({$"{top + 1} 挿入", $"{top + 2} 記号{top + 1}", $"{top + 3} 記号{top + 3}", "46 新記号"},
                          Column(install, $"SELECT * FROM [M_被保険者証記号] WHERE 被保険者証記号ｺｰﾄﾞ IN ({top + 1},{top + 2},{top + 3},46)"))
 
-            f = Open(New M_被保険者証記号.M被保険者証記号())
+            f = Shown(New M_被保険者証記号.M被保険者証記号())
             top = WheelDown(f)
             Assert.Equal("新記号", Box(f, "txt_名称" & (45 - top).ToString("00")).Text)
             f.Close()
@@ -237,7 +229,7 @@ Public Class MastersTests
             For i = 1 To 45
                 install.Sql("INSERT INTO [M_福祉番号] VALUES (?,?)", (8100 + i).ToString(), "町" & i)
             Next
-            Dim f = Open(New M_福祉番号.M福祉番号())
+            Dim f = Shown(New M_福祉番号.M福祉番号())
             For Each c In {
                 New With {.Cd = "", .Name = "町2", .Text = "[福祉番号]を確認してください。(2行目)"},
                 New With {.Cd = "8102", .Name = "", .Text = "[市町村名]を確認してください。(2行目)"},
@@ -265,7 +257,7 @@ Public Class MastersTests
             Assert.Null(install.Scalar("SELECT 市町村名 FROM [M_福祉番号] WHERE 福祉番号=?", (8100 + top + 1).ToString()))
             Assert.Equal({"8150 挿入町", "8200 新町"}, Column(install, "SELECT * FROM [M_福祉番号] WHERE 福祉番号>'8145'"))
 
-            f = Open(New M_福祉番号.M福祉番号())
+            f = Shown(New M_福祉番号.M福祉番号())
             top = WheelDown(f)
             Assert.Equal({"8150", "8200"}, {Box(f, "txt_CD" & (44 - top).ToString("00")).Text, Box(f, "txt_CD" & (45 - top).ToString("00")).Text})
             f.Close()

@@ -138,6 +138,13 @@ Friend Module UserActions
         Raise(c, "OnClick", EventArgs.Empty)
     End Sub
 
+    ''' <summary>The form shown, with the messages its showing posted handled.</summary>
+    Function Shown(Of T As Form)(f As T) As T
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
     Sub KeyDown(c As Control, key As Keys)
         Raise(c, "OnKeyDown", New KeyEventArgs(key))
     End Sub

@@ -5,10 +5,7 @@ Imports M_余白設定
 ''' <summary>017_M M_余白設定: the margins and print options of 余白設定.INI, shown and saved.</summary>
 Public Class M余白設定Tests
     Private Shared Function OpenForm() As M余白設定
-        Dim f As M余白設定 = M_余白設定.My.MyProject.Forms.M余白設定
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Shown(M_余白設定.My.MyProject.Forms.M余白設定)
     End Function
 
     <Fact>

@@ -15,10 +15,7 @@ Public Class M印刷設定Tests
     End Function
 
     Private Shared Function OpenForm() As M印刷設定
-        Dim f As New M印刷設定()
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Shown(New M印刷設定())
     End Function
 
     <Fact>

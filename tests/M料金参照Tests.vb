@@ -4,10 +4,7 @@ Imports M_料金参照
 ''' <summary>018_M M_料金参照: the fee tables of both rate sets, the issuance fee and the rounding.</summary>
 Public Class M料金参照Tests
     Private Shared Function OpenForm() As M料金参照
-        Dim f As New M料金参照()
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Shown(New M料金参照())
     End Function
 
     <Fact>

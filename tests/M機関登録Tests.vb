@@ -6,10 +6,7 @@ Public Class M機関登録Tests
     Private Shared Function OpenForm() As M機関登録
         ' Closing the main form closes the staff sheet for good; each run of the program has its own.
         Module_機関登録.F施術者シート = New 従事施術者Dialog()
-        Dim f As New M機関登録()
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Shown(New M機関登録())
     End Function
 
     ''' <summary>Chooses 処理区分 (0 新規, 1 修正, 2 削除) with Enter, then, but for 新規, the ID with Enter.</summary>

@@ -24,9 +24,7 @@ Public Class SystemProgramsTests
     <Fact>
     Public Sub MonthlyUpdate_Start_StopsAtTheUsbKeyCheck()
         Using install As New TestInstall(), answers As New Answerer()
-            Dim f = G_月次更新.My.MyProject.Forms.月次更新
-            f.Show()
-            Application.DoEvents()
+            Dim f = Shown(G_月次更新.My.MyProject.Forms.月次更新)
             Assert.Contains("【認証失敗】USBキーが認証できません", answers.Texts.Single())
             Assert.True(f.IsDisposed)
             Assert.False(Directory.Exists(Path.Combine(install.Root, "Data", "202411")))
@@ -109,9 +107,7 @@ Public Class SystemProgramsTests
             Next
             Try
                 Using answers As New Answerer()
-                    Dim form As New Install_アップデート.アップデート
-                    form.Show()
-                    Application.DoEvents()
+                    Dim form = Shown(New Install_アップデート.アップデート)
                     form.Btn_開始.PerformClick()
                     Assert.Equal({"アップデートを開始しますが　よろしいですか？",
                                   "アップデートが完了しました" & vbCrLf & "シンフォニーを起動し　正常動作を確認して下さい"}, answers.Texts)
@@ -136,9 +132,7 @@ Public Class SystemProgramsTests
     Public Sub Update_OutsideGifu_StopsWithItsMessage()
         Using install As New TestInstall(), answers As New Answerer()
             install.WriteIni("バージョン.INI", "SYSTEM", "PREFECTURE", "AICHI")
-            Dim form As New Install_アップデート.アップデート
-            form.Show()
-            Application.DoEvents()
+            Dim form = Shown(New Install_アップデート.アップデート)
             Assert.Equal("このシステムは【岐阜県バージョン】ではありません。" & vbCrLf & "アップデートは終了します。", answers.Texts.Single())
             Assert.True(form.IsDisposed)
         End Using
@@ -163,8 +157,7 @@ Public Class SystemProgramsTests
 
                 Dim form As New Z_システム復元.Z_システム復元
                 Using answers As New Answerer()
-                    form.Show()
-                    Application.DoEvents()
+                    Shown(form)
                     form.Btn_復元.PerformClick()
                     Assert.Equal({"バックアップ元を確認して下さい"}, answers.Texts)
                     form.Cmb_ドライブ.Items.Add("X：リムーバブルディスク")

@@ -23,10 +23,7 @@ Public Class 患者コピーTests
     End Function
 
     Private Shared Function OpenForm() As 患者コピー
-        Dim f As 患者コピー = Z_患者コピー.My.MyProject.Forms.患者コピー
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Shown(Z_患者コピー.My.MyProject.Forms.患者コピー)
     End Function
 
     <Fact>

@@ -36,10 +36,7 @@ Public Class 要加療期間確認Tests
     End Function
 
     Private Shared Function OpenForm() As 要加療期間確認
-        Dim f As New 要加療期間確認()
-        f.Show()
-        Application.DoEvents()
-        Return f
+        Return Shown(New 要加療期間確認())
     End Function
 
     <Fact>

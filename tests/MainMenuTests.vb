@@ -167,23 +167,24 @@ Public Class MainMenuTests
                 File.Copy(Path.Combine(bin, "M_傷病名.exe"), Path.Combine(install.Root, "Exe", name & ".exe"))
                 File.Copy(Path.Combine(bin, "M_傷病名.exe.config"), Path.Combine(install.Root, "Exe", name & ".exe.config"))
             Next
+            File.Copy(Path.Combine(bin, "M_医師.exe"), Path.Combine(install.Root, "Exe", "M_医師.exe"))
+            File.Copy(Path.Combine(bin, "M_医師.exe.config"), Path.Combine(install.Root, "Exe", "M_医師.exe.config"))
             Dim before = 子プロセス()
             Dim menu = 起動()
             Click(menu.Btn_日計表)
             Dim sheet As New 基本業務
             sheet.Show()
             sheet.Btn_傷病名.PerformClick()
+            sheet.Btn_同意医師.PerformClick()
             Dim started = 子プロセス().Except(before).Select(Function(id) Process.GetProcessById(id)).ToList()
             Try
-                Assert.Equal(2, started.Count)
+                Assert.Equal(3, started.Count)
                 Threading.Thread.Sleep(2000)
                 Assert.True(started.All(Function(p) Not p.HasExited))
                 Using answers As New Answerer()
-                    sheet.Btn_同意医師.PerformClick()   ' M_医師.exe is not part of the suite
-                    Assert.StartsWith("「M_医師」を起動できません。", answers.Texts.Single())
                     ' back to the menu, whose start stops at the key check and closes it
                     sheet.Btn_戻る.PerformClick()
-                    Assert.Contains("【認証失敗】USBキーが認証できません", answers.Texts(1))
+                    Assert.Contains("【認証失敗】USBキーが認証できません", answers.Texts.Single())
                 End Using
                 Assert.True(started.All(Function(p) p.WaitForExit(10000)))
             Finally

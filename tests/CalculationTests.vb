@@ -141,8 +141,8 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub Acupuncture_NeedleMoxaBoth_FirstVisitFeeAndElectro()
-        ' 鍼・灸 (code 3) with 電気鍼, 高齢1割, first treatment on the 2nd with 初検料.
-        患者("0002", 1, 0, "2024-10-02 00:00:00", "鍼灸施術内容ｺｰﾄﾞ=3, 鍼灸電療='100', 初検料FLG=1")
+        ' 鍼・灸 (code 3) with 電気鍼, 高齢1割, first treatment on the 2nd with 初検料 (「初検料なし」 not ticked).
+        患者("0002", 1, 0, "2024-10-02 00:00:00", "鍼灸施術内容ｺｰﾄﾞ=3, 鍼灸電療='100', 初検料FLG=0")
         施術日("0002", 2, 1, 1, 1)
         施術日("0002", 5, 1, 0, 1)
         施術日("0002", 9, 0, 1, 0)

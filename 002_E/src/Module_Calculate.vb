@@ -292,7 +292,7 @@ Module Module_Calculate
                     If .特別地域 = 1 AndAlso (d.往療料金 > 0 OrElse d.訪問区分 > 0) Then d.特別地域料金 = P_特別地域単価
                 End If
 
-                Dim 初検日 As Boolean = (Z_初検料FLG = 1 AndAlso Z_初療日 > 0 AndAlso Not 初検済 AndAlso .日 >= Z_初療日)
+                Dim 初検日 As Boolean = (Z_初検料FLG <> 1 AndAlso Z_初療日 > 0 AndAlso Not 初検済 AndAlso .日 >= Z_初療日)
                 If Z_施術別 = 0 Then
                     'マッサージ（A の値で部位数の組）
                     d.組 = IIf(.施術A = 2 AndAlso Z_部位数2 > 0, 2, 1)

@@ -313,7 +313,7 @@ Partial Public Class 傷病シート
         '201911【完】同月に初検料を複数にチェックがあるのを防ぐジャンプ処理、同月初検料を
         Dim 初療日 As New Date '初
         If Date.TryParse(F傷病シート.初療年号.Text & F傷病シート.初療年.Text.Trim & "年" & F傷病シート.初療月.Text.Trim & "月" & F傷病シート.初療日.Text.Trim & "日", CI_jaJP, DateTimeStyles.AssumeLocal, 初療日) Then
-            ' The first-visit fee can be ticked only when first treatment is in the billing month.
+            ' 「初検料なし」 can be ticked only when first treatment is in the billing month.
             ' Otherwise it is cleared and locked. If the date does not parse, the checkbox is left
             ' unchanged.
             If 初療日.ToString("yyyy/MM") = Date.Parse(M月度).ToString("yyyy/MM") Then

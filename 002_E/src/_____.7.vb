@@ -367,7 +367,7 @@ Partial Public Class 患者シート
                                             CI_jaJP, Globalization.DateTimeStyles.AssumeLocal, 日付)) Then
 
                 Else
-                    ' The first-visit fee can be chosen only when the first treatment falls in the
+                    ' 「初検料なし」 can be chosen only when the first treatment falls in the
                     ' same year and month as M月度. For example, a first treatment in 2021/04 with
                     ' M月度 in 2021/04 enables it, while 2021/03 unticks and disables it. If the era
                     ' date does not parse, the check box is left as it was.

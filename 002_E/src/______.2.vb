@@ -229,7 +229,7 @@ Partial Public Class 報告書シート
                 ' already had.
                 If DateTime.TryParse(F傷病シート.初療年号.Text + F傷病シート.初療年.Text.Trim + "年" + F傷病シート.初療月.Text.Trim + "月" + F傷病シート.初療日.Text.Trim + "日", CI_jaJP, System.Globalization.DateTimeStyles.AssumeLocal, 初療日付) Then
                     ' Only the year and month are compared. Any day in the billing month enables
-                    ' the first-visit fee.
+                    ' 「初検料なし」 (the fee is charged unless it is ticked).
                     If 初療日付.ToString("yyyy/MM") = DateTime.Parse(M月度).ToString("yyyy/MM") Then
                         .Chk_初検料.Enabled = True
                     Else

@@ -271,6 +271,9 @@ Public Class 基本業務
         Catch ioe As InvalidOperationException
             MessageBox.Show("エラーが発生しました。確認して下さい" & vbCrLf & ioe.Message, "使用説明書",
                                   MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Catch w32e As System.ComponentModel.Win32Exception
+            MessageBox.Show("エラーが発生しました。確認して下さい" & vbCrLf & w32e.Message, "使用説明書",
+                                  MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

@@ -100,6 +100,9 @@ Public Class 月度切替Dialog
 
     Private Sub Btn_月度切替_Click(sender As Object, e As EventArgs) Handles Btn_月度切替.Click
         Dim Atoday As String
+        If String.IsNullOrEmpty(CStr(Cmb_月度.SelectedValue)) Then
+            Exit Sub
+        End If
         ' e.g. 2020/04/01 becomes 202004, the folder name form.
         Atoday = Date.Parse(CStr(Cmb_月度.SelectedValue)).ToString("yyyyMM") 'DATE型のままだとINIファイルに書き込めない
 

@@ -119,6 +119,7 @@ Public Class バックアップDialog
         Dim targetFolder As String
         targetFolder = Cmb_ドライブ.SelectedItem.ToString.Substring(0, 1) & ":\Symphony BackUp"
 
+        Try
         If Not System.IO.Directory.Exists(targetFolder) Then
             My.Computer.FileSystem.CreateDirectory(targetFolder)
         End If
@@ -147,7 +148,6 @@ Public Class バックアップDialog
             My.Computer.FileSystem.MoveDirectory(BKpath + "鍼フォニー.net.BK2", fsSource & "2", True)
         End If
 
-        Try
             Me.ToolStripStatusLabel.Text = "バックアップ履歴　削除中...しばらくお待ちください"
             Application.DoEvents()
             'Symphony.BK2があればすべて消す

@@ -422,7 +422,7 @@ Public Class メインメニュー
             dr("保険者番号") = Rdr("保険者番号").ToString       ' 保険者番号
             dr("被保険者証記号") = Rdr("被保険者証記号").ToString       ' 被保険者証記号
             dr("被保険者証番号") = Rdr("被保険者証番号").ToString       ' 被保険者証番号
-            dr("年齢") = 誕生日.Year - Rdr("年")            ' 年齢
+            dr("年齢") = 誕生日.AddMonths(+1).Year - Rdr("年") - If(CInt(Rdr("月")) > 誕生日.AddMonths(+1).Month, 1, 0)            ' 年齢
             dr("機関ID") = IIf(String.IsNullOrEmpty(Rdr("機関ID").ToString), 0, Rdr("機関ID").ToString)   ' 施術者ID
             dr("施術者名") = IIf(String.IsNullOrEmpty(Rdr("機関ID").ToString), "※施術者不明※", Rdr("@施術者名").ToString)   ' 施術者名
 

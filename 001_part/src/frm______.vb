@@ -71,6 +71,7 @@ Public Class 施術者切替Dialog
     Private Sub Btn_施術者切替_Click(sender As Object, e As EventArgs) Handles Btn_施術者切替.Click
 
         ' 変数初期化
+        Dim w_旧機関ID As Integer = M機関ID
         M機関ID = Integer.Parse(CStr(Cmb_施術者.SelectedValue))
 
         ' ●INIファイル（PERSONセクション書込）キーOS
@@ -79,6 +80,7 @@ Public Class 施術者切替Dialog
         ' A return of 0 means the write failed; stopping here leaves the database unchanged.
         w_RC = WritePrivateProfileString("PERSON", "NO", CStr(M機関ID), 環境INI_Path)
         If w_RC = 0 Then
+            M機関ID = w_旧機関ID
             MessageBox.Show("施術者切替(INIファイル更新)にてエラーが発生しました。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Exit Sub
         End If

@@ -188,7 +188,13 @@ Public Class M患者Dialog
         '条件
         If (Not String.IsNullOrEmpty(Sch_患者ID.Text.Trim())) Then
             '患者ID条件 入り
-            str_Add_Where = str_Add_Where & " AND (患者ID='" & String.Format("{0:D4}", Integer.Parse(Sch_患者ID.Text.Trim)) & "')"
+            Dim nID As Integer
+            If Integer.TryParse(Sch_患者ID.Text.Trim, nID) Then
+                str_Add_Where = str_Add_Where & " AND (患者ID='" & String.Format("{0:D4}", nID) & "')"
+            Else
+                ' Not a number (e.g. a lone minus sign), so no 4-digit ID can match.
+                str_Add_Where = str_Add_Where & " AND (1=0)"
+            End If
         End If
 
         If (Not String.IsNullOrEmpty(Sch_患者名.Text.Trim())) Then
@@ -226,6 +232,7 @@ Public Class M患者Dialog
         Cmd.CommandText = "SELECT * FROM [Q_患者検索画面] WHERE (機関ID=" & M機関ID & ")" & str_Add_Where & " ORDER BY ﾌﾘｶﾞﾅ,患者名,患者ID"
         Rdr = Cmd.ExecuteReader
         With DataGridView
+            Try
             Do While Rdr.Read
                 ' Because nRow equals the current row count, each insert appends a row.
                 .Rows.Insert(nRow, 1)
@@ -237,7 +244,7 @@ Public Class M患者Dialog
                 '住所
                 .Item(2, nRow).Value = Rdr("住所名").ToString
                 '施術種別
-                .Item(3, nRow).Value = IIf(Rdr("施術種別") = 0, "マ", "鍼")
+                .Item(3, nRow).Value = If(IsDBNull(Rdr("施術種別")), "", IIf(Rdr("施術種別") = 0, "マ", "鍼"))
                 '保険種別
                 .Item(4, nRow).Value = Rdr("保険種別名").ToString
                 '患者ID
@@ -245,7 +252,9 @@ Public Class M患者Dialog
 
                 nRow = nRow + 1
             Loop
+            Finally
             Rdr.Close()
+            End Try
 
             For i As Integer = 0 To .Rows.Count - 1
                 ' Row headers count from 1. They are renumbered after every sort because header

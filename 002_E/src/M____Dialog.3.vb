@@ -104,12 +104,6 @@ Public Class M郵便番号Dialog
         CmdZ.CommandText = "SELECT * FROM [M_郵便番号] WHERE " & Str条件 & "ORDER BY 郵便番号"
         Rdr = CmdZ.ExecuteReader()
         While Rdr.Read
-            ' The query already orders by 郵便番号, so inserting at cnt keeps that order.
-            DataGridView.Rows.Insert(cnt, 1)
-            DataGridView(0, cnt).Value = Rdr.Item("郵便番号").ToString
-            DataGridView(1, cnt).Value = Rdr.Item("住所").ToString
-            DataGridView(2, cnt).Value = Rdr.Item("住所ﾌﾘｶﾞﾅ").ToString
-            cnt += 1
             ' Reading stops at 1000 rows, and the rest of the reader is left unread when it is
             ' closed.
             If cnt >= 1000 Then
@@ -117,6 +111,12 @@ Public Class M郵便番号Dialog
                                 "検索条件を絞り込んで下さい。", "検索中断", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit While
             End If
+            ' The query already orders by 郵便番号, so inserting at cnt keeps that order.
+            DataGridView.Rows.Insert(cnt, 1)
+            DataGridView(0, cnt).Value = Rdr.Item("郵便番号").ToString
+            DataGridView(1, cnt).Value = Rdr.Item("住所").ToString
+            DataGridView(2, cnt).Value = Rdr.Item("住所ﾌﾘｶﾞﾅ").ToString
+            cnt += 1
         End While
         Rdr.Close()
         '行ﾍｯﾀﾞにNoを表示する

@@ -101,7 +101,12 @@ Public Class M同意医師Dialog
 
         If String.IsNullOrEmpty(Sch_医師ID.Text.Trim) = False Then
             ' The ID is compared as a number, so "7" and "007" both match ID 7.
-            myFind = myFind & "(医師ID=" & Integer.Parse(Sch_医師ID.Text) & ")"
+            Dim id As Integer
+            If Integer.TryParse(Sch_医師ID.Text, id) Then
+                myFind = myFind & "(医師ID=" & id & ")"
+            Else
+                myFind = myFind & "(1=0)"
+            End If
         End If
 
         If String.IsNullOrEmpty(Sch_医師名.Text.Trim) = False Then
@@ -110,7 +115,7 @@ Public Class M同意医師Dialog
             End If
             ' Doubling single quotes keeps the typed text inside the LIKE literal. Filled boxes
             ' are joined with AND. If every box is empty, the filter is empty and all rows show.
-            myFind = myFind & "(医師名 LIKE '%" & Replace(Sch_医師名.Text.Trim, "'", "''") & "%')"
+            myFind = myFind & "(医師名 LIKE '%" & LIKEエスケープ(Replace(Sch_医師名.Text.Trim, "'", "''")) & "%')"
         End If
 
         If String.IsNullOrEmpty(Sch_フリガナ.Text.Trim) = False Then
@@ -118,14 +123,14 @@ Public Class M同意医師Dialog
                 myFind = myFind & " AND "
             End If
             ' The table column is ﾌﾘｶﾞﾅ in half-width kana, as in the SELECT, not the grid's フリガナ.
-            myFind = myFind & "([ﾌﾘｶﾞﾅ] LIKE '%" & Replace(Sch_フリガナ.Text.Trim, "'", "''") & "%')"
+            myFind = myFind & "([ﾌﾘｶﾞﾅ] LIKE '%" & LIKEエスケープ(Replace(Sch_フリガナ.Text.Trim, "'", "''")) & "%')"
         End If
 
         If String.IsNullOrEmpty(Sch_病院名.Text.Trim) = False Then
             If myFind <> "" Then
                 myFind = myFind & " AND "
             End If
-            myFind = myFind & "([病院名] LIKE '%" & Replace(Sch_病院名.Text.Trim, "'", "''") & "%')"
+            myFind = myFind & "([病院名] LIKE '%" & LIKEエスケープ(Replace(Sch_病院名.Text.Trim, "'", "''")) & "%')"
         End If
 
         i = 0
@@ -223,5 +228,18 @@ Public Class M同意医師Dialog
         End If
 
     End Sub
+
+    Private Function LIKEエスケープ(value As String) As String
+        Dim sb As New System.Text.StringBuilder
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString
+    End Function
 
 End Class

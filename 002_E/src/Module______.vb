@@ -95,7 +95,8 @@ Module Module_患者シート
                     .マッサージ部位数.Focus()
                     GoTo データ保存エラー_患者
                 End If
-                If .マッサージ部位数.Text = .マッサージ部位数2.Text Then
+                If String.IsNullOrEmpty(.マッサージ部位数.Text) = False AndAlso
+                   .マッサージ部位数.Text = .マッサージ部位数2.Text Then
                     MessageBox.Show("患者シート [マッサージ部位数] を確認してください。" & vbCrLf & "(部位1と部位2が同じです)", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     患者シート.Show()
                     .マッサージ部位数.Focus()
@@ -327,7 +328,11 @@ Module Module_患者シート
                 If WK_年 >= 70 AndAlso
                    .Opt_高齢負担1割.Checked = False AndAlso
                    .Opt_高齢負担2割.Checked = False AndAlso
-                   .Opt_高齢負担3割.Checked = False Then
+                   .Opt_高齢負担3割.Checked = False AndAlso
+                   Not (WK_保険種別 = 2 OrElse
+                        WK_保険種別 = 5 OrElse
+                        WK_保険種別 = 6 OrElse
+                        WK_保険種別 = 7) Then
                     MessageBox.Show("患者シート [自己負担割合] を確認してください。" & vbCrLf &
                                     "（７０歳を超えている為、高齢・後期負担となります。）", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     患者シート.Show()

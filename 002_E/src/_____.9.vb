@@ -494,9 +494,9 @@ Partial Public Class 患者シート
 		C = CType(w_ActiveCtl.Tag, Integer)
 		wIndexNo = VScrollBar.Value + C
 
-		' Everything from the current index shifts one place down and the last entry is dropped.
-		' Array.Copy handles the overlapping ranges.
-		Array.Copy(M往療明細データ, wIndexNo, M往療明細データ, wIndexNo + 1, M往療明細データ.Length - wIndexNo - 1)
+		' Everything from the current index shifts one place down and the last row (index
+		' VScrollBar.Maximum) is dropped. Array.Copy handles the overlapping ranges.
+		Array.Copy(M往療明細データ, wIndexNo, M往療明細データ, wIndexNo + 1, VScrollBar.Maximum - wIndexNo)
 
 		With M往療明細データ(wIndexNo)
 			.往療ID = ""

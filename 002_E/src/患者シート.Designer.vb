@@ -3028,7 +3028,7 @@ Partial Class 患者シート
         Me.VScrollBar.Enabled = False
         Me.VScrollBar.LargeChange = 4
         Me.VScrollBar.Location = New System.Drawing.Point(466, 387)
-        Me.VScrollBar.Maximum = 15
+        Me.VScrollBar.Maximum = 14
         Me.VScrollBar.Name = "VScrollBar"
         Me.VScrollBar.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.VScrollBar.Size = New System.Drawing.Size(20, 100)

@@ -22,9 +22,9 @@ Partial Public Class 患者シート
 
             Case Keys.Enter
 
-                ' Blank input stops here. Other input is parsed as an integer and zero-padded to
-                ' four digits, e.g. "12" becomes "0012", so it matches IDs numbered in the same
-                ' format below.
+                ' Blank input, or input that is not an integer, stops here. Other input is
+                ' zero-padded to four digits, e.g. "12" becomes "0012", so it matches IDs numbered
+                ' in the same format below.
                 If String.IsNullOrEmpty(患者ID.Text.Trim) = True Then
 
                     MessageBox.Show("[患者ID]を確認して下さい。",
@@ -35,7 +35,18 @@ Partial Public Class 患者シート
 
                 Else
 
-                    患者ID.Text = String.Format("{0:D4}", Integer.Parse(患者ID.Text.Trim))
+                    Dim 入力ID As Integer
+                    If Integer.TryParse(患者ID.Text.Trim, 入力ID) = False Then
+
+                        MessageBox.Show("[患者ID]を確認して下さい。",
+                                        "入力エラー",
+                                        MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+
+                        Exit Sub
+
+                    End If
+
+                    患者ID.Text = String.Format("{0:D4}", 入力ID)
 
                 End If
 
@@ -90,6 +101,8 @@ Partial Public Class 患者シート
         Cmd.CommandText = "SELECT * FROM [E_患者シート] WHERE (患者ID='" & 患者ID.Text & "')"
 
         Rdr = Cmd.ExecuteReader
+
+        Try
 
         ' Every exit path closes Rdr, because Cmd is reused for the next ExecuteReader and the
         ' earlier reader must be closed first.
@@ -282,6 +295,10 @@ Partial Public Class 患者シート
         F保険証シート.受給者番号.Text = Rdr("（まる福）受給者番号").ToString
 
         Rdr.Close()
+
+        Finally
+            If Not Rdr.IsClosed Then Rdr.Close()
+        End Try
 
         '-----------------------------------------------------------------
         ' 患者シート（往療）

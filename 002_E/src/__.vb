@@ -490,8 +490,13 @@ Partial Public Class 印刷シート
                     End If
                     ' Each treatment row for the chosen day produces its own ledger row, and a
                     ' reimbursement row too when the flag is set.
+                    Dim s_保険外 As Integer = N保険外
+                    Dim s_備考 As String = N備考
                     For Each p As DataRowView In w_施術明細
                         s_一部負担金 = 0
+                        N給付割合 = Z_負担割合
+                        N保険外 = s_保険外
+                        N備考 = s_備考
 
                         Dim s_施術総額 As Decimal = p("合計金額")
                         Dim s_領収金額 As Decimal = p("領収金額")

@@ -178,7 +178,8 @@ Partial Public Class 患者シート
 
     Private Sub TextBox数値_Validated(Sender As Object, e As EventArgs)
 
-        If String.IsNullOrEmpty(Sender.Text.Trim) = False Then
+        Dim 値 As Decimal
+        If String.IsNullOrEmpty(Sender.Text.Trim) = False AndAlso Decimal.TryParse(Sender.Text.Trim, 値) Then
             ' Zero clears the field rather than showing "0.0".
             If Decimal.Parse(Sender.Text.trim) = 0 Then
                 Sender.text = ""
@@ -218,7 +219,13 @@ Partial Public Class 患者シート
                 Dim Keep As Byte() = Encoding.GetEncoding(932).GetBytes(.Text)
                 ' Setting Text raises TextChanged again, so the check reruns on the shortened
                 ' text.
-                .Text = Encoding.GetEncoding(932).GetChars(Keep, 0, MaxLen)
+                ' Cut at a character boundary so a double-byte character is not split.
+                Dim CharLen As Integer = 0
+                Do While Encoding.GetEncoding(932).GetByteCount(.Text.Substring(0, CharLen + 1)) <= MaxLen
+                    CharLen += 1
+                Loop
+                Dim CutLen As Integer = Encoding.GetEncoding(932).GetByteCount(.Text.Substring(0, CharLen))
+                .Text = Encoding.GetEncoding(932).GetChars(Keep, 0, CutLen)
                 ' MaxLen is a byte count used here as a character index. With full-width text it
                 ' is past the end, so the caret goes to the end. The caret also jumps there when
                 ' typing in the middle.

@@ -92,9 +92,12 @@ Partial Public Class 施術シート
             '制限文字数まで切り捨て
             Dim byteData As Byte() = Encoding.GetEncoding(932).GetBytes(sender.Text)
             ' The limit is counted in code page 932 bytes, so a double-byte character counts as
-            ' two: 400 full-width characters already reach 800. Only the first 800 bytes are
-            ' decoded back, and setting Text raises this handler again.
-            sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(byteData, 0, maxLen)
+            ' two: 400 full-width characters already reach 800. Only whole characters within the
+            ' first 800 bytes are decoded back, and setting Text raises this handler again.
+            Dim decoder As Decoder = System.Text.Encoding.GetEncoding(932).GetDecoder()
+            Dim chars(maxLen - 1) As Char
+            Dim charCount As Integer = decoder.GetChars(byteData, 0, maxLen, chars, 0, False)
+            sender.Text = New String(chars, 0, charCount)
 
             'カーソルを一番後ろに移動させる
             sender.SelectionStart = maxLen

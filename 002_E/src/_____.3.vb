@@ -555,15 +555,16 @@ Partial Public Class 傷病シート
     Private Sub 傷病名_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 傷病名.SelectedIndexChanged
         ' s傷病名 holds the last committed name. If it ends in 、, ・ or 。, the newly chosen name is
         ' appended and the joined text is added as a new item and selected. Selecting it raises
-        ' this handler again, which appends once more only if the joined text also ends in one of
-        ' those marks.
+        ' this handler again, which does nothing because s傷病名 is empty until the selection is set.
         If Not String.IsNullOrEmpty(s傷病名) Then
             Dim s記号 As String = Mid$(s傷病名, Len(s傷病名), 1)
             If s記号 = "、" OrElse s記号 = "・" OrElse s記号 = "。" Then
-                s傷病名 &= 傷病名.Text
-                傷病名.Items.Add(s傷病名)
-                Dim Idx As Integer = 傷病名.FindStringExact(s傷病名)
+                Dim s結合 As String = s傷病名 & 傷病名.Text
+                s傷病名 = ""
+                傷病名.Items.Add(s結合)
+                Dim Idx As Integer = 傷病名.FindStringExact(s結合)
                 傷病名.SelectedIndex = Idx
+                s傷病名 = s結合
             End If
         End If
     End Sub

@@ -101,7 +101,9 @@ Partial Public Class 傷病シート
         Dim num As Integer = System.Text.Encoding.GetEncoding(932).GetByteCount(sender.Text)
         If strMojiSuu < num Then
             Dim str As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(sender.Text)
-            sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(str, 0, strMojiSuu)
+            Dim chars(strMojiSuu - 1) As Char
+            Dim cnt As Integer = System.Text.Encoding.GetEncoding(932).GetDecoder().GetChars(str, 0, strMojiSuu, chars, 0, False)
+            sender.Text = New String(chars, 0, cnt)
             ' Replacing Text leaves the caret at the start, so it is moved back toward the end.
             sender.SelectionStart = strMojiSuu
         End If

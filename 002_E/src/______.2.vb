@@ -429,8 +429,13 @@ Partial Public Class 報告書シート
                 Dim 入力Bytes As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
                 ' Assigning Text raises TextChanged again. The second pass finds the text within
                 ' the limit and leaves it.
-                Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(入力Bytes, 0, 最大バイト数)
-                Sender.SelectionStart = 最大バイト数
+                Dim 入力Text As String = Sender.Text
+                Dim 文字数 As Integer = 入力Text.Length
+                Do While 文字数 > 0 AndAlso System.Text.Encoding.GetEncoding(932).GetByteCount(入力Text.Substring(0, 文字数)) > 最大バイト数
+                    文字数 -= 1
+                Loop
+                Sender.Text = 入力Text.Substring(0, 文字数)
+                Sender.SelectionStart = 文字数
             End If
         End If
     End Sub

@@ -561,7 +561,12 @@ Partial Public Class 保険証シート
                 Dim Bytes As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
                 ' Assigning Text raises TextChanged again, but the new text is within the limit,
                 ' so the second pass changes nothing.
-                Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(Bytes, 0, wL)
+                Dim wText As String = ""
+                For Each ch As Char In CStr(Sender.Text)
+                    If System.Text.Encoding.GetEncoding(932).GetByteCount(wText & ch) > wL Then Exit For
+                    wText &= ch
+                Next
+                Sender.Text = wText
                 Sender.SelectionStart = wL
             End If
 

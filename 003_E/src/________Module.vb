@@ -248,6 +248,7 @@ Module Module_施術カレンダー共有
                     For K As Integer = 0 To Z_往療明細.Length - 1
                         If Z_施術明細(L).前患家名 = Z_往療明細(K).前患家名 Then
                             Z_施術明細(L).往療距離 = Z_往療明細(K).距離
+                            Z_施術明細(L).往療住所 = Z_往療明細(K).住所
                             Z_施術明細(L).特別地域 = Z_往療明細(K).特別地域
                             Exit For
                         End If

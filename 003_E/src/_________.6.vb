@@ -38,8 +38,11 @@ Partial Public Class 施術カレンダー入力
 
         If c_max < cnt Then
             Dim bytes() As Byte = Encoding.GetEncoding(932).GetBytes(sender.Text)
-            ' The text is cut at byte 800, not at a character count.
-            sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(bytes, 0, c_max)
+            ' The text is cut at byte 800, not at a character count. The decoder holds back a
+            ' lead byte left alone at the cut, so a double-byte character there is dropped whole.
+            Dim chars(c_max - 1) As Char
+            Dim n As Integer = Encoding.GetEncoding(932).GetDecoder().GetChars(bytes, 0, c_max, chars, 0, False)
+            sender.Text = New String(chars, 0, n)
             sender.SelectionStart = c_max
         End If
     End Sub

@@ -179,7 +179,9 @@ Module Module_集計表共有
             r(23) = Rdr("被保険者名").ToString
             r(24) = 続柄
             r(25) = Rdr("転帰")
-            r(26) = Date.Parse(Rdr("初療年月日")).ToString("yyyy/MM/dd")
+            If IsDate(Rdr("初療年月日")) Then
+                r(26) = Date.Parse(Rdr("初療年月日")).ToString("yyyy/MM/dd")
+            End If
             r(27) = Rdr("ﾏｯｻｰｼﾞ部位数")
             r(28) = Rdr("ﾏｯｻｰｼﾞ部位数2")
             r(29) = Rdr("変形徒手肢数")

@@ -558,7 +558,11 @@ Partial Public Class M保険者番号
             ' Setting Text raises TextChanged again, but the shortened text is within the limit,
             ' so the second call changes nothing. Example: a name of 16 full-width characters is
             ' 32 bytes and is cut to 30 bytes, which is 15 characters.
-            Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(bytesArray, 0, maxByteCount)
+            Dim cutText As String = Sender.Text
+            Do While System.Text.Encoding.GetEncoding(932).GetByteCount(cutText) > maxByteCount
+                cutText = cutText.Substring(0, cutText.Length - 1)
+            Loop
+            Sender.Text = cutText
             Sender.SelectionStart = maxByteCount
         End If
     End Sub

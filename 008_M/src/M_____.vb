@@ -390,6 +390,7 @@ TAGEXIT:
                 If Me.ActiveControl Is txt_CD00 AndAlso VScrollBar.Value = 0 Then
                     Btn_ESC.PerformClick()
                 Else
+                    明細格納()
                     VScrollBar.Value = 0
                     txt_CD00.Focus()
                     txt_CD00.SelectAll()

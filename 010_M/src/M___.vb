@@ -511,7 +511,11 @@ Public Class M傷病名
             B = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
             ' Setting Text raises TextChanged again, but the text is then at most 50 bytes, so it
             ' stops.
-            Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(B, 0, ZenHan)
+            Dim wCut As Integer = 0
+            Do While System.Text.Encoding.GetEncoding(932).GetByteCount(Sender.Text.Substring(0, wCut + 1)) <= ZenHan
+                wCut += 1
+            Loop
+            Sender.Text = Sender.Text.Substring(0, wCut)
             Sender.SelectionStart = ZenHan
         End If
     End Sub

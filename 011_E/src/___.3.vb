@@ -175,11 +175,10 @@ Partial Public Class 日計表
 
         ' 月度 is kept as a "yyyy/MM/dd" string and parsed again wherever a date is needed.
         M月度 = Date.Parse(CStr(Rdr("月度"))).ToString("yyyy/MM/dd")
-        M機関ID = CInt(Rdr("機関ID"))
-
         If String.IsNullOrEmpty(Rdr("機関ID").ToString) Then
             lbl_施術者名.Text = "？？施術者を確認して下さい"
         Else
+            M機関ID = CInt(Rdr("機関ID"))
             lbl_施術者名.Text = Rdr("施術者名").ToString
             lbl_当月度.Text = " [ " & Date.Parse(M月度).ToString("ggy", CI_jaJP) & "年" & Date.Parse(M月度).Month & "月分 ]"
         End If

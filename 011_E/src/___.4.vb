@@ -148,6 +148,7 @@ Partial Public Class 日計表
             If OLETxn IsNot Nothing Then
                 OLETxn.Rollback()
             End If
+            ToolStripStatusLabel.Text = ""
             MessageBox.Show("エラーが発生しました。処理を中断します。" & vbCrLf & ex.Message, "エラー報告", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()
             Exit Sub

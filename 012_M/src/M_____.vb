@@ -179,6 +179,7 @@ Partial Public Class M印刷設定
         If Me.ActiveControl Is txt_CD00 AndAlso VScrollBar.Value = 0 Then
           Btn_ESC.PerformClick()
         Else
+          Call 明細格納()
           VScrollBar.Value = 0
           txt_CD00.Focus()
           txt_CD00.SelectAll()

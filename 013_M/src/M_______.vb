@@ -160,6 +160,7 @@ Public Class M被保険者証記号
                 If Me.ActiveControl Is txt_名称00 AndAlso VScrollBar.Value = 0 Then
                     Call Btn_ESC.PerformClick()
                 Else
+                    Call 明細格納()
                     VScrollBar.Value = 0
                     txt_名称00.Focus()
                     txt_名称00.SelectAll()
@@ -530,14 +531,17 @@ Public Class M被保険者証記号
 
         Dim iTextLen As Integer = Encoding.GetEncoding(932).GetByteCount(Sender.Text)
         If iMaxLen < iTextLen Then
-            '制限値を超える場合バイト配列にしてサイズの最大値までをテキストボックスに設定
-            Dim sWork() As Byte
-            sWork = Encoding.GetEncoding(932).GetBytes(Sender.Text)
+            '制限値を超える場合サイズの最大値までに収まる文字をテキストボックスに設定
             ' The limit counts bytes in code page 932, where a full-width character takes two
-            ' bytes. Six full-width characters make 12 bytes and are cut to the first 10 bytes,
-            ' which is five characters. Setting Text raises TextChanged again, but that second
-            ' pass is within the limit and stops.
-            Sender.Text = Encoding.GetEncoding(932).GetChars(sWork, 0, iMaxLen)
+            ' bytes. Six full-width characters make 12 bytes and are cut to the whole characters
+            ' within the first 10 bytes, which is five characters. Setting Text raises TextChanged
+            ' again, but that second pass is within the limit and stops.
+            Dim sText As String = Sender.Text
+            Dim iCut As Integer = 0
+            Do While iCut < sText.Length AndAlso Encoding.GetEncoding(932).GetByteCount(sText.Substring(0, iCut + 1)) <= iMaxLen
+                iCut += 1
+            Loop
+            Sender.Text = sText.Substring(0, iCut)
             Sender.SelectionStart = iMaxLen
         End If
     End Sub

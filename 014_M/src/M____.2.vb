@@ -141,6 +141,7 @@ Partial Public Class M福祉番号
                 If Me.ActiveControl Is txt_CD00 AndAlso VScrollBar.Value = 0 Then
                     Btn_ESC.PerformClick()
                 Else
+                    明細格納()
                     VScrollBar.Value = 0
                     txt_CD00.Focus() : txt_CD00.SelectAll()
                 End If
@@ -552,9 +553,16 @@ Rtn:    '//エラー
         If lngSlen < lngCnt Then
             Dim b() As Byte
             b = Encoding.GetEncoding(932).GetBytes(Sender.Text)
+            ' The cut ends on a character boundary, so a two-byte character is never split.
+            Dim sText As String = Sender.Text
+            Dim lngB As Integer = 0
+            For Each c As Char In sText
+                If lngB + Encoding.GetEncoding(932).GetByteCount(c.ToString) > lngSlen Then Exit For
+                lngB += Encoding.GetEncoding(932).GetByteCount(c.ToString)
+            Next
             ' Assigning Text raises TextChanged again. The shortened text is within the limit, so
             ' the second pass changes nothing.
-            Sender.Text = Encoding.GetEncoding(932).GetChars(b, 0, lngSlen)
+            Sender.Text = Encoding.GetEncoding(932).GetChars(b, 0, lngB)
             'カーソルの位置をテキストの最後に
             Sender.SelectionStart = lngSlen
         End If

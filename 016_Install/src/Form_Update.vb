@@ -1,6 +1,7 @@
 Imports System.Data.OleDb
 Imports System.IO
 Imports System.Text
+Imports System.Collections.Generic
 Imports Install_アップデート.Module_UPDATE
 
 
@@ -113,6 +114,9 @@ Public Class アップデート
         ' settings to the INI file and copies the Exe, Reports and SysRestore files from this
         ' tool's folder over the installed ones.
         If MessageBox.Show("アップデートを開始しますが　よろしいですか？", "アップデート開始", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.No Then Exit Sub
+        Btn_中断.Enabled = False
+        Btn_開始.Enabled = False
+        Try
 
         Dim sAppPath As String
         Dim oAppPath As Object = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SOFTWARE\FOREST\鍼フォニー.net", "ApplicationPath", Nothing)
@@ -298,6 +302,12 @@ Public Class アップデート
         ToolStripStatusLabel.Text = ""
         MessageBox.Show("アップデートが完了しました" & vbCrLf & "シンフォニーを起動し　正常動作を確認して下さい", "完了報告", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Close()
+        Catch
+            ' A step that throws leaves the form open, so its buttons work again.
+            Btn_中断.Enabled = True
+            Btn_開始.Enabled = True
+            Throw
+        End Try
 
     End Sub
 
@@ -342,6 +352,11 @@ Public Class アップデート
 
     End Sub
 
+    Private Function FeeOrDefault(value As Object, defaultFee As Integer) As Integer
+        If IsDBNull(value) Then Return defaultFee
+        Return CInt(value)
+    End Function
+
     '------------------------------------------------------------------------------
     '　バージョン番号　20241001
     '------------------------------------------------------------------------------
@@ -356,33 +371,36 @@ Public Class アップデート
         Dim Name1 As String
         Dim Name2 As String
 
-        ' Only the first M_機関 row is read, but the UPDATE below has no WHERE and writes the result
-        ' to every row.
+        ' Every M_機関 row's name is read, and the UPDATE below changes only the rows that hold that
+        ' name.
+        Dim Names As New List(Of String)
         Cmd.CommandText = "SELECT 代理人名 FROM [M_機関]"
         Rdr = Cmd.ExecuteReader()
-        If (Rdr.HasRows) Then
-            Rdr.Read()
-            Moji = Rdr("代理人名").ToString
-        End If
+        Do While Rdr.Read()
+            Names.Add(Rdr("代理人名").ToString)
+        Loop
         Rdr.Close()
 
         ' A name that already contains a line break is left alone, so a second run does not split
         ' it again. For example, "X会 会長 Y" becomes "X会" and "会長 Y" on two lines. If "会長" is at
         ' position 0, Idx is 0 and nothing changes.
-        Idx = Moji.IndexOf(vbCrLf, 0)
-        If Idx < 0 Then
+        For Each Moji In Names
+            Idx = Moji.IndexOf(vbCrLf, 0)
+            If Idx < 0 Then
 
-            Idx = Moji.IndexOf("会長", 0)    '会長の前で強制改行
-            If Idx > 0 Then
-                Name1 = Moji.Substring(0, Idx).Trim
-                Name2 = Moji.Substring(Idx, Moji.Length - Idx).Trim
-                Cmd.CommandText = "UPDATE [M_機関] SET 代理人名=?"
-                Cmd.Parameters.AddWithValue("@代理人名", Name1 & vbCrLf & Name2)
-                Cmd.ExecuteNonQuery()
-                Cmd.Parameters.Clear()
+                Idx = Moji.IndexOf("会長", 0)    '会長の前で強制改行
+                If Idx > 0 Then
+                    Name1 = Moji.Substring(0, Idx).Trim
+                    Name2 = Moji.Substring(Idx, Moji.Length - Idx).Trim
+                    Cmd.CommandText = "UPDATE [M_機関] SET 代理人名=? WHERE (代理人名=?)"
+                    Cmd.Parameters.AddWithValue("@代理人名", Name1 & vbCrLf & Name2)
+                    Cmd.Parameters.AddWithValue("@旧代理人名", Moji)
+                    Cmd.ExecuteNonQuery()
+                    Cmd.Parameters.Clear()
+                End If
+
             End If
-
-        End If
+        Next
 
         ' ADD COLUMN throws when the column already exists, and the error is ignored, so only the
         ' first run adds it. The UPDATE ... Is Null statements that follow each ADD COLUMN give
@@ -750,7 +768,7 @@ Public Class アップデート
 
         ' This applies only to months before 202406. The fees are read from the old rows keyed by
         ' 鍼灸施術ｺｰﾄﾞ before those columns are dropped below. The initial values are used when no row
-        ' exists for that code and 料金FLG.
+        ' exists for that code and 料金FLG, or where its fee is Null.
         If M月度.ToString("yyyyMM") < "202406" Then
 
             Dim 初回料金1temp As Integer = 1780
@@ -770,12 +788,12 @@ Public Class アップデート
                 Rdr = Cmd.ExecuteReader()
                 Do While Rdr.Read()
                     If Rdr("料金FLG") = 0 Then
-                        料金1temp = Rdr("鍼料金")
-                        初回料金1temp = Rdr("初回料金")
+                        料金1temp = FeeOrDefault(Rdr("鍼料金"), 料金1temp)
+                        初回料金1temp = FeeOrDefault(Rdr("初回料金"), 初回料金1temp)
                     End If
                     If Rdr("料金FLG") = 1 Then
-                        料金4temp = Rdr("鍼料金")
-                        初回料金2temp = Rdr("初回料金")
+                        料金4temp = FeeOrDefault(Rdr("鍼料金"), 料金4temp)
+                        初回料金2temp = FeeOrDefault(Rdr("初回料金"), 初回料金2temp)
                     End If
                 Loop
                 Rdr.Close()
@@ -784,14 +802,14 @@ Public Class アップデート
                 Rdr = Cmd.ExecuteReader()
                 Do While Rdr.Read()
                     If Rdr("料金FLG") = 0 Then
-                        料金2temp = Rdr("鍼灸料金")
-                        初回料金3temp = Rdr("初回料金")
-                        料金3temp = Rdr("電気料金")
+                        料金2temp = FeeOrDefault(Rdr("鍼灸料金"), 料金2temp)
+                        初回料金3temp = FeeOrDefault(Rdr("初回料金"), 初回料金3temp)
+                        料金3temp = FeeOrDefault(Rdr("電気料金"), 料金3temp)
                     End If
                     If Rdr("料金FLG") = 1 Then
-                        料金5temp = Rdr("鍼灸料金")
-                        初回料金4temp = Rdr("初回料金")
-                        料金6temp = Rdr("電気料金")
+                        料金5temp = FeeOrDefault(Rdr("鍼灸料金"), 料金5temp)
+                        初回料金4temp = FeeOrDefault(Rdr("初回料金"), 初回料金4temp)
+                        料金6temp = FeeOrDefault(Rdr("電気料金"), 料金6temp)
                     End If
                 Loop
                 Rdr.Close()

@@ -114,8 +114,12 @@ Public Class 従事施術者Dialog
         ' first 20 bytes, ten characters, are kept.
         n = Encoding.GetEncoding(932).GetByteCount(Sender.Text)
         If l < n Then
-            Sender.Text = Encoding.GetEncoding(932).GetChars(Encoding.GetEncoding(932).GetBytes(Sender.Text), 0, l)
-            Sender.SelectionStart = l
+            Dim s As String = Sender.Text
+            Do While Encoding.GetEncoding(932).GetByteCount(s) > l
+                s = s.Substring(0, s.Length - 1)
+            Loop
+            Sender.Text = s
+            Sender.SelectionStart = s.Length
         End If
     End Sub
 

@@ -49,8 +49,12 @@ Partial Public Class M機関登録
         l現在の文字数 = Encoding.GetEncoding(932).GetByteCount(Sender.Text)
 
         If l文字数 < l現在の文字数 Then
-            Dim b() As Byte = Encoding.GetEncoding(932).GetBytes(Sender.Text)
-            Sender.Text = Encoding.GetEncoding(932).GetChars(b, 0, l文字数)
+            Dim s As String = Sender.Text
+            Dim n As Integer = s.Length
+            Do While Encoding.GetEncoding(932).GetByteCount(s.Substring(0, n)) > l文字数
+                n -= 1
+            Loop
+            Sender.Text = s.Substring(0, n)
             ' The cut text has at most this many characters, so this puts the caret at the end.
             Sender.SelectionStart = l文字数
         End If

@@ -19,8 +19,8 @@ Module Module_患者データコピー
             Dim 月度 As Date = Date.Parse(Convert.ToString(zCmd.ExecuteScalar)).ToString("yyyy/MM/dd")
 
             Try
-                OLETxn = Cnn.BeginTransaction()
-                Cmd.Transaction = OLETxn
+                OLETxn = zCnn.BeginTransaction()
+                zCmd.Transaction = OLETxn
 
 
                 .ToolStripStatusLabel.Text = " 患者データ 追加中..."
@@ -100,6 +100,9 @@ Module Module_患者データコピー
                 OLETxn.Commit()
 
             Catch ex As Exception
+                If Rdr IsNot Nothing AndAlso Not Rdr.IsClosed Then
+                    Rdr.Close()
+                End If
                 zCmd.Parameters.Clear()
                 Cmd.Parameters.Clear()
                 ' OLETxn is Nothing if BeginTransaction itself failed.

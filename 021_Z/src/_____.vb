@@ -197,7 +197,12 @@ Partial Public Class 患者コピー
                     MessageBox.Show("[患者ID]を確認して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
-                患者ID.Text = String.Format("{0:D4}", Integer.Parse(患者ID.Text.Trim))
+                Dim wkID As Integer
+                If Integer.TryParse(患者ID.Text.Trim, wkID) = False Then
+                    MessageBox.Show("[患者ID]を確認して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+                End If
+                患者ID.Text = String.Format("{0:D4}", wkID)
             Case Keys.F1                                    'F1：患者DIALOG
                 検索結果CD = ""
                 F患者Dialog.ShowDialog() : Application.DoEvents()
@@ -207,7 +212,7 @@ Partial Public Class 患者コピー
                     Sender.Focus() : Exit Sub
                 End If
             Case Keys.Escape                                'ESC：終了
-                Me.Close()
+                Me.Close() : Exit Sub
             Case Else : Exit Sub
         End Select
         'コピー元データを読み込む
@@ -242,7 +247,7 @@ Partial Public Class 患者コピー
     ' 機能：患者ID入力制御処理
     '-------------------------------------------------------------------------------
     Private Sub 患者ID_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles 患者ID.KeyPress
-        ' Only digits and control keys such as Backspace reach the box, so Integer.Parse at 712
+        ' Only digits and control keys such as Backspace reach the box, so Integer.TryParse at 712
         ' receives typed digits only.
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
             e.Handled = True

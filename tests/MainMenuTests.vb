@@ -156,6 +156,23 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub AgeList_InDecember_GivesTheAgeReachedInJanuary()
+        Using install As New TestInstall("202412")
+            ' born 昭和25/1/10 (75 in 2025/1) and 昭和35/1/1 (65 on 2024/12/31)
+            install.Sql("INSERT INTO [E_患者シート] (患者ID, 患者名, 生年月日（年号）, 生年月日（年）, 生年月日（月）, 生年月日（日）, 機関ID) VALUES ('0001', '一郎', 3, 25, 1, 10, 1), ('0002', '二郎', 3, 35, 1, 1, 1)")
+            Dim menu = 起動()
+            Dim reports As List(Of ReportShot)
+            Using answers As New Answerer()
+                Click(menu.Btn_期限切れリスト)
+                reports = answers.Reports
+            End Using
+            Dim ages = DirectCast(reports.Single().Document.DataSource, DataSet_期限切れリスト).tbl満年齢リスト.OrderBy(Function(r) r.患者ID)
+            Assert.Equal({75S, 65S}, ages.Select(Function(r) r.年齢))
+            Assert.Equal("令和7年 1月", ages.First().R年月)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Programs_StartFromTheMenuAndTheSheet_AndCloseWhenTheyClose()
         Using install As New TestInstall()
             ' any program will do: a copy of M_傷病名 under each name, with what it needs beside it

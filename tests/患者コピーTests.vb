@@ -70,6 +70,27 @@ Public Class 患者コピーTests
     End Sub
 
     <Fact>
+    Public Sub Copy_ThatFailsPartway_LeavesNothingOfThePatientInTheTarget()
+        Using install = MakeInstall()
+            ' the open month's card table has a column that the target's lacks, so its insert fails after the sheet's
+            install.Sql("ALTER TABLE [E_患者シート（保険証）] ADD COLUMN 備考 VARCHAR(50)")
+            Dim f = OpenForm()
+            Try
+                f.患者ID.Text = "1"
+                KeyDown(f.患者ID, Keys.Return)
+                f.Cmb_月度.SelectedValue = "2024/11/01"
+                Using answers As New Answerer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+                    f.Btn_患者コピー.PerformClick()
+                    Assert.StartsWith("エラーが発生しました。保存処理を中断します。", answers.Texts.Last())
+                End Using
+            Finally
+                f.Close()
+            End Try
+            Assert.Equal(0, TestInstall.QueryFile(install.MonthFile("202411"), "SELECT * FROM [E_患者シート] WHERE 患者ID='0002'").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Copy_WithoutAPatient_OrIntoTheOpenMonth_OrWithoutAMonth_IsRefused()
         For Each openMonth In {"2024-10-01", "2023-12-01"}     ' the second has no folder: nothing is preselected
             Using install = MakeInstall()

@@ -16,11 +16,12 @@ Partial Public Class 施術カレンダー入力
     Private Sub 患者ID_KeyDown(Sender As Object, e As KeyEventArgs) Handles 患者ID.KeyDown
         Select Case e.KeyCode
             Case Keys.Enter
-                If String.IsNullOrEmpty(患者ID.Text.Trim) Then
+                Dim wkID As Integer
+                If Integer.TryParse(患者ID.Text.Trim, wkID) = False Then
                     MessageBox.Show("[患者ID]を確認して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Exit Sub
                 End If
-                患者ID.Text = String.Format("{0:D4}", Integer.Parse(患者ID.Text.Trim))   '患者ID
+                患者ID.Text = String.Format("{0:D4}", wkID)   '患者ID
                 画面クリア()
 
             ' Cleared first so a result left from an earlier search is not loaded when the dialog

@@ -541,13 +541,14 @@ Partial Public Class 連続印刷
                 ' Enter only does a lookup while no patient is shown. Any edit clears the name
                 ' through TextChanged.
                 If String.IsNullOrEmpty(lbl_患者名.Text) Then
-                    If String.IsNullOrEmpty(txt_患者ID.Text.Trim()) Then
+                    Dim wkID As Integer
+                    If Integer.TryParse(txt_患者ID.Text.Trim(), wkID) = False Then
                         MessageBox.Show("患者IDを 確認して下さい", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         Exit Sub
                     End If
                     ' The ID is padded to 4 digits, so "12" becomes "0012". Longer IDs are left as
                     ' they are.
-                    txt_患者ID.Text = String.Format("{0:D4}", Integer.Parse(txt_患者ID.Text.Trim()))
+                    txt_患者ID.Text = String.Format("{0:D4}", wkID)
                     Dim 位置 As Integer = 1
                     Module_ALL.Cmd.CommandText = "SELECT 患者ID FROM [Q_連続印刷（個別印刷）] ORDER BY ﾌﾘｶﾞﾅ,患者ID"
                     Module_ALL.Rdr = Module_ALL.Cmd.ExecuteReader()

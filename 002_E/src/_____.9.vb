@@ -361,8 +361,14 @@ Partial Public Class 患者シート
 					If String.IsNullOrEmpty(Ctrl_前患家名(C).Text.Trim) _
 					AndAlso String.IsNullOrEmpty(Ctrl_住所(C).Text.Trim) Then
 						' IDs are zero-padded to four digits, so "12" becomes "0012".
-						' Integer.Parse throws on text that is not a number.
-						Sender.Text = String.Format("{0:D4}", Integer.Parse(Sender.Text.Trim()))
+						' Text that is not a number is refused.
+						Dim wkID As Integer
+						If Integer.TryParse(Sender.Text.Trim(), wkID) = False Then
+							MessageBox.Show("[患者ID]を確認して下さい。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+							Sender.SelectAll()
+							Exit Sub
+						End If
+						Sender.Text = String.Format("{0:D4}", wkID)
 						'▼データ取得
 						Cmd.Parameters.Clear()
 						Cmd.CommandText = "SELECT * FROM [Q_患者検索画面] WHERE (患者ID=@患者ID)"

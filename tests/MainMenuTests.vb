@@ -101,6 +101,20 @@ Public Class MainMenuTests
     End Sub
 
     <Fact>
+    Public Sub MonthSwitch_WithNoMonthFolder_ListsNone_AndSwitchesNothing()
+        Using install As New TestInstall()
+            起動()
+            Directory.Delete(Path.Combine(install.Root, "Data", install.MonthFolder), True)
+            Dim d As New 月度切替Dialog
+            d.Show()
+            Assert.Null(d.Cmb_月度.DataSource)
+            d.Btn_月度切替.PerformClick()
+            d.Close()
+            Assert.Contains("[DATASOURCE]" & vbLf & "NAME=202410", install.ReadIni("環境設定.INI"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PractitionerSwitch_WritesTheIniAndTheDatabase_AndShowsTheName()
         Using install As New TestInstall()
             install.Sql("INSERT INTO [M_機関] (機関ID, 施術者名) VALUES (2, '鍼　花子')")

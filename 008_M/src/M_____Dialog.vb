@@ -114,7 +114,8 @@ Public Class M保険者番号Dialog
 
         ' The number matches as a prefix, while name and address match anywhere. Filled boxes are
         ' combined with AND, and all boxes empty gives an empty filter that lists every row.
-        ' Quotes are doubled to keep RowFilter syntax valid.
+        ' Quotes are doubled, and in the name and address [ ] * % are bracketed, to keep
+        ' RowFilter syntax valid.
         If Not String.IsNullOrEmpty(Sch_保険者番号.Text.Trim) Then
             sFilter += "(保険者番号 LIKE '" & _
                     Replace(Sch_保険者番号.Text.Trim, "'", "''") & "%')"
@@ -125,7 +126,7 @@ Public Class M保険者番号Dialog
                 sFilter += " AND "
             End If
             sFilter += "(保険者名 LIKE '%" & _
-                    Replace(Sch_保険者名.Text.Trim, "'", "''") & "%')"
+                    System.Text.RegularExpressions.Regex.Replace(Replace(Sch_保険者名.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
 
         End If
 
@@ -135,7 +136,7 @@ Public Class M保険者番号Dialog
                 sFilter += " AND "
             End If
             sFilter += "(所在地 LIKE '%" & _
-                    Replace(Sch_所在地.Text.Trim, "'", "''") & "%')"
+                    System.Text.RegularExpressions.Regex.Replace(Replace(Sch_所在地.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
         End If
 
         Dim ii As Integer = 0

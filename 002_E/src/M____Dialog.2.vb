@@ -99,7 +99,7 @@ Public Class M福祉番号Dialog
             If sfilter <> "" Then sfilter &= " AND "
             ' Name matches anywhere in the text. Both conditions must hold when both boxes are
             ' filled.
-            sfilter &= "(市町村名 LIKE '%" & Replace(Sch_市町村名.Text.Trim, "'", "''") & "%')"    'シングルコーテーション2つで「'」と判断！
+            sfilter &= "(市町村名 LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(Sch_市町村名.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"    'シングルコーテーション2つで「'」と判断！
         End If
         Dim iRow As Integer = 0
         Using dv As New DataView(sDTable)

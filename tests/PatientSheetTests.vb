@@ -206,6 +206,58 @@ Public Class PatientSheetTests
     End Sub
 
     <Fact>
+    Public Sub NewPatient_EveryVisitRowOfTheListIsSavedAndReadBack()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                EnterMassagePatient(f, "山田太郎")
+                ' the list's last row is its scroll bar's Maximum; row 0 is 自宅
+                Dim last = f.VScrollBar.Maximum
+                For i = 1 To last
+                    M往療明細データ(i).往療ID = ""
+                    M往療明細データ(i).前患家名 = "患家" & i
+                    M往療明細データ(i).住所 = ""
+                    M往療明細データ(i).距離 = "1.0"
+                Next
+                f.GetType().GetMethod("VScrollBar_ValueChanged", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.VScrollBar, Nothing})
+                Using answers = Save(f)
+                    Assert.Equal({"保存|データ保存しますが、よろしいですか？"}, answers.Messages)
+                End Using
+                Assert.Equal(CLng(last + 1), CLng(install.Scalar("SELECT COUNT(*) FROM [E_患者シート（往療）]")))
+                OpenAfterKeyCheck(f, 1, "1")
+                Assert.Equal("患家" & last, M往療明細データ(last).前患家名)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewPatient_Aged70To74OfANationalInsuranceWithoutElderlyRatio_SavesOnYes()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                EnterMassagePatient(f, "山田太郎")
+                f.年.Text = "27"
+                SelectItem(f.保険種別, "国民健保")
+                F保険証シート.保険者番号.Text = "210005"
+                f.Opt_高齢負担1割.Checked = False
+                f.Opt_高齢負担2割.Checked = False
+                f.Opt_高齢負担3割.Checked = False
+                Using answers = Save(f)
+                    Assert.Equal({"保存", "入力確認"}, answers.Captions)
+                    Assert.Contains("前期高齢者に該当します。", answers.Texts(1))
+                End Using
+                Assert.Equal(1L, CLng(install.Scalar("SELECT COUNT(*) FROM [E_患者シート]")))
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Save_RefusesAMissingNameMismatchedPartCountsAndABadBirthDate()
         Using install As New TestInstall()
             Dim f = Start()
@@ -552,6 +604,39 @@ Public Class PatientSheetTests
                     Assert.Equal({"81211111", "大垣市"}, {.福祉番号.Text, .市町村名.Text})
                     Assert.Equal({"500-8570", "岐阜県岐阜市司町"}, {.郵便番号.Text, .住所.Text})
                 End With
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchDialogs_TakeAMinusOrAnAsteriskAsPlainText()
+        Using install As New TestInstall()
+            install.Sql("INSERT INTO [M_医師] VALUES('001','鈴木花子','ｽｽﾞｷﾊﾅｺ','岐阜大学病院','岐阜市柳戸','')")
+            install.Sql("INSERT INTO [M_保険者番号（後期高齢者）] VALUES('39210001','岐阜県後期高齢者医療広域連合','岐阜市','岐阜市薮田')")
+            install.Sql("INSERT INTO [M_福祉番号] VALUES('81211111','大垣市')")
+            Dim f = Start()
+            Try
+                Dim search = Function(d As Form, box As TextBox, text As String)
+                                 box.Text = text
+                                 d.ActiveControl = box
+                                 KeyDown(d, Keys.Enter)
+                                 Return CType(Member(d, "DataGridView"), DataGridView).RowCount
+                             End Function
+                Using d = Shown(New M同意医師Dialog())
+                    Assert.Equal({0, 1, 1}, {search(d, d.Sch_医師ID, "-"), search(d, d.Sch_医師ID, ""), search(d, d.Sch_医師名, "鈴木")})
+                    Assert.Equal(0, search(d, d.Sch_医師名, "鈴木*子"))
+                End Using
+                Using d = Shown(New M保険者番号後高Dialog())
+                    Assert.Equal({0, 1}, {search(d, d.Sch_市町村名, "岐*市"), search(d, d.Sch_市町村名, "岐阜")})
+                End Using
+                Using d = Shown(New M福祉番号Dialog())
+                    Assert.Equal({0, 1}, {search(d, d.Sch_市町村名, "大*市"), search(d, d.Sch_市町村名, "大垣")})
+                End Using
+                Using d = Shown(New M患者Dialog())
+                    Assert.Equal(0, search(d, d.Sch_患者ID, "-"))
+                End Using
             Finally
                 Finish(f)
             End Try

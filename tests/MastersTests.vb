@@ -152,6 +152,7 @@ Public Class MastersTests
                     seen.Add(list("", "", ""))
                     seen.Add(list("2100", "", ""))
                     seen.Add(list("2100", "B", ""))
+                    seen.Add(list("", "保険者*B", ""))
                     seen.Add(list("", "", "東京") & "|" & dlg.ToolStripStatusLabel.Text & "|" & dlg.ActiveControl.Name)
                     seen.Add(list("", "", "岐阜"))
                     dlg.DataGridView.CurrentCell = dlg.DataGridView.Rows(1).Cells(0)
@@ -160,7 +161,7 @@ Public Class MastersTests
             pick.Start()
             KeyDown(f.txt_CD00, Keys.F1)
             pick.Dispose()
-            Assert.Equal({"21000,210001,210002,6210003", "21000,210001,210002", "210002", "|データ件数 0件|Sch_保険者番号", "210001,6210003"}, seen)
+            Assert.Equal({"21000,210001,210002,6210003", "21000,210001,210002", "210002", "", "|データ件数 0件|Sch_保険者番号", "210001,6210003"}, seen)
             Assert.Equal("6210003", f.txt_CD00.Text)
             f.Close()
         End Using

@@ -500,7 +500,11 @@ TAGEXIT:
         LenCount = Encoding.GetEncoding(932).GetByteCount(Sender.Text)
         If MaxLen < LenCount Then
             Dim sjisByteData As Byte() = Encoding.GetEncoding(932).GetBytes(Sender.Text)
-            Sender.Text = Encoding.GetEncoding(932).GetChars(sjisByteData, 0, MaxLen)
+            ' The decoder holds back a lead byte left alone at MaxLen, so a double-byte character
+            ' cut there is dropped whole.
+            Dim sjisChars(MaxLen - 1) As Char
+            Dim CharCount As Integer = Encoding.GetEncoding(932).GetDecoder().GetChars(sjisByteData, 0, MaxLen, sjisChars, 0, False)
+            Sender.Text = New String(sjisChars, 0, CharCount)
             Sender.SelectionStart = MaxLen
         End If
     End Sub

@@ -297,9 +297,10 @@ Partial Public Class 患者シート
 	End Sub
 
 	Private Sub 往療距離_Validating(Sender As Object, e As CancelEventArgs)
-		If String.IsNullOrEmpty(Sender.Text.Trim) = False Then
-			' Double.Parse throws on text that is not a number. Cancelling keeps focus in the cell
-			' until the distance is within M最大距離.
+		Dim 距離 As Double
+		If String.IsNullOrEmpty(Sender.Text.Trim) = False AndAlso Double.TryParse(Sender.Text.Trim, 距離) Then
+			' Text that is not a number, such as a lone period, is passed over. Cancelling keeps
+			' focus in the cell until the distance is within M最大距離.
 			If Convert.ToDouble(M最大距離) < Double.Parse(Sender.Text.Trim) Then
 				MessageBox.Show("往療距離が、最大距離(" & M最大距離 & "Km)を超えています。" & vbCrLf &
 								"訂正して下さい。", "往療",
@@ -312,7 +313,8 @@ Partial Public Class 患者シート
 	Private Sub 往療距離_Validated(Sender As Object, e As EventArgs)
 
 
-		If Not String.IsNullOrEmpty(Sender.Text.Trim) Then
+		Dim 距離 As Decimal
+		If Not String.IsNullOrEmpty(Sender.Text.Trim) AndAlso Decimal.TryParse(Sender.Text.Trim, 距離) Then
 			Dim C As Integer = 0
 			C = CType(Sender.Tag, Integer)
 			' A zero distance on a row with no patient name is blanked. Anything else gets one

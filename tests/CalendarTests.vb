@@ -264,6 +264,8 @@ Public Class CalendarTests
                 f.Chk_施術終了.Checked = True
                 f.Btn_連続発行.Checked = True
                 Assert.Equal("連続印刷 ON", f.Btn_連続発行.Text)
+                f.経過所見.Text = "a" & New String("あ"c, 400)     ' byte 800 is the lead byte of the 400th あ
+                Assert.Equal("a" & New String("あ"c, 399), f.経過所見.Text)
                 f.経過所見.Text = New String("あ"c, 401)
                 Assert.Equal(New String("あ"c, 400), f.経過所見.Text)
                 KeyDown(f.経過所見, Keys.F4)

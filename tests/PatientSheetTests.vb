@@ -686,6 +686,20 @@ Public Class PatientSheetTests
     End Sub
 
     <Fact>
+    Public Sub PatientName_OverItsTwentyBytes_IsCutToWholeCharacters()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                f.患者名.Text = "A山田花子山田花子山田"              ' 21 bytes; byte 20 is the lead byte of the last 田
+                Assert.Equal("A山田花子山田花子山", f.患者名.Text)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TreatmentSheet_ReturnBoxesResetReportAndPrintButtons()
         Using install As New TestInstall()
             Dim f = Start()

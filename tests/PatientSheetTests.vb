@@ -700,6 +700,23 @@ Public Class PatientSheetTests
     End Sub
 
     <Fact>
+    Public Sub ClinicDistance_OnlyAPeriod_LeavesTheBoxWithoutAnError()
+        Using install As New TestInstall()
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                f.Opt_往療あり.Checked = True
+                f.施術所_距離.Text = "."
+                Raise(f.施術所_距離, "OnValidating", New System.ComponentModel.CancelEventArgs())     ' focus leaves the box
+                Raise(f.施術所_距離, "OnValidated", EventArgs.Empty)
+                Assert.Equal(".", f.施術所_距離.Text)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TreatmentSheet_ReturnBoxesResetReportAndPrintButtons()
         Using install As New TestInstall()
             Dim f = Start()

@@ -289,7 +289,7 @@ Partial Public Class 施術シート
                     If Ctrl_前患家名(idx_B).SelectedIndex > 0 Then
                         Ctrl_日(idx_B).BackColor = Color.Khaki
                     ElseIf Ctrl_前患家名(idx_B).SelectedIndex < 0 Then
-                        Ctrl_日(idx_B).BackColor = Color.Khaki
+                        Ctrl_日(idx_B).BackColor = Color.IndianRed
                     End If
                 End If
                 Application.DoEvents()

@@ -138,6 +138,7 @@ Public Class M傷病名
                 If ActiveControl Is txt_名称00 AndAlso VScrollBar.Value = 0 Then
                     Btn_ESC.PerformClick()
                 Else
+                    明細格納()
                     VScrollBar.Value = 0
                     txt_名称00.Focus()
                     txt_名称00.SelectAll()

@@ -357,6 +357,7 @@ Partial Public Class 要加療期間確認
                 If Me.ActiveControl Is ckb_許可00 AndAlso VScrollBar.Value = 0 Then
                     Btn_ESC.PerformClick()
                 Else
+                    明細格納()
                     VScrollBar.Value = 0
                     ckb_許可00.Focus()
                 End If

@@ -116,12 +116,12 @@ Partial Public Class 施術カレンダー入力
         ' again wherever a date is needed.
         Rdr.Read()
         M月度 = DateTime.Parse(Rdr.Item("月度")).ToString("yyyy/MM/dd")
-        M機関ID = Rdr.Item("機関ID")
         M施術所住所 = Rdr.Item("所在地").ToString()
         ' With an empty 機関ID only the warning is shown, and lbl_当月度 keeps its designer text.
         If String.IsNullOrEmpty(Rdr.Item("機関ID").ToString) Then
             lbl_施術者名.Text = "？？施術者を確認して下さい"
         Else
+            M機関ID = Rdr.Item("機関ID")
             lbl_施術者名.Text = Rdr.Item("施術者名").ToString
             M施術者名 = Rdr.Item("施術者名").ToString
             lbl_当月度.Text = " [ " & DateTime.Parse(M月度).ToString("ggy", CI_jaJP) & "年" & DateTime.Parse(M月度).Month & "月分 ]"

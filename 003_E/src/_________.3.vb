@@ -436,6 +436,7 @@ Partial Public Class 施術カレンダー入力
             If OLETxn IsNot Nothing Then
                 OLETxn.Rollback() 'トランザクション　異常終了
             End If
+            ToolStripStatusLabel.Text = ""
             MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & ex.Message,
                             "保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
 

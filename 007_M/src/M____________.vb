@@ -310,6 +310,7 @@ Partial Public Class M保険者番号
             If Not OLETxn Is Nothing Then
                 OLETxn.Rollback()
             End If
+            StatusBarLabel.Text = ""
 
             Call System.Windows.Forms.MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & _
                     ex.Message, "保存エラー", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)

@@ -274,6 +274,7 @@ TAGEXIT:
             If OLETxn IsNot Nothing Then
                 OLETxn.Rollback()
             End If
+            StatusBarLabel.Text = ""
             MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & ex.Message, "保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()
             Exit Sub

@@ -332,6 +332,7 @@ Public Class M傷病名
             If Not (OLETxn Is Nothing) Then
                 OLETxn.Rollback()
             End If
+            StatusBarLabel.Text = ""
 
             MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & ex.Message, "保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()

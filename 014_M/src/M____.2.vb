@@ -328,6 +328,7 @@ Partial Public Class M福祉番号
 
         Catch ex As Exception
             If OLETxn IsNot Nothing Then OLETxn.Rollback()
+            StatusBarLabel.Text = ""
             MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & ex.Message, "保存エラー", _
                 MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear() : Exit Sub

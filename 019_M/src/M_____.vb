@@ -156,6 +156,7 @@ Partial Public Class M機関登録
             If OLETxn IsNot Nothing Then
                 OLETxn.Rollback()
             End If
+            Me.StatusBarLabel.Text = ""
 
             MessageBox.Show("エラーが発生しました。削除処理を中断します。" & vbCrLf & ex.Message, "削除エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()
@@ -399,6 +400,7 @@ Continue_For:
             If OLETxn IsNot Nothing Then
                 OLETxn.Rollback()
             End If
+            Me.StatusBarLabel.Text = ""
 
             MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & ex.Message, "保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()

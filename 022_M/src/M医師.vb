@@ -158,6 +158,7 @@ Public Class M医師
             OLETxn.Commit()
         Catch ex As Exception
             If OLETxn Is Nothing = False Then OLETxn.Rollback()
+            StatusBarLabel.Text = ""
             MessageBox.Show("エラーが発生しました。保存処理を中断します。" & vbCrLf & ex.Message, "保存エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Err.Clear()
             Exit Sub

@@ -717,6 +717,26 @@ Public Class PatientSheetTests
     End Sub
 
     <Fact>
+    Public Sub DiseaseName_PickedAfterANameEndingInAListingMark_IsJoinedToIt()
+        Using install As New TestInstall()
+            install.Sql("INSERT INTO [M_傷病] (傷病ID, 傷病名, 鍼灸FLG) VALUES (10,'腰痛症、',0), (11,'坐骨神経痛・',0)")
+            Dim f = Start()
+            Try
+                AfterKeyCheckNew(f)
+                f.Btn_傷病.PerformClick()
+                Dim name = F傷病シート.傷病名
+                For Each pick In {"腰痛症、", "坐骨神経痛・"}
+                    SelectItem(name, pick)
+                    GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(name, {EventArgs.Empty})
+                Next
+                Assert.Equal("腰痛症、坐骨神経痛・", name.Text)
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TreatmentSheet_ReturnBoxesResetReportAndPrintButtons()
         Using install As New TestInstall()
             Dim f = Start()

@@ -68,6 +68,8 @@ Public Class MastersTests
             Assert.Equal("210025", Box(f, "txt_CD" & (24 - top).ToString("00")).Text)
             Box(f, "txt_CD19").Text = "220001"
             Box(f, "txt_名称19").Text = "新保険者"
+            KeyDown(f, Keys.Escape)                             ' back to the top, keeping the page's edits
+            WheelDown(f)
             Click(f, "Btn_行挿入", "txt_CD00")
             Assert.Equal("", Box(f, "txt_CD00").Text)
             Box(f, "txt_CD00").Text = "215000"
@@ -207,6 +209,8 @@ Public Class MastersTests
             Dim top = WheelDown(f)
             Assert.Equal("記号45", Box(f, "txt_名称" & (44 - top).ToString("00")).Text)
             Box(f, "txt_名称" & (45 - top).ToString("00")).Text = "新記号"
+            KeyDown(f, Keys.Escape)                             ' back to the top, keeping the page's edits
+            WheelDown(f)
             Click(f, "Btn_行挿入", "txt_名称00")
             Box(f, "txt_名称00").Text = "挿入"
             Using answers As New Answerer(DialogResult.Yes)
@@ -220,6 +224,8 @@ Public Class MastersTests
             f = Shown(New M_被保険者証記号.M被保険者証記号())
             top = WheelDown(f)
             Assert.Equal("新記号", Box(f, "txt_名称" & (45 - top).ToString("00")).Text)
+            Box(f, "txt_名称00").Text = "a" & StrDup(6, "記")           ' 13 bytes: the whole characters within 10 stay
+            Assert.Equal("a" & StrDup(4, "記"), Box(f, "txt_名称00").Text)
             f.Close()
         End Using
     End Sub
@@ -246,6 +252,8 @@ Public Class MastersTests
             Assert.Equal("8145", Box(f, "txt_CD" & (44 - top).ToString("00")).Text)
             Box(f, "txt_CD" & (45 - top).ToString("00")).Text = "8200"
             Box(f, "txt_名称" & (45 - top).ToString("00")).Text = "新町"
+            KeyDown(f, Keys.Escape)                             ' back to the top, keeping the page's edits
+            WheelDown(f)
             Click(f, "Btn_行挿入", "txt_名称00")
             Box(f, "txt_CD00").Text = "8150"
             Box(f, "txt_名称00").Text = "挿入町"
@@ -261,6 +269,8 @@ Public Class MastersTests
             f = Shown(New M_福祉番号.M福祉番号())
             top = WheelDown(f)
             Assert.Equal({"8150", "8200"}, {Box(f, "txt_CD" & (44 - top).ToString("00")).Text, Box(f, "txt_CD" & (45 - top).ToString("00")).Text})
+            Box(f, "txt_名称00").Text = "a" & StrDup(10, "町")          ' 21 bytes: the whole characters within 20 stay
+            Assert.Equal("a" & StrDup(9, "町"), Box(f, "txt_名称00").Text)
             f.Close()
         End Using
     End Sub

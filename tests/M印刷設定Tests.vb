@@ -79,6 +79,10 @@ Public Class M印刷設定Tests
             pick.Dispose()
             Assert.Equal("210099", f.txt_CD19.Text)
             f.Cmb_委任19.SelectedIndex = 2
+            KeyDown(f, Keys.Escape)                     ' back to the top, keeping the page's edits
+            For i = 1 To 3
+                KeyDown(f.txt_CD19, Keys.Down)
+            Next
 
             f.ActiveControl = f.txt_CD00                ' 210004
             Using answers As New Answerer(DialogResult.Yes, DialogResult.Yes, DialogResult.OK)

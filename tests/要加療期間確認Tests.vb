@@ -52,6 +52,10 @@ Public Class 要加療期間確認Tests
             Assert.Equal("1", f.lbl_頻回02.Text)          ' September: 16 days or more
             Assert.Equal("06年 5月10日", f.lbl_期間S02.Text)
             Assert.Equal("-", f.lbl_頻回00.Text)
+            f.VScrollBar.Value = 1
+            f.ckb_許可00.Checked = False                  ' 0003, on the page below the top
+            KeyDown(f, Keys.Escape)                       ' back to the top, keeping the page's ticks
+            Assert.Equal(CheckState.Unchecked, f.ckb_許可01.CheckState)
             Using answers As New Answerer(DialogResult.Yes)
                 KeyDown(f, Keys.Escape)
                 Assert.Equal({"終了しますが、よろしいですか？"}, answers.Texts)

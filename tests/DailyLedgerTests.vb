@@ -82,4 +82,17 @@ Public Class DailyLedgerTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Start_WithThePractitionerMissing_ShowsTheWarning()
+        Using install As New TestInstall()
+            install.Sql("UPDATE [M_管理] SET 機関ID=99")             ' no such M_機関 row
+            Dim f = Shown(New 日計表())
+            Try
+                Assert.Equal("？？施術者を確認して下さい", f.lbl_施術者名.Text)
+            Finally
+                f.Close()
+            End Try
+        End Using
+    End Sub
 End Class

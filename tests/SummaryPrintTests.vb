@@ -59,6 +59,7 @@ Public Class SummaryPrintTests
     <Fact>
     Public Sub Start_ThenTheSummarySheet_PerPatient_WithTheFee_PrintedFromThePreview()
         Using install = MakeInstall()
+            install.Sql("UPDATE [E_患者シート（傷病）] SET 初療年月日=NULL WHERE 患者ID='0006'")     ' no first-visit date
             Dim f = Start()
             Try
                 Assert.Equal({" [ 令和6年10月分 ]", "山田一郎", "（全て）"}, {f.lbl_当月度.Text, f.lbl_施術者名.Text, f.Cmb_保険種別.Text})

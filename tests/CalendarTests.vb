@@ -315,6 +315,7 @@ Public Class CalendarTests
                 End Using
                 Dim days = report.Tables("tbl施術明細").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", {r("日"), r("料金1"), r("料金2"), r("料金3"), r("往療料金"), r("特別地域料金"), r("訪問FLG"), r("合計金額"), r("まる福負担額")}.Select(Function(v) CDec(v).ToString("0"))))
                 Assert.Equal({"3 1350 940 0 0 0 0 2290 180", "10 2050 940 180 0 0 2 3170 950", "17 1350 0 180 2300 250 0 4080 1220"}, days)
+                Assert.Equal({"岐阜市今沢町1", "岐阜市2-2", "岐阜市3-3"}, report.Tables("tbl施術明細").Rows.Cast(Of DataRow).Select(Function(r) CStr(r("往療住所"))))
                 Dim claim = report.Tables("tblレセプト施術").Rows(0)
                 Assert.Equal({9540D, 2870D}, {CDec(claim("施術合計額")), CDec(claim("一部負担金"))})
                 Assert.Equal(500D, Calc.Z_自己負担金)

@@ -426,7 +426,6 @@ Partial Public Class 報告書シート
             End Select
             入力バイト数 = System.Text.Encoding.GetEncoding(932).GetByteCount(Sender.Text)
             If 最大バイト数 < 入力バイト数 Then
-                Dim 入力Bytes As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
                 ' Assigning Text raises TextChanged again. The second pass finds the text within
                 ' the limit and leaves it.
                 Dim 入力Text As String = Sender.Text

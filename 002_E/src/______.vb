@@ -558,7 +558,6 @@ Partial Public Class 保険証シート
             ' bytes and the text is cut back to 20 bytes.
             byteCount = System.Text.Encoding.GetEncoding(932).GetByteCount(Sender.Text)
             If wL < byteCount Then
-                Dim Bytes As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
                 ' Assigning Text raises TextChanged again, but the new text is within the limit,
                 ' so the second pass changes nothing.
                 Dim wText As String = ""

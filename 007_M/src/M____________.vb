@@ -554,8 +554,6 @@ Partial Public Class M保険者番号
         ' half-width characters take one.
         byteCount = System.Text.Encoding.GetEncoding(932).GetByteCount(Sender.Text)
         If maxByteCount < byteCount Then
-            Dim bytesArray As Byte()
-            bytesArray = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
             ' Setting Text raises TextChanged again, but the shortened text is within the limit,
             ' so the second call changes nothing. Example: a name of 16 full-width characters is
             ' 32 bytes and is cut to 30 bytes, which is 15 characters.

@@ -509,8 +509,6 @@ Public Class M傷病名
         ' cut to 25.
         MojiSu = System.Text.Encoding.GetEncoding(932).GetByteCount(Sender.Text)
         If ZenHan < MojiSu Then
-            Dim B() As Byte
-            B = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
             ' Setting Text raises TextChanged again, but the text is then at most 50 bytes, so it
             ' stops.
             Dim wCut As Integer = 0

@@ -113,9 +113,10 @@ Public Class M同意医師Dialog
             If myFind <> "" Then
                 myFind = myFind & " AND "
             End If
-            ' Doubling single quotes keeps the typed text inside the LIKE literal. Filled boxes
+            ' Doubling single quotes keeps the typed text inside the LIKE literal, and [ ] * % are
+            ' bracketed so they match themselves. Filled boxes
             ' are joined with AND. If every box is empty, the filter is empty and all rows show.
-            myFind = myFind & "(医師名 LIKE '%" & LIKEエスケープ(Replace(Sch_医師名.Text.Trim, "'", "''")) & "%')"
+            myFind = myFind & "(医師名 LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(Sch_医師名.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
         End If
 
         If String.IsNullOrEmpty(Sch_フリガナ.Text.Trim) = False Then
@@ -123,14 +124,14 @@ Public Class M同意医師Dialog
                 myFind = myFind & " AND "
             End If
             ' The table column is ﾌﾘｶﾞﾅ in half-width kana, as in the SELECT, not the grid's フリガナ.
-            myFind = myFind & "([ﾌﾘｶﾞﾅ] LIKE '%" & LIKEエスケープ(Replace(Sch_フリガナ.Text.Trim, "'", "''")) & "%')"
+            myFind = myFind & "([ﾌﾘｶﾞﾅ] LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(Sch_フリガナ.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
         End If
 
         If String.IsNullOrEmpty(Sch_病院名.Text.Trim) = False Then
             If myFind <> "" Then
                 myFind = myFind & " AND "
             End If
-            myFind = myFind & "([病院名] LIKE '%" & LIKEエスケープ(Replace(Sch_病院名.Text.Trim, "'", "''")) & "%')"
+            myFind = myFind & "([病院名] LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(Sch_病院名.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
         End If
 
         i = 0
@@ -228,18 +229,5 @@ Public Class M同意医師Dialog
         End If
 
     End Sub
-
-    Private Function LIKEエスケープ(value As String) As String
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In value
-            Select Case c
-                Case "*"c, "%"c, "["c, "]"c
-                    sb.Append("[").Append(c).Append("]")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString
-    End Function
 
 End Class

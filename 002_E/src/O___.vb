@@ -84,20 +84,6 @@ Public Class M保険者番号後高Dialog
         Me.Close()
     End Sub
 
-    Private Function LikeEscape(ByVal s As String) As String
-        'LIKE用に [ ] * % を括弧で囲む
-        Dim sb As New System.Text.StringBuilder
-        For Each c As Char In s
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString
-    End Function
-
     Private Sub リスト表示()
         If DataGridView.RowCount <> 0 Then DataGridView.Rows.Clear()
 
@@ -114,17 +100,17 @@ Public Class M保険者番号後高Dialog
 
         If String.IsNullOrEmpty(Sch_市町村名.Text.Trim) = False Then
             If sFilter <> "" Then sFilter = sFilter & " AND "
-            sFilter = sFilter & "(市町村名 LIKE '%" & LikeEscape(Replace(Sch_市町村名.Text.Trim, "'", "''")) & "%')"
+            sFilter = sFilter & "(市町村名 LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(Sch_市町村名.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
         End If
 
         If String.IsNullOrEmpty(Sch_保険者名.Text.Trim) = False Then
             If sFilter <> "" Then sFilter = sFilter & " AND "
-            sFilter = sFilter & "(保険者名 LIKE '%" & LikeEscape(Replace(Sch_保険者名.Text.Trim, "'", "''")) & "%')"
+            sFilter = sFilter & "(保険者名 LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(Sch_保険者名.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
         End If
 
         If String.IsNullOrEmpty(Sch_所在地.Text.Trim) = False Then
             If sFilter <> "" Then sFilter = sFilter & " AND "
-            sFilter = sFilter & "(所在地 LIKE '%" & LikeEscape(Replace(Sch_所在地.Text.Trim, "'", "''")) & "%')"
+            sFilter = sFilter & "(所在地 LIKE '%" & System.Text.RegularExpressions.Regex.Replace(Replace(Sch_所在地.Text.Trim, "'", "''"), "[\[\]*%]", "[$0]") & "%')"
         End If
 
 

@@ -1,7 +1,6 @@
 Imports System.Data.OleDb
 Imports System.IO
 Imports System.Text
-Imports System.Collections.Generic
 Imports Install_アップデート.Module_UPDATE
 
 

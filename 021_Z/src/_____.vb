@@ -247,8 +247,8 @@ Partial Public Class 患者コピー
     ' 機能：患者ID入力制御処理
     '-------------------------------------------------------------------------------
     Private Sub 患者ID_KeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles 患者ID.KeyPress
-        ' Only digits and control keys such as Backspace reach the box, so Integer.TryParse at 712
-        ' receives typed digits only.
+        ' Only digits and control keys such as Backspace reach the box, so Integer.TryParse in
+        ' 患者ID_KeyDown receives typed digits only.
         If Char.IsDigit(e.KeyChar) = False AndAlso Char.IsControl(e.KeyChar) = False Then
             e.Handled = True
         End If

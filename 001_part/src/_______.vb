@@ -404,7 +404,7 @@ Public Class メインメニュー
         Rdr.Close()
     End Sub
     ' 65、70、75歳到達者　リスト作成
-    Private Sub 満年齢リスト作成(ByVal 誕生日 As Date)
+    Private Sub 満年齢リスト作成(ByVal 基準月 As Date)
         Rdr = Cmd.ExecuteReader()
 
         Do While Rdr.Read()
@@ -417,12 +417,12 @@ Public Class メインメニュー
                             Rdr("月").ToString & "月 " & Rdr("日").ToString & "日"      ' 言語生年月日
             ' Two-digit year and month of the month after the base, e.g. month 4 of a year ending
             ' 24 gives "2404".
-            dr("G年月") = 誕生日.AddMonths(+1).ToString("yyMM")         ' 誕生月年月(グレゴリオ年月編集)
-            dr("R年月") = 誕生日.AddMonths(+1).ToString("gggy", CI_jaJP) & 誕生日.AddMonths(+1).ToString("年 M月")         ' 誕生月年月(和暦年月編集)
+            dr("G年月") = 基準月.AddMonths(+1).ToString("yyMM")         ' 誕生月年月(グレゴリオ年月編集)
+            dr("R年月") = 基準月.AddMonths(+1).ToString("gggy", CI_jaJP) & 基準月.AddMonths(+1).ToString("年 M月")         ' 誕生月年月(和暦年月編集)
             dr("保険者番号") = Rdr("保険者番号").ToString       ' 保険者番号
             dr("被保険者証記号") = Rdr("被保険者証記号").ToString       ' 被保険者証記号
             dr("被保険者証番号") = Rdr("被保険者証番号").ToString       ' 被保険者証番号
-            dr("年齢") = 誕生日.AddMonths(+1).Year - Rdr("年") - If(CInt(Rdr("月")) > 誕生日.AddMonths(+1).Month, 1, 0)            ' 年齢
+            dr("年齢") = 基準月.AddMonths(+1).Year - Rdr("年") - If(CInt(Rdr("月")) > 基準月.AddMonths(+1).Month, 1, 0)            ' 年齢
             dr("機関ID") = IIf(String.IsNullOrEmpty(Rdr("機関ID").ToString), 0, Rdr("機関ID").ToString)   ' 施術者ID
             dr("施術者名") = IIf(String.IsNullOrEmpty(Rdr("機関ID").ToString), "※施術者不明※", Rdr("@施術者名").ToString)   ' 施術者名
 

@@ -841,7 +841,7 @@ SELECT E患者.患者ID, E患者.生年月日（年） + iif(M年号.開始西�
 FROM E_患者シート AS E患者
     LEFT JOIN M_年号 AS M年号 ON E患者.生年月日（年号） = M年号.年号ｺｰﾄﾞ;
 
--- 001_part _______.vb:273 (期限切れリスト): the end of each patient's consented treatment period,
+-- 001_part メインメニュー.vb:273 (期限切れリスト): the end of each patient's consented treatment period,
 -- filtered by the caller with 年 (Gregorian) and 月. 要加療月 is that month in era form
 -- ('令和6年11月'). 機関ID / @施術者名 come from M_機関 (empty: "※施術者不明※").
 CREATE VIEW [Q_要加療期間期限切れリスト（同意）] AS
@@ -855,7 +855,7 @@ FROM E_患者シート AS E患者
     INNER JOIN M_年号 AS M年号 ON E傷病.同意要加療期間_至（年号） = M年号.年号名
     LEFT JOIN M_機関 AS M機関 ON E患者.機関ID = M機関.機関ID;
 
--- 001_part _______.vb:327 (満65歳・70歳・75歳到達者): birth dates, filtered by the caller with
+-- 001_part メインメニュー.vb:327 (満65歳・70歳・75歳到達者): birth dates, filtered by the caller with
 -- 年月日 BETWEEN 'yyyyMMdd' AND 'yyyyMMdd' (zero-padded text); 年 is the Gregorian birth year.
 CREATE VIEW [Q_要加療期間期限切れリスト（満年齢リスト）] AS
 SELECT E患者.患者ID, E患者.患者名, E患者.ﾌﾘｶﾞﾅ, M年号.年号名, E患者.生年月日（年） AS 和暦年,

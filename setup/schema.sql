@@ -805,7 +805,7 @@ FROM E_患者シート AS E患者
 -- Views the code reads but defines nowhere: worked out from their readers (file:line).
 -------------------------------------------------------------------------------------------------
 
--- The practitioner and the month, read at start by nearly every program (002_E _____.6.vb:103 and
+-- The practitioner and the month, read at start by nearly every program (002_E 患者シート.vb:103 and
 -- the like): M_管理 with its M_機関 row. 機関ID comes from M_機関, so it is empty (and the programs
 -- say "？？施術者を確認して下さい") when M_管理.機関ID names no practitioner.
 CREATE VIEW [Q_施術者] AS
@@ -814,8 +814,9 @@ SELECT M機関.*, M管理.月度, M管理.往療基準距離, M管理.施術報�
 FROM M_管理 AS M管理
     LEFT JOIN M_機関 AS M機関 ON M機関.機関ID = M管理.機関ID;
 
--- Patient search (002_E M__Dialog.vb:226) and the 往療 lines' patient lookup (_____.9.vb:368):
--- 住所名 is where the patient lives: the patient's own address on the card, else the insured's.
+-- Patient search (002_E M患者Dialog.vb:226) and the 往療 lines' patient lookup
+-- (患者シート.InputHandlers.vb:368): 住所名 is where the patient lives: the patient's own address on
+-- the card, else the insured's.
 CREATE VIEW [Q_患者検索画面] AS
 SELECT E患者.患者ID, E患者.患者名, E患者.ﾌﾘｶﾞﾅ,
     iif(ifnull(E保険証.患者住所, '') <> '', E保険証.患者住所, ifnull(E保険証.住所, '')) AS 住所名,
@@ -929,7 +930,7 @@ INSERT INTO [M_年号] (年号ｺｰﾄﾞ, 年号名, 使用FLG, 現在FLG, 開
     (4, '平成', 2, 0, 1988),
     (5, '令和', 1, 1, 2018);
 
--- The names are those 002_E (__.vb:411-432) and 005_E's check boxes know.
+-- The names are those 002_E (印刷シート.ReceiptPrints.vb:411-432) and 005_E's check boxes know.
 INSERT INTO [M_保険種別] (保険種別ｺｰﾄﾞ, 保険種別名, 料金FLG, 料金端数処理, 法定FLG, ﾚｾﾌﾟﾄ委任代理人, ﾚｾﾌﾟﾄ表面,
     ﾚｾﾌﾟﾄ表面（県外）, ﾚｾﾌﾟﾄ施術者番号, ﾚｾﾌﾟﾄ支払機関, ﾚｾﾌﾟﾄ保種略称) VALUES
     (1, '後期高齢者', 0, 0, 3, 0, '○', '○', 0, 0, '後高'),

@@ -1,6 +1,6 @@
-' The patient sheet's controls: every control that 患者シート declares (frmPATAPP.Designer.vb,
-' _____.7.designer.vb, _____.8.Designer.vb, _____.5.vb) is created and placed here, with the item
-' lists and starting states the sheet's code reads.
+' The patient sheet's controls: every control that 患者シート declares (患者シート.PatientControls,
+' .VisitControls and .BodyChartControls.Designer.vb, 患者シート.Fields.vb) is created and placed
+' here, with the item lists and starting states the sheet's code reads.
 Partial Class 患者シート
     Inherits System.Windows.Forms.Form
 

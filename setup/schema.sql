@@ -868,15 +868,15 @@ FROM E_患者シート AS E患者
     LEFT JOIN [E_患者シート（保険証）] AS E保険証 ON E患者.患者ID = E保険証.患者ID
     LEFT JOIN M_機関 AS M機関 ON E患者.機関ID = M機関.機関ID;
 
--- 005_E Module_______.vb:912: the diagnosis row with the patient's 同意区別 (read at :1050).
+-- 005_E Module_連続印刷共通.vb:912: the diagnosis row with the patient's 同意区別 (read at :1050).
 CREATE VIEW [Q_連続印刷（tblレセプト傷病）] AS
 SELECT E傷病.*, E患者.同意区別
 FROM [E_患者シート（傷病）] AS E傷病
     LEFT JOIN E_患者シート AS E患者 ON E傷病.患者ID = E患者.患者ID;
 
--- 005_E ____.3.vb:182 (連続印刷（その他）: データ入力用シート): the patients marked for batch
+-- 005_E 連続印刷.BatchPrint.vb:182 (連続印刷（その他）: データ入力用シート): the patients marked for batch
 -- printing (連続発行FLG=1) of the current practitioner, the set the sibling button takes in plain
--- SQL (____.3.vb:258), in ﾌﾘｶﾞﾅ order.
+-- SQL (連続印刷.BatchPrint.vb:258), in ﾌﾘｶﾞﾅ order.
 CREATE VIEW [Q_連続印刷（その他）] AS
 SELECT E患者.患者ID, E患者.患者名, E患者.ﾌﾘｶﾞﾅ
 FROM M_管理 AS M管理
@@ -884,7 +884,7 @@ FROM M_管理 AS M管理
 WHERE E患者.連続発行FLG = 1
 ORDER BY E患者.ﾌﾘｶﾞﾅ, E患者.患者ID;
 
--- 005_E ____.3.vb:129 (発行一覧表): the same patients with their insurance, まる福 (its short name)
+-- 005_E 連続印刷.BatchPrint.vb:129 (発行一覧表): the same patients with their insurance, まる福 (its short name)
 -- and 施術日数, the days with 施術A or 施術B.
 CREATE VIEW [Q_連続印刷（発行一覧表）] AS
 SELECT E患者.患者ID, E患者.患者名, E患者.ﾌﾘｶﾞﾅ, E患者.施術種別, M保険種別.法定FLG, E患者.保険種別ｺｰﾄﾞ,

@@ -14,7 +14,7 @@ Public Class CalculationTests
     Private ReadOnly install As New TestInstall()
 
     Public Sub New()
-        ' What 連続印刷's start leaves (____.2.vb Load): paths, the open month database, Q_施術者's
+        ' What 連続印刷's start leaves (連続印刷.Handlers.vb Load): paths, the open month database, Q_施術者's
         ' values, the Japanese calendar, the INI rounding.
         Module_ALL.GetAppPath()
         Module_ALL.Cnn = Activator.CreateInstance(GetType(Module_ALL).Assembly.GetType("System.Data.OleDb.OleDbConnection"),

@@ -825,8 +825,8 @@ FROM E_患者シート AS E患者
     LEFT JOIN [E_患者シート（保険証）] AS E保険証 ON E患者.患者ID = E保険証.患者ID
     LEFT JOIN M_保険種別 AS M保険種別 ON E患者.保険種別ｺｰﾄﾞ = M保険種別.保険種別ｺｰﾄﾞ;
 
--- 012_M M_____.vb:116: the print settings with the insurer's name as 012_M itself looks it up
--- (M_____.vb:588-594): M_保険者番号, else 後期高齢者 insurer "名称(市町村名)".
+-- 012_M M印刷設定.Handlers.vb:116: the print settings with the insurer's name as 012_M itself looks it up
+-- (M印刷設定.Handlers.vb:588-594): M_保険者番号, else 後期高齢者 insurer "名称(市町村名)".
 CREATE VIEW [Q_M印刷設定] AS
 SELECT M印刷設定.保険者番号,
     coalesce(nullif(M保険者番号.保険者名, ''), M後期.保険者名 || '(' || M後期.市町村名 || ')', '') AS 保険者名,

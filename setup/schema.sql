@@ -835,7 +835,7 @@ FROM M_印刷設定 AS M印刷設定
     LEFT JOIN M_保険者番号 AS M保険者番号 ON M印刷設定.保険者番号 = M保険者番号.保険者番号
     LEFT JOIN [M_保険者番号（後期高齢者）] AS M後期 ON M印刷設定.保険者番号 = M後期.保険者番号;
 
--- 021_Z Module______.vb:59: the Gregorian birth date as numbers (年 is formatted "0000").
+-- 021_Z Module_患者データコピー.vb:59: the Gregorian birth date as numbers (年 is formatted "0000").
 CREATE VIEW [Q_Z月次更新（年齢更新）] AS
 SELECT E患者.患者ID, E患者.生年月日（年） + iif(M年号.開始西暦 IS NULL, 0, M年号.開始西暦) AS 年,
     E患者.生年月日（月） AS 月, E患者.生年月日（日） AS 日

@@ -1,5 +1,5 @@
 ' 施術シート: the handlers its controls need and nothing in 002_E held. The same calendar screen in
-' 003_E (施術カレンダー入力, _________.5.vb) has them; they are brought here pointed at this sheet's
+' 003_E (施術カレンダー入力.InputHandlers.vb) has them; they are brought here pointed at this sheet's
 ' names (施術別, マ部位数1/2, and the patient sheet's 往療 choice instead of 003_E's db往療).
 ' 経過所見.Enter, 提出回数.Enter and 提出回数.KeyPress need nothing here: the TextBox loop at the end of
 ' 施術シート_Load adds TextBox_Enter (and, for 提出回数, TextBox_KeyPress) to them.

@@ -219,13 +219,11 @@ Partial Public Class 患者シート
                 Dim Keep As Byte() = Encoding.GetEncoding(932).GetBytes(.Text)
                 ' Setting Text raises TextChanged again, so the check reruns on the shortened
                 ' text.
-                ' Cut at a character boundary so a double-byte character is not split.
-                Dim CharLen As Integer = 0
-                Do While Encoding.GetEncoding(932).GetByteCount(.Text.Substring(0, CharLen + 1)) <= MaxLen
-                    CharLen += 1
-                Loop
-                Dim CutLen As Integer = Encoding.GetEncoding(932).GetByteCount(.Text.Substring(0, CharLen))
-                .Text = Encoding.GetEncoding(932).GetChars(Keep, 0, CutLen)
+                ' The decoder holds back a lead byte left alone at MaxLen, so a double-byte
+                ' character there is dropped whole.
+                Dim KeepChars(MaxLen - 1) As Char
+                Dim CharLen As Integer = Encoding.GetEncoding(932).GetDecoder().GetChars(Keep, 0, MaxLen, KeepChars, 0, False)
+                .Text = New String(KeepChars, 0, CharLen)
                 ' MaxLen is a byte count used here as a character index. With full-width text it
                 ' is past the end, so the caret goes to the end. The caret also jumps there when
                 ' typing in the middle.

@@ -51,15 +51,12 @@ Partial Public Class 日計表
         If MaxB < By Then
             'SJISに変換する
             Dim sjisBytes As Byte() = System.Text.Encoding.GetEncoding(932).GetBytes(Sender.Text)
-            Dim CutB As Integer = 0
-            For Each c As Char In CStr(Sender.Text)
-                Dim cb As Integer = ObjEn.GetByteCount(c.ToString())
-                If CutB + cb > MaxB Then Exit For
-                CutB += cb
-            Next
-            ' Keeps only the whole characters within the first MaxB Shift_JIS bytes, so 11
-            ' full-width characters (22 bytes) against a limit of 20 come back as 10.
-            Sender.Text = System.Text.Encoding.GetEncoding(932).GetChars(sjisBytes, 0, CutB)
+            ' Keeps only the whole characters within the first MaxB Shift_JIS bytes (the decoder
+            ' holds back a lead byte left alone at MaxB), so 11 full-width characters (22 bytes)
+            ' against a limit of 20 come back as 10.
+            Dim sjisChars(MaxB - 1) As Char
+            Dim CharCount As Integer = ObjEn.GetDecoder().GetChars(sjisBytes, 0, MaxB, sjisChars, 0, False)
+            Sender.Text = New String(sjisChars, 0, CharCount)
             'カーソルを一番後ろに移動
             Sender.SelectionStart = MaxB
         End If

@@ -554,16 +554,13 @@ Rtn:    '//エラー
         If lngSlen < lngCnt Then
             Dim b() As Byte
             b = Encoding.GetEncoding(932).GetBytes(Sender.Text)
-            ' The cut ends on a character boundary, so a two-byte character is never split.
-            Dim sText As String = Sender.Text
-            Dim lngB As Integer = 0
-            For Each c As Char In sText
-                If lngB + Encoding.GetEncoding(932).GetByteCount(c.ToString) > lngSlen Then Exit For
-                lngB += Encoding.GetEncoding(932).GetByteCount(c.ToString)
-            Next
+            ' The decoder holds back a lead byte left alone at lngSlen, so a two-byte character
+            ' is never split.
+            Dim c(lngSlen - 1) As Char
+            Dim lngC As Integer = Encoding.GetEncoding(932).GetDecoder().GetChars(b, 0, lngSlen, c, 0, False)
             ' Assigning Text raises TextChanged again. The shortened text is within the limit, so
             ' the second pass changes nothing.
-            Sender.Text = Encoding.GetEncoding(932).GetChars(b, 0, lngB)
+            Sender.Text = New String(c, 0, lngC)
             'カーソルの位置をテキストの最後に
             Sender.SelectionStart = lngSlen
         End If

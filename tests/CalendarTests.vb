@@ -160,6 +160,27 @@ Public Class CalendarTests
         End Using
     End Sub
 
+    ''' <summary>A patient without an injury row (no first-visit day): loaded, and a day's save asks for the consent period.</summary>
+    <Fact>
+    Public Sub Load_APatientWithoutAnInjuryRow_LoadsAndSaveAsksForTheConsentPeriod()
+        Using install As New TestInstall()
+            AddPatient(install, "0001")
+            install.Sql("DELETE FROM [E_患者シート（傷病）]")
+            Dim f = Start()
+            Try
+                Load(f, "0001")
+                Assert.Equal("岐阜一郎", f.lbl_患者名.Text)
+                Assert.False(f.Chk_初検料.Enabled)
+                Click(f.Ctrl_施術A(2))
+                f.Ctrl_前患家名(2).SelectedIndex = 1
+                Click(f.Ctrl_施術C(2))
+                Assert.StartsWith("入力エラー|[施術日]が [要加療期間]未満です。", Save(f).Last())
+            Finally
+                Finish(f)
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>
     ''' The consent rule of the load: the period ends with the month 5 months after a start up to the
     ''' 15th, 6 after a later start (2 and 3 before 2018/10); another end is refused, or asked about

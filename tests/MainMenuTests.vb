@@ -245,7 +245,7 @@ Public Class MainMenuTests
     <Fact>
     Public Sub DataDelete_RemovesTheMonthsOlderThanTheSpan_AndCountsThem()
         Using install As New TestInstall()
-            For Each m In {"201810", "201909", "201910", "201911"}
+            For Each m In {"201810", "201909", "201910", "201911", "控え"}   ' 控え: not a month, kept
                 Directory.CreateDirectory(Path.Combine(install.Root, "Data", m))
             Next
             起動()
@@ -263,7 +263,7 @@ Public Class MainMenuTests
             Using answers As New Answerer()
                 sheet.Close()   ' shows the menu again: its start stops at the key check
             End Using
-            Assert.Equal({"201911", "202410"}, Directory.GetDirectories(Path.Combine(install.Root, "Data")).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
+            Assert.Equal({"201911", "202410", "控え"}, Directory.GetDirectories(Path.Combine(install.Root, "Data")).Select(Function(d) Path.GetFileName(d)).OrderBy(Function(n) n))
         End Using
     End Sub
 End Class

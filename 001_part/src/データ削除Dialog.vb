@@ -86,7 +86,8 @@ Public Class データ削除Dialog
                 Integer.TryParse(月度ディレクトリ(i).Name, 年月)
 
                 '月度フォルダが削除範囲なら、月度フォルダを丸ごと削除
-                If 基準月 >= 年月 Then
+                ' A folder whose name is not a number stays 0 and is kept.
+                If 年月 > 0 AndAlso 基準月 >= 年月 Then
                     ' Folders go to the recycle bin; any exception here jumps to Catch, leaving
                     ' later folders unprocessed and earlier ones already removed.
                     My.Computer.FileSystem.DeleteDirectory(月度ディレクトリ(i).FullName, FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.SendToRecycleBin, FileIO.UICancelOption.DoNothing)

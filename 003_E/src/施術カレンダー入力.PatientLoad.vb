@@ -330,7 +330,7 @@ Partial Public Class 施術カレンダー入力
 
 
         Dim hizuke As Date          'Dateの日付保存用(施術月を取り出す為のみ)
-        hizuke = Date.Parse(db初療日.Text)
+        Date.TryParse(db初療日.Text, hizuke)
         ' 「初検料なし」 is enabled only when the first-treatment month equals the working month M月度.
         If hizuke.ToString("yyyyMM") = Date.Parse(M月度).ToString("yyyyMM") Then Chk_初検料.Enabled = True
 

@@ -3,9 +3,10 @@ Partial Public Class 施術カレンダー入力
 
     Public Function データ保存() As Boolean
 
-        ' db初療日 must hold a date. This parse runs before the Try, so a failure is not caught in
-        ' this method.
-        Dim 初療年月日 As Date = Date.Parse(db初療日.Text)
+        ' db初療日 is empty for a patient without an injury row: the date then stays 0001/01/01 and
+        ' the first-treatment check below is skipped.
+        Dim 初療年月日 As Date
+        Date.TryParse(db初療日.Text, 初療年月日)
 
         ' The first treatment day is checked only when the first visit falls in the month being
         ' entered. Otherwise the initial exam fee cannot apply, so it is cleared and locked.
